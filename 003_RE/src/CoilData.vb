@@ -74,6 +74,9 @@ Public Class CoilData
                 If GlobalVars.regCtl.ZenreVanEnableS3512 Then
                     cmbGeometry.Items.Remove("S35-12")
                 End If
+                ' Mono raises SelectedValueChanged inside Remove, before the item is gone, so the
+                ' lists may follow the removed geometry: reload them for the one still selected.
+                cmbGeometry_SelectedValueChanged(Nothing, Nothing)
             End If
             ' Removing the selected geometry can leave nothing selected, so the first item is
             ' used.

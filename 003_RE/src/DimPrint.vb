@@ -327,7 +327,7 @@ Public Class DimPrint
         If FromMonorec Then
             ' The Monorec print passes -1 for the fluid. The other branches ask mainForm for the
             ' fluid of currentTab.
-            PrintFunctions.MakePrint(txtHeader.Text, txtTrailer.Text, textToPrint, DRAWING, CODE_DRAWING, lblClientst, txtClient.Text, lblAttentionOfst, txtAttentionOf.Text, lblYourRifst, txtYourRif.Text, lblOurRifst, txtOurRif.Text, lblOperatorst, txtOperator.Text, lblDatest, txtDate.Text, lblFilest, txtFile.Text + "/" + frmMonorec.FILE_STAMPA_REC, -1)
+            PrintFunctions.MakePrintMonorec(txtHeader.Text, txtTrailer.Text, textToPrint, DRAWING, CODE_DRAWING, lblClientst, txtClient.Text, lblAttentionOfst, txtAttentionOf.Text, lblYourRifst, txtYourRif.Text, lblOurRifst, txtOurRif.Text, lblOperatorst, txtOperator.Text, lblDatest, txtDate.Text, lblFilest, txtFile.Text + "/" + frmMonorec.FILE_STAMPA_REC, -1)
             txtOperatorStr = txtOperator.Text
             txtClientStr = txtClient.Text
             txtAttentionOfStr = txtAttentionOf.Text

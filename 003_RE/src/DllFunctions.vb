@@ -18,8 +18,9 @@ Module DllFunctions
     Public Function GetGeometry(ByRef coilDataInstance As CoilData) As Integer
         If coilDataInstance.cmbGeometry.SelectedItem = "S22-8" Then Return 1
         If coilDataInstance.cmbGeometry.SelectedItem = "S30-12" Then Return 3
-        If coilDataInstance.cmbGeometry.SelectedItem = "S35-12" Then Return 4
-        If coilDataInstance.cmbGeometry.SelectedItem = "L35-12" Then Return 5
+        ' The engine's codes are those of ZenreVanDeclarations.GEOMETRY.
+        If coilDataInstance.cmbGeometry.SelectedItem = "S35-12" Then Return ZenreVanDeclarations.GEOMETRY.S35_12
+        If coilDataInstance.cmbGeometry.SelectedItem = "L35-12" Then Return ZenreVanDeclarations.GEOMETRY.L35_12
         ' Any unlisted geometry, including no selection, gives 2.
         Return 2
     End Function
@@ -112,6 +113,8 @@ Module DllFunctions
             ' the codes. No selection gives 0.
             Return fluidDataInstance.cmbType.SelectedIndex + 1
         End If
+        ' Refrigerants carry frmFreon's codes, kept beside the items by FluidData.
+        If fluidDataInstance.cmbType.SelectedIndex >= 0 Then Return fluidDataInstance.refrigerantCodes(fluidDataInstance.cmbType.SelectedIndex)
         Return 0
     End Function
     Public Function GetHeaderValue1(coilType As GlobalVars.COIL_TYPE, ByRef coilDataInstance As CoilData) As Integer
@@ -187,12 +190,31 @@ Module DllFunctions
     End Function
     Public Function GetFluidFlowRate(ByRef fluidDataInstance As FluidData) As Double
         Dim tout As Double = 0
-        If fluidDataInstance.txtFlowRate.TabStop Then tout = Double.Parse(fluidDataInstance.txtFlowRate.Text)
+        If fluidDataInstance.txtFlowRate.TabStop Then
+            ' The engine takes m³/s, as frmMain passes it: l/s / 1000, and l/h also / 3600.
+            tout = Double.Parse(fluidDataInstance.txtFlowRate.Text) / 1000
+            If fluidDataInstance.cmbFlowRateUnit.SelectedIndex = 1 Then tout /= 3600
+        End If
         Return tout
+    End Function
+    ' Refrigerants only (evaporating and condensing): the inlet temperature box holds the
+    ' evaporating or condensing temperature.
+    Public Function GetEvaporatingOrCondensingTemperature(coilType As GlobalVars.COIL_TYPE, ByRef fluidDataInstance As FluidData) As Double
+        If coilType = GlobalVars.COIL_TYPE.COOLING Or coilType = GlobalVars.COIL_TYPE.HEATING Then Return 0
+        Return Double.Parse(fluidDataInstance.txtTin.Text)
+    End Function
+    Public Function GetFluidSuperheating(coilType As GlobalVars.COIL_TYPE, ByRef fluidDataInstance As FluidData) As Double
+        If coilType = GlobalVars.COIL_TYPE.COOLING Or coilType = GlobalVars.COIL_TYPE.HEATING Then Return 0
+        Return Double.Parse(fluidDataInstance.txtTHotGas.Text)
+    End Function
+    Public Function GetFluidSubcooling(coilType As GlobalVars.COIL_TYPE, ByRef fluidDataInstance As FluidData) As Double
+        If coilType = GlobalVars.COIL_TYPE.COOLING Or coilType = GlobalVars.COIL_TYPE.HEATING Then Return 0
+        Return Double.Parse(fluidDataInstance.txtSubcooling.Text)
     End Function
     Public Function GetCapacity(ByRef capacityDataInstance As CapacityData) As Double
         Dim tout As Double = 0
-        If capacityDataInstance.txtCapacity.TabStop Then tout = Double.Parse(capacityDataInstance.txtCapacity.Text)
+        ' kW on the panel, W for the engine (as frmMain passes it).
+        If capacityDataInstance.txtCapacity.TabStop Then tout = Double.Parse(capacityDataInstance.txtCapacity.Text) * 1000
         Return tout
     End Function
     Public Function GetLength(ByRef coilDataInstance As CoilData) As Double

@@ -649,9 +649,10 @@ Public Class FrmAll
             condensing_airDataInstance.txtHumidityIn.Text = 50
             condensing_airDataInstance.txtTOut.Text = 40
 
-            ' Condensing uses hot gas temperature and subcooling instead of fluid inlet and outlet
-            ' temperatures and flow rate.
+            ' Condensing uses condensing temperature, hot gas superheating and subcooling instead of
+            ' fluid inlet and outlet temperatures and flow rate (frmMain's condenser test values).
             condensing_fluidDataInstance.cmbType.SelectedIndex = 5
+            condensing_fluidDataInstance.txtTin.Text = 45
             condensing_fluidDataInstance.txtTHotGas.Text = 40
             condensing_fluidDataInstance.txtSubcooling.Text = 2
 
@@ -667,7 +668,7 @@ Public Class FrmAll
             condensing_coilDataInstance.cmbHeaderDiameter.SelectedIndex = 0
             condensing_coilDataInstance.chkXOption.Checked = False
 
-            ' This call does nothing, so the condensing capacity fields keep their current values.
+            ' Capacity blank, so the air outlet temperature drives the sample.
             DefaultTechDataForCondensing(condensing_capacityDataInstance)
         End If
 
@@ -696,8 +697,18 @@ Public Class FrmAll
         capacityDataInstance.txtFoulingFactor.Text = 0
     End Sub
     Public Sub DefaultTechDataForEvaporating(ByRef capacityDataInstance As CapacityData)
+        capacityDataInstance.txtCapacity.Text = ""
+        capacityDataInstance.txtMaxPressureDrop.Text = 30
+        capacityDataInstance.txtAMSL.Text = 0
+        capacityDataInstance.txtSafetyFactor.Text = 0
+        capacityDataInstance.txtFoulingFactor.Text = 0
     End Sub
     Public Sub DefaultTechDataForCondensing(ByRef capacityDataInstance As CapacityData)
+        capacityDataInstance.txtCapacity.Text = ""
+        capacityDataInstance.txtMaxPressureDrop.Text = 60
+        capacityDataInstance.txtAMSL.Text = 0
+        capacityDataInstance.txtSafetyFactor.Text = 0
+        capacityDataInstance.txtFoulingFactor.Text = 0
     End Sub
     ''' <summary>
     ''' Uses the current culture and the default number style. Empty text fails, thousands
@@ -894,10 +905,87 @@ Public Class FrmAll
         CheckCooling = True
     End Function
     Private Function CheckEvaporating() As Boolean
-
+        CheckEvaporating = CheckRefrigerantCoil(evaporating_airDataInstance, evaporating_fluidDataInstance, evaporating_capacityDataInstance, evaporating_coilDataInstance)
     End Function
     Private Function CheckCondensing() As Boolean
+        CheckCondensing = CheckRefrigerantCoil(condensing_airDataInstance, condensing_fluidDataInstance, condensing_capacityDataInstance, condensing_coilDataInstance)
+    End Function
 
+    ''' <summary>
+    ''' Same rules and order as CheckHeating, for a refrigerant coil's panels. Their fluid outlet
+    ''' temperature and flow rate are results, so the evaporating or condensing temperature,
+    ''' superheating and subcooling are checked instead.
+    ''' </summary>
+    Private Function CheckRefrigerantCoil(air As AirData, fluid As FluidData, capacity As CapacityData, coil As CoilData) As Boolean
+        CheckRefrigerantCoil = False
+
+        'air
+        If air.txtFlowRate.Text = "" And air.txtVelocity.Text = "" Then
+            ShowError("Choose air flow rate or velocity")
+            air.txtFlowRate.Focus()
+            Exit Function
+        ElseIf air.txtFlowRate.Text = "" Then
+            If Not IsDecimal(air.txtVelocity.Text) Then
+                ShowError("Invalid air velocity")
+                air.txtVelocity.Focus()
+                Exit Function
+            End If
+        Else
+            If Not IsDecimal(air.txtFlowRate.Text) Then
+                ShowError("Invalid air flow rate")
+                air.txtFlowRate.Focus()
+                Exit Function
+            End If
+        End If
+        If (air.txtTin.Text = "") Or Not (IsDecimal(air.txtTin.Text)) Then
+            ShowError("Invalid air inlet temperature")
+            air.txtTin.Focus()
+            Exit Function
+        ElseIf (air.txtHumidityIn.Text = "") Or Not (IsDecimal(air.txtHumidityIn.Text)) Then
+            ShowError("Invalid air relative humidity in")
+            air.txtHumidityIn.Focus()
+            Exit Function
+        ElseIf (air.txtTOut.TabStop = True And capacity.txtCapacity.TabStop = True) Then
+            If (air.txtTOut.Text = "" And capacity.txtCapacity.Text = "") Then
+                ShowError("Choose air outlet temperature or nominal capacity")
+                air.txtTOut.Focus()
+                Exit Function
+            End If
+        End If
+        If air.txtTOut.Text = "" Then
+            If (capacity.txtCapacity.TabStop = True And Not (IsDecimal(capacity.txtCapacity.Text))) Then
+                ShowError("Invalid nominal capacity")
+                capacity.txtCapacity.Focus()
+                Exit Function
+            End If
+        Else
+            If air.txtTOut.TabStop = True And Not (IsDecimal(air.txtTOut.Text)) Then
+                ShowError("Invalid air outlet temperature")
+                air.txtTOut.Focus()
+                Exit Function
+            End If
+        End If
+
+        'fluid
+        If (fluid.txtTin.Text = "") Or Not (IsDecimal(fluid.txtTin.Text)) Then
+            ShowError("Invalid " & LCase(fluid.lblTIn.Text))
+            fluid.txtTin.Focus()
+            Exit Function
+        ElseIf (fluid.txtTHotGas.Text = "") Or Not (IsDecimal(fluid.txtTHotGas.Text)) Then
+            ShowError("Invalid superheating")
+            fluid.txtTHotGas.Focus()
+            Exit Function
+        ElseIf (fluid.txtSubcooling.Text = "") Or Not (IsDecimal(fluid.txtSubcooling.Text)) Then
+            ShowError("Invalid subcooling")
+            fluid.txtSubcooling.Focus()
+            Exit Function
+        End If
+
+        If Not (DllFunctions.CheckCoilData(coil)) Then
+            Exit Function
+        End If
+
+        CheckRefrigerantCoil = True
     End Function
     Private Sub btnStart_Click(sender As System.Object, e As System.EventArgs) Handles btnStart.Click
 
@@ -1047,9 +1135,9 @@ Public Class FrmAll
 
             iTIn_F_Fluid = DllFunctions.GetFluidInletTemperature(fluidDataInstance)
             iTOut_F_Fluid = DllFunctions.GetFluidOutletTemperature(fluidDataInstance)
-            iTBubble_F_Fluid = 0
-            iTDewPoint_F_Fluid = 0
-            iAux_F_Fluid = 0
+            iTBubble_F_Fluid = DllFunctions.GetFluidSuperheating(GlobalVars.ActualCoilType, fluidDataInstance)
+            iTDewPoint_F_Fluid = DllFunctions.GetFluidSubcooling(GlobalVars.ActualCoilType, fluidDataInstance)
+            iAux_F_Fluid = DllFunctions.GetEvaporatingOrCondensingTemperature(GlobalVars.ActualCoilType, fluidDataInstance)
 
             iMotorFlowRate_F_Fluid = DllFunctions.GetFluidFlowRate(fluidDataInstance)
             iVelocity_F_Fluid = 0
@@ -1116,7 +1204,8 @@ Public Class FrmAll
             airDataInstance.lblResultTin.Text = ToTwoDigits(oAirTin)
             ' Engine humidity is a fraction; 0.5 shows as 50.00.
             airDataInstance.lblResultHumidityIn.Text = ToTwoDigits(oAirHumidityIn * 100)
-            airDataInstance.lblResultTOut.Text = ToTwoDigits(oAirTOut)
+            ' Slot 42 (oAirAux) is the outlet temperature; slot 43 (oAirTOut) the outlet humidity.
+            airDataInstance.lblResultTOut.Text = ToTwoDigits(oAirAux)
             airDataInstance.lblResultHumidityOut.Text = ToTwoDigits(oAirTOut * 100)
             airDataInstance.lblResultPressureDrop.Text = ToTwoDigits(oAirPressureDrop)
 
@@ -1155,7 +1244,7 @@ Public Class FrmAll
             capacityDataInstance.lblResultMaxCapacity.Text = ToTwoDigits(oMaxCapacity / 1000)
             ' Echoes the input safety factor divided by 100, not an engine result. An entry of 10
             ' shows as 0.10.
-            capacityDataInstance.lblResultSafetyFactor.Text = ToTwoDigits(iSafetyFactor / 100)
+            capacityDataInstance.lblResultSafetyFactor.Text = ToTwoDigits(iSafetyFactor)
             capacityDataInstance.lblResultAirPressureDrop.Text = ToTwoDigits(oCapacityAirPressureDrop / 1000)
             ' A Nothing code leaves the label empty.
             capacityDataInstance.lblResultCoilCode.Text = oCoilCode

@@ -21,12 +21,18 @@ Public Module PrintFunctions
     ''' Style 1 is bold and 0 is normal. Identity-H with embedding keeps non-Latin characters, such
     ''' as the Cyrillic header text, printable.
     ''' </summary>
-    Private carattere2 As Font = FontFactory.GetFont(way & "\arial.ttf", "Identity-H", True, 20.25F, 1, Color.BLACK)
-    Private carattere7 As Font = FontFactory.GetFont(way & "\arial.ttf", "Identity-H", True, 14.25F, 1, Color.BLACK)
-    Private carattere3 As Font = FontFactory.GetFont(way & "\ariblk.ttf", "Identity-H", True, 8.25F, 0, Color.BLACK)
-    Private carattere4 As Font = FontFactory.GetFont(way & "\arial.ttf", "Identity-H", True, 9.75F, 1, Color.BLACK)
-    Private carattere1 As Font = FontFactory.GetFont(way & "\arial.ttf", "Identity-H", True, 9.75F, 0, Color.BLACK)
-    Private fontSpace As Font = FontFactory.GetFont(way & "\arial.ttf", "Identity-H", True, 6.75F, 0, Color.BLACK)
+    Private carattere2 As Font = FontFactory.GetFont(way & "\arial.ttf", "Identity-H", True, 20.25F, 1, BaseColor.Black)
+    Private carattere7 As Font = FontFactory.GetFont(way & "\arial.ttf", "Identity-H", True, 14.25F, 1, BaseColor.Black)
+    Private carattere3 As Font = FontFactory.GetFont(way & "\ariblk.ttf", "Identity-H", True, 8.25F, 0, BaseColor.Black)
+    Private carattere4 As Font = FontFactory.GetFont(way & "\arial.ttf", "Identity-H", True, 9.75F, 1, BaseColor.Black)
+    Private carattere1 As Font = FontFactory.GetFont(way & "\arial.ttf", "Identity-H", True, 9.75F, 0, BaseColor.Black)
+    Private fontSpace As Font = FontFactory.GetFont(way & "\arial.ttf", "Identity-H", True, 6.75F, 0, BaseColor.Black)
+
+    ''' <summary>
+    ''' Texts and values of the drawing page (DRAWING = 1): index 20 names the circuit picture
+    ''' REgif\&lt;name&gt;.gif, the others are printed on it (see MakePrint).
+    ''' </summary>
+    Public DATI_DISEGNO(22) As String
 
     ''' <summary>
     ''' Returns the whole file as a byte array. The bound (fileSize + 1) - 1 is the upper index, so
@@ -381,7 +387,7 @@ Public Module PrintFunctions
 
         If fluid = 16 Or fluid = 17 Then
             cb.SaveState()
-            cb.SetColorFill(Color.RED)
+            cb.SetColorFill(BaseColor.Red)
             y = WriteText(document, cb, "Please note that the plate data of the selected refrigerant has still considered experimental by their manufacturers,", carattere1, 0, y, MY_ALIGN.LEFT)
             y = WriteText(document, cb, "so DORTETIA Group cannot take responsibility for the capacity data of the selected exchanger.", carattere1, 0, y, MY_ALIGN.LEFT)
             cb.RestoreState()
@@ -673,7 +679,19 @@ Public Module PrintFunctions
 
     End Function
 
-    Public Function MakePrintMonorec()
+    ''' <summary>
+    ''' The Monorec report (DimPrint opened by ctlPrintMonorecResult): the text version with the
+    ''' Monorec column layout.
+    ''' </summary>
+    Public Function MakePrintMonorec(ByVal header As String, ByVal trailer As String, ByVal text As String, ByVal DRAWING As Integer, ByVal CODE As String, _
+    ByVal lblClient As String, ByVal client As String, _
+    ByVal lblAttentionOf As String, ByVal attentionOf As String, _
+    ByVal lblYourRif As String, ByVal yourRif As String, _
+    ByVal lblOurRif As String, ByVal ourRif As String, _
+    ByVal lblOperator As String, ByVal operatorStr As String, _
+    ByVal lblDate As String, ByVal dateStr As String, _
+    ByVal lblFile As String, ByVal file As String, ByVal fluid As Integer) As Boolean
+        Return MakePrint(header, trailer, text, DRAWING, CODE, lblClient, client, lblAttentionOf, attentionOf, lblYourRif, yourRif, lblOurRif, ourRif, lblOperator, operatorStr, lblDate, dateStr, lblFile, file, True, fluid)
     End Function
     ''' <summary>
     ''' Same as the text version, but the results are AuxPrint rows written by WriteValue. values

@@ -29,6 +29,11 @@ Module Program
     loading.ShowDialog()
 
     If loading.StartMainForm = True Then
+      ' Monorec is enabled when the engine accepts the recovery password (password-only check).
+      isRecoveryEnabled = CheckReturnValue(Recovery(0, 0, 0, 0, 0, 0, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, 0, 0, _
+          Nothing, Nothing, Nothing, 0, 0, Nothing, 0, 0, 0, 0, 0, 0, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, _
+          Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, _
+          Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, regCtl.REcoveryPassword, True, IntPtr.Zero, IntPtr.Zero, 0, 0, 0), True, True)
       Dim MainForm As frmMain = New frmMain
       frmMain.ShowDialog()
     End If
@@ -39,7 +44,7 @@ Module Program
   '---------------------------------------------------
   Public Function SetZenreVanVersion() As String
     Try
-      Dim regKey As RegistryKey = Registry.CurrentUser.OpenSubKey(_REG_REGISTRY_KEY, True)
+      Dim regKey As RegistryKey = Registry.CurrentUser.CreateSubKey(_REG_REGISTRY_KEY)
       regKey.SetValue(_ZENREVAN_VERSION_KEY, VersionInfo.Version)
       regKey.Close()
     Catch ex As Exception
@@ -52,7 +57,7 @@ Module Program
   '---------------------------------------------------
   Public Function SetZenreVanValue(valueName As String, ByVal value As String) As String
     Try
-      Dim regKey As RegistryKey = Registry.CurrentUser.OpenSubKey(_REG_REGISTRY_KEY, True)
+      Dim regKey As RegistryKey = Registry.CurrentUser.CreateSubKey(_REG_REGISTRY_KEY)
       If value Is Nothing Then value = ""
       regKey.SetValue(valueName, value)
       regKey.Close()

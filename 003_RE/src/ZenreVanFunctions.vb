@@ -39,11 +39,11 @@ Module ZenreVanFunctions
           ByRef _airMassFlowRate As Double, ByRef _fluidMassFlowRate As Double, _
           ByRef _inletWaterOnAir As Double, _
           ByRef _outletWaterOnAir As Double, ByRef _inletVaporFraction As Double, _
-          <MarshalAs(UnmanagedType.AnsiBStr)> ByRef _code As String, _
-          <MarshalAs(UnmanagedType.AnsiBStr)> ByRef _fluidName As String, _
+          <MarshalAs(UnmanagedType.LPStr)> ByRef _code As String, _
+          <MarshalAs(UnmanagedType.LPStr)> ByRef _fluidName As String, _
           ByRef _evaporationOrCondensationPressure As Double, _
-          ByRef password As String, ByVal airProperties As Double, _
-          ByRef userDefinedFluidName As String, _
+          <MarshalAs(UnmanagedType.LPStr)> ByRef password As String, ByVal airProperties As Double, _
+          <MarshalAs(UnmanagedType.LPStr)> ByRef userDefinedFluidName As String, _
           ByVal userDefinedFluidSpecificHeat As Double, ByVal userDefinedFluidSpecificWeight As Double, _
           ByVal userDefinedFluidViscosity As Double, ByVal userDefinedFluidConductivity As Double, _
           ByVal inverse As Integer, ByVal timeOutMilliSeconds As Integer, _
@@ -63,7 +63,7 @@ Module ZenreVanFunctions
           ByVal totalFluidFlowRate As Double, ByVal overallLength As Integer, _
           ByVal length() As Double, ByVal height() As Double, ByVal nRows() As Integer, _
           ByVal allowedFluidPressureDrop As Double, ByVal airProperties As Double, _
-          ByRef userDefinedFluidName As String, _
+          <MarshalAs(UnmanagedType.LPStr)> ByRef userDefinedFluidName As String, _
           ByVal userDefinedFluidSpecificHeat As Double, ByVal userDefinedFluidSpecificWeight As Double, _
           ByVal userDefinedFluidViscosity As Double, ByVal userDefinedFluidConductivity As Double, _
           ByVal zenrevanTimeOutMilliSeconds As Integer, ByVal recoveryTimeOutMilliSeconds As Integer, _
@@ -82,7 +82,7 @@ Module ZenreVanFunctions
           ByVal fluidMassFlowRate() As Double, ByVal airInletWater() As Double, _
           ByVal airOutletWater() As Double, ByVal massPercentualVapourInAir() As Double, _
           ByVal reynoldsNumber() As Double, _
-          ByRef recoveryPassword As String, _
+          <MarshalAs(UnmanagedType.LPStr)> ByRef recoveryPassword As String, _
           ByVal onlyCheckPassword As Boolean, _
           ByRef code As IntPtr, ByRef fluidName As IntPtr, ByRef coilWithError As Integer, _
           ByRef _warnings As Integer, ByVal lc As Double) As Integer
@@ -116,7 +116,7 @@ Module ZenreVanFunctions
   Public Declare Function SimpleRank Lib "ZenreVan" (ByVal rankToCheck As Integer) As Boolean
   Public Declare Function MaxRank Lib "ZenreVan" () As Integer
   Public Declare Function GetTubeStep Lib "ZenreVan" (ByVal geometry As Integer) As Double
-  Public Declare Function GetGeometryCodeFromString Lib "ZenreVan" (ByRef geometryString As String) As Integer
+  Public Declare Function GetGeometryCodeFromString Lib "ZenreVan" (<MarshalAs(UnmanagedType.LPStr)> ByRef geometryString As String) As Integer
   Public Declare Function CheckCCC Lib "ZenreVan" (ByVal HCEC As Integer, ByVal rr As Double, _
                                                  ByVal ccc As Double, ByVal x As Double, _
                                                  ByVal tr As Double, ByVal WType As Boolean, _

@@ -24,7 +24,7 @@ Partial Class frmMain
         '
         'GroupBox28
         '
-        Me.GroupBox28.Controls.Add(Me.cmbNewHeatingSolutionsEvaporating)
+        Me.GroupBox28.Controls.Add(Me.cmbMivaDexEvaporating)
         Me.GroupBox28.Controls.Add(Me.lblNCircuitiEvaporante)
         Me.GroupBox28.Controls.Add(Me.TextBox233)
         Me.GroupBox28.Controls.Add(Me.TextBox234)
@@ -71,17 +71,17 @@ Partial Class frmMain
         Me.GroupBox28.TabStop = False
         Me.GroupBox28.Text = "Scambiatore"
         '
-        'cmbNewHeatingSolutionsEvaporating
+        'cmbMivaDexEvaporating
         '
-        Me.cmbNewHeatingSolutionsEvaporating.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
-        Me.cmbNewHeatingSolutionsEvaporating.Font = New System.Drawing.Font("Microsoft Sans Serif", 6.75!)
-        Me.cmbNewHeatingSolutionsEvaporating.Items.AddRange(New Object() {"-", "NHS0005", "NHS0007", "NHS0008", "NHS0009", "NHS0013"})
-        Me.cmbNewHeatingSolutionsEvaporating.Location = New System.Drawing.Point(9, 18)
-        Me.cmbNewHeatingSolutionsEvaporating.Name = "cmbNewHeatingSolutionsEvaporating"
-        Me.cmbNewHeatingSolutionsEvaporating.Size = New System.Drawing.Size(114, 20)
-        Me.cmbNewHeatingSolutionsEvaporating.TabIndex = 176
-        Me.cmbNewHeatingSolutionsEvaporating.TabStop = False
-        Me.cmbNewHeatingSolutionsEvaporating.Visible = False
+        Me.cmbMivaDexEvaporating.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.cmbMivaDexEvaporating.Font = New System.Drawing.Font("Microsoft Sans Serif", 6.75!)
+        Me.cmbMivaDexEvaporating.Items.AddRange(New Object() {"-", "NHS0005", "NHS0007", "NHS0008", "NHS0009", "NHS0013"})
+        Me.cmbMivaDexEvaporating.Location = New System.Drawing.Point(9, 18)
+        Me.cmbMivaDexEvaporating.Name = "cmbMivaDexEvaporating"
+        Me.cmbMivaDexEvaporating.Size = New System.Drawing.Size(114, 20)
+        Me.cmbMivaDexEvaporating.TabIndex = 176
+        Me.cmbMivaDexEvaporating.TabStop = False
+        Me.cmbMivaDexEvaporating.Visible = False
         '
         'lblNCircuitiEvaporante
         '

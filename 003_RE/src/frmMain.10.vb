@@ -444,4 +444,33 @@ Partial Public Class frmMain
 
     End Sub
 
+    ''' <summary>
+    ''' Temperature glide (dew point minus bubble point, K) of the refrigerant at the saturation
+    ''' temperature t1 (°C): 0 for pure fluids and azeotropes. Every caller passes t1 twice and 1, 0.
+    ''' The glide at 1 atm shrinks towards the critical point with Watson's exponent 0.38.
+    ''' </summary>
+    Private Sub fluidoTRE(ByVal fluid As Integer, ByVal t1 As Double, ByVal t2 As Double, ByVal p4 As Integer, ByVal p5 As Integer, ByRef glide As Double)
+        ' glide at 1 atm (K), dew point at 1 atm (°C), critical temperature (°C)
+        Dim g0, tDew, tCrit As Double
+        Select Case fluid
+            Case 8 : g0 = 0.8 : tDew = -45.8 : tCrit = 72.1     ' R404A
+            Case 9 : g0 = 7.1 : tDew = -36.7 : tCrit = 86.2     ' R407C
+            Case 10 : g0 = 0.1 : tDew = -51.5 : tCrit = 71.3    ' R410A
+            Case 16 : g0 = 6.1 : tDew = -39.8 : tCrit = 83.6    ' R448A
+            Case 17 : g0 = 6.1 : tDew = -39.9 : tCrit = 82.7    ' R449A
+            Case 18 : g0 = 6.4 : tDew = -39.7 : tCrit = 82.4    ' R407F
+            Case 21 : g0 = 12.8 : tDew = -39.1 : tCrit = 85.5   ' R455A
+            Case 22 : g0 = 3.8 : tDew = -43.2 : tCrit = 75.1    ' R452A
+            Case 26 : g0 = 5.6 : tDew = -32.9 : tCrit = 87.0    ' R417A
+            Case Else
+                glide = 0
+                Exit Sub
+        End Select
+        If t1 >= tCrit Then
+            glide = 0
+        Else
+            glide = g0 * ((tCrit - t1) / (tCrit - tDew)) ^ 0.38
+        End If
+    End Sub
+
 End Class

@@ -19,6 +19,11 @@ Partial Public Class frmMain
 
 #Region "DimResult"
     Private panelDimResult As Panel
+    Private dimResult As DimResult
+    Private panelDimPrint As Panel
+    Private dimPrint As DimPrint
+    Private panelDrawings As Panel
+    Private drawings As Drawings
     Private Sub AddDimResult(newDimResult As DimResult)
         ' Must run before panelDimResult is reassigned, while the previous panel is still
         ' reachable.

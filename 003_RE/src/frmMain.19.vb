@@ -16,7 +16,6 @@ Partial Public Class frmMain
         ' and nothing is written.
         If ShowMessage("Exit application?", "REcalc", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.Yes Then
             Writer_Set__FILE()
-            Application.Exit()
         Else
             e.Cancel = True
         End If
@@ -323,7 +322,7 @@ Partial Public Class frmMain
             Dim PrintWriter As System.IO.StreamWriter
             PrintWriter = New System.IO.StreamWriter(GetREprintFolder() + "\RE" + String.Format("{0:D6}", REcounter__FILE) + ".txt")
             ' Lines splits the text at line breaks, so each printed line is written separately.
-            For Each Print In RichTextBox1.Lines
+            For Each Print As String In RichTextBox1.Lines
                 PrintWriter.WriteLine(Print)
 
             Next
@@ -341,9 +340,9 @@ Partial Public Class frmMain
 
 #Region "Cerca caso salvato"
 
-    Private Sub Button46_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button63.Click, _
+    Private Sub Button46_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button46.Click, Button63.Click, _
             Button67.Click, Button83.Click
-        ' One handler serves Button63, Button67 and Button83.
+        ' One handler serves Button46, Button63, Button67 and Button83.
         Loader__FILE()
     End Sub
 

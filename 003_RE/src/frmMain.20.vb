@@ -1,6 +1,7 @@
 Partial Public Class frmMain
     Inherits System.Windows.Forms.Form
     Public Shared DRAWING_PONTE As Integer
+    Public Shared CODE_PONTE As String = ""
     Public Shared FLUID_NAME__RE As String
     Public Shared FLUID_SPEC_HEAD__RE As Double
     Public Shared FLUID_SPEC_WEIGHT__RE As Double
@@ -457,11 +458,11 @@ Partial Public Class frmMain
     End Sub
 
     Private Sub MivaDexPreCalcCooling()
-        If vMivaDex = True And cmbMivaDexHeating.SelectedIndex > 0 Then
+        If vMivaDex = True And cmbMivaDexCooling.SelectedIndex > 0 Then
             GEOMETRIA__DUE__RE = 2
             TUBI__DUE__RE = 2
             ' Cases 0 and 1 differ only in TextBox228 (1740 against 740).
-            Select Case cmbMivaDexHeating.SelectedIndex - 1
+            Select Case cmbMivaDexCooling.SelectedIndex - 1
                 Case 0
                     ALETTE__DUE__RE = 4
                     TextBox227.Text = "250"

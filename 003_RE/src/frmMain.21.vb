@@ -4,12 +4,12 @@ Partial Public Class frmMain
     Inherits System.Windows.Forms.Form
 
     'Variable dichiarate come public per poter essere accedute da altri moduli
-    Dim vNewHeatingSolutions As Boolean
     Public Shared TUBI__Evaporator__RE As Integer
     Public Shared PASSO__Evaporator__RE As Integer
     Public Shared PASSO_LIBERO__Evaporator__RE As Double
     Public Shared ALETTE__Evaporator__RE As Integer
     Public Shared FLUIDO__Evaporator__RE, COLLETTORE_dd_evap__Evaporator__RE, COLLETTORE_dd_cond__Evaporator__RE As Integer
+    Public Shared COLLETTORE__Evaporator__RE As Integer
     Public Shared CIRCUITI__Evaporator__RE As Integer
     Public Shared TUBI_SALTATI__Evaporator__RE As Double
     Public Shared PORTATA2_m3h__Evaporator__RE, PORTATA1_lh__Evaporator__RE As Integer
@@ -17,18 +17,19 @@ Partial Public Class frmMain
     Public Shared T1_D_SURR__Evaporator__RE, T1_COND__Evaporator__RE, T1_D_SOTT__Evaporator__RE As Double
     Public Shared DEFINIZIONE_ARIA__Evaporator__RE As Double
 
-    Friend WithEvents cmbNewHeatingSolutionsEvaporating As System.Windows.Forms.ComboBox
     Friend WithEvents lblReynoldsEvaporating As System.Windows.Forms.Label
+    Friend WithEvents lblTitleReynoldsEvaporating As System.Windows.Forms.Label
+    Friend WithEvents lblEvaporatorDew As System.Windows.Forms.Label
 
     ''' <summary>
-    ''' Fills in a preset coil only when vNewHeatingSolutions is set. Combo index 0 means no preset,
+    ''' Fills in a preset coil only when vMivaDex is set. Combo index 0 means no preset,
     ''' and index n selects case n-1. The preset values replace whatever the user had entered.
     ''' </summary>
     Private Sub NewHeatingSolutionsPreCalcEvaporating()
-        If vNewHeatingSolutions And (cmbNewHeatingSolutionsEvaporating.SelectedIndex > 0) Then
+        If vMivaDex And (cmbMivaDexEvaporating.SelectedIndex > 0) Then
             GEOMETRIA__Evaporator__RE = 2
             TUBI__Evaporator__RE = 4
-            Select Case cmbNewHeatingSolutionsEvaporating.SelectedIndex - 1
+            Select Case cmbMivaDexEvaporating.SelectedIndex - 1
                 Case 0
                     ALETTE__Evaporator__RE = 3
                     TextBox237.Text = "250"

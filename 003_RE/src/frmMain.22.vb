@@ -8,6 +8,8 @@ Imports System.Text.Encoding
 Partial Public Class frmMain
     Inherits System.Windows.Forms.Form
 
+    Public Shared frmOptions_lblWait_Text As String
+
     ''' <summary>
     ''' Fills the main screen's fixed texts from the strings held in ListBox4 for the language in
     ''' LANGUAGE__FILE. Each item index is a base plus the language number, and the bases step by

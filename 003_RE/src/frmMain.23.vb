@@ -1,6 +1,8 @@
 Partial Public Class frmMain
     Inherits System.Windows.Forms.Form
 
+    Public _PRICE_ACTIVATE As Boolean
+
     ''' <summary>
     ''' Each language row adds exactly ten entries to ListBox4, in column order, so the entry for a
     ''' row and column sits at row position * 10 + (column - 1). For example, the third row's
@@ -220,7 +222,7 @@ Partial Public Class frmMain
     End Sub
 
     ' PRICES
-    Private Sub Button48_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button61.Click, Button65.Click, Button81.Click
+    Private Sub Button48_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button48.Click, Button61.Click, Button65.Click, Button81.Click
         ' RT_SV__FILE starts at 0 on every click. A password that is Nothing or empty leaves it at
         ' 0 and the window still opens.
         RT_SV__FILE = 0
@@ -468,6 +470,11 @@ Partial Public Class frmMain
         lblWhat.Text = ""
     End Sub
 
+    ' lblWhat (the coil title, hand cursor): opens the second main window, the one instance its panels call back through
+    Private Sub lblWhat_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lblWhat.Click
+        frmAllInstance.ShowDialog()
+    End Sub
+
     Private Sub Configuration()
         HideAllPanels()
         cmbPaese.Text = ConfCountry
@@ -615,7 +622,7 @@ Partial Public Class frmMain
     End Sub
 
 
-    Private Sub TextBox207_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub TextBox207_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox207.TextChanged
         lblNCircuitiRiscaldante.Text = TextBox207.Text
     End Sub
 

@@ -11,8 +11,10 @@ Partial Public Class frmMain
 	Private vFendavia As Boolean
 	Private vBelritia As Boolean
 	Public vZalvivio As Boolean
+	Private vSyriZa As Boolean
+	Private vTALTALIO As Boolean
+	Private vIxberia As Boolean
 
-	Friend WithEvents txtREcalcTimeOut As System.Windows.Forms.TextBox
 	Friend WithEvents lblRequestCode As System.Windows.Forms.Label
 	Friend WithEvents GroupBox14 As System.Windows.Forms.GroupBox
 	Friend WithEvents Button48 As System.Windows.Forms.Button
@@ -133,7 +135,7 @@ Partial Public Class frmMain
 			Dim MsgError As String = "Select country"
 
 			Try
-				Translate(MsgError, ConfCountry)
+				MsgError = Translate(MsgError, ConfCountry)
 			Catch ex As Exception
 
 			End Try
@@ -144,7 +146,7 @@ Partial Public Class frmMain
 		If cmbLinguaStampa.SelectedIndex = -1 Then
 			Dim MsgError As String = "Select print language"
 			Try
-				Translate(MsgError, ConfCountry)
+				MsgError = Translate(MsgError, ConfCountry)
 			Catch ex As Exception
 
 			End Try
@@ -225,7 +227,7 @@ Partial Public Class frmMain
 			Else
 				PDFFolder = Nothing
 			End If
-			SetREcalcValue("PDFFolder", PDFFolder)
+			SetZenreVanValue("PDFFolder", PDFFolder)
 		Catch ex As Exception
 
 		End Try

@@ -19,6 +19,13 @@ Partial Public Class frmMain
     ''' </summary>
     Public Shared SAVE__FILE As Integer
     Public Shared LANGUAGE__FILE As Integer
+    Public Shared SCONTO__FILE As Integer
+    Public Shared RT_SV__FILE As Integer
+    Public Shared REprint__FILE As String = ""
+    Public Shared PORTATA2_m3h__FILE__PONTE As Integer
+    Public Shared PORTATA1_lh__FILE__PONTE As Integer
+    Public Shared PORTATA1b_lh__FILE__PONTE As Integer
+    Public Shared FLUIDOb__FILE__PONTE As Integer
 
     Dim vAircoil As Boolean
     Public currentTab As TAB
@@ -52,9 +59,9 @@ Partial Public Class frmMain
     Public Shared FATTORE_SICUREZZA__RE As Double
 
 
+    Private Const LOGPIXELSX = 88
     Private Const LOGPIXELSY = 90
 
-    Friend WithEvents cmbNewHeatingSolutionsHeating As System.Windows.Forms.ComboBox
     Friend WithEvents Label1 As System.Windows.Forms.Label
     Friend WithEvents lblReynoldsHeater As System.Windows.Forms.Label
     Friend WithEvents cmbDorvoVexHeating As System.Windows.Forms.ComboBox
@@ -96,6 +103,84 @@ Partial Public Class frmMain
     Friend WithEvents Label264 As System.Windows.Forms.Label
     Friend WithEvents Label265 As System.Windows.Forms.Label
     Friend WithEvents Label266 As System.Windows.Forms.Label
+    Friend WithEvents Button7 As System.Windows.Forms.Button
+    Friend WithEvents GroupBox16 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label247 As System.Windows.Forms.Label
+    Friend WithEvents Label244 As System.Windows.Forms.Label
+    Friend WithEvents Label245 As System.Windows.Forms.Label
+    Friend WithEvents Label246 As System.Windows.Forms.Label
+    Friend WithEvents Label238 As System.Windows.Forms.Label
+    Friend WithEvents Label239 As System.Windows.Forms.Label
+    Friend WithEvents Label240 As System.Windows.Forms.Label
+    Friend WithEvents Label241 As System.Windows.Forms.Label
+    Friend WithEvents Button47 As System.Windows.Forms.Button
+    Friend WithEvents Button46 As System.Windows.Forms.Button
+    Friend WithEvents GroupBox17 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label258 As System.Windows.Forms.Label
+    Friend WithEvents Label259 As System.Windows.Forms.Label
+    Friend WithEvents Label222 As System.Windows.Forms.Label
+    Friend WithEvents Label248 As System.Windows.Forms.Label
+    Friend WithEvents Label252 As System.Windows.Forms.Label
+    Friend WithEvents Label253 As System.Windows.Forms.Label
+    Friend WithEvents Label250 As System.Windows.Forms.Label
+    Friend WithEvents Label256 As System.Windows.Forms.Label
+    Friend WithEvents Label257 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox15 As System.Windows.Forms.GroupBox
+    Friend WithEvents Button43 As System.Windows.Forms.Button
+    Friend WithEvents Button39 As System.Windows.Forms.Button
+    Friend WithEvents Button38 As System.Windows.Forms.Button
+    Friend WithEvents Button6 As System.Windows.Forms.Button
+    Friend WithEvents Label235 As System.Windows.Forms.Label
+    Friend WithEvents Button45 As System.Windows.Forms.Button
+    Friend WithEvents Button44 As System.Windows.Forms.Button
+    Friend WithEvents Label234 As System.Windows.Forms.Label
+    Friend WithEvents Label220 As System.Windows.Forms.Label
+    Friend WithEvents Label221 As System.Windows.Forms.Label
+    Friend WithEvents Label223 As System.Windows.Forms.Label
+    Friend WithEvents Label224 As System.Windows.Forms.Label
+    Friend WithEvents Label225 As System.Windows.Forms.Label
+    Friend WithEvents Label226 As System.Windows.Forms.Label
+    Friend WithEvents Label227 As System.Windows.Forms.Label
+    Friend WithEvents Label228 As System.Windows.Forms.Label
+    Friend WithEvents Label229 As System.Windows.Forms.Label
+    Friend WithEvents Label230 As System.Windows.Forms.Label
+    Friend WithEvents Label231 As System.Windows.Forms.Label
+    Friend WithEvents Label232 As System.Windows.Forms.Label
+    Friend WithEvents Label233 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox13 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label214 As System.Windows.Forms.Label
+    Friend WithEvents Label215 As System.Windows.Forms.Label
+    Friend WithEvents Label216 As System.Windows.Forms.Label
+    Friend WithEvents Label217 As System.Windows.Forms.Label
+    Friend WithEvents Button34 As System.Windows.Forms.Button
+    Friend WithEvents Button29 As System.Windows.Forms.Button
+    Friend WithEvents GroupBox12 As System.Windows.Forms.GroupBox
+    Friend WithEvents lblTitleReynoldsHeater As System.Windows.Forms.Label
+    Friend WithEvents Label199 As System.Windows.Forms.Label
+    Friend WithEvents Label200 As System.Windows.Forms.Label
+    Friend WithEvents Label202 As System.Windows.Forms.Label
+    Friend WithEvents Label203 As System.Windows.Forms.Label
+    Friend WithEvents Button49 As System.Windows.Forms.Button
+    Friend WithEvents Label204 As System.Windows.Forms.Label
+    Friend WithEvents Label205 As System.Windows.Forms.Label
+    Friend WithEvents Label206 As System.Windows.Forms.Label
+    Friend WithEvents Label207 As System.Windows.Forms.Label
+    Friend WithEvents Label208 As System.Windows.Forms.Label
+    Friend WithEvents Label209 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox11 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label184 As System.Windows.Forms.Label
+    Friend WithEvents Label185 As System.Windows.Forms.Label
+    Friend WithEvents Label186 As System.Windows.Forms.Label
+    Friend WithEvents Label187 As System.Windows.Forms.Label
+    Friend WithEvents Label188 As System.Windows.Forms.Label
+    Friend WithEvents Label189 As System.Windows.Forms.Label
+    Friend WithEvents Label183 As System.Windows.Forms.Label
+    Friend WithEvents Label182 As System.Windows.Forms.Label
+    Friend WithEvents Label181 As System.Windows.Forms.Label
+    Friend WithEvents Label180 As System.Windows.Forms.Label
+    Friend WithEvents Label179 As System.Windows.Forms.Label
+    Friend WithEvents Label178 As System.Windows.Forms.Label
+    Friend WithEvents Label177 As System.Windows.Forms.Label
 
     ''' <summary>
     ''' This is declared as a Function with no return type, so it returns Nothing. Callers use it as
@@ -160,7 +245,7 @@ Partial Public Class frmMain
         ' SelectedIndexChanged before the clears below.
         cmbMilazoHeating.SelectedIndex = 0
         cmbDorvoVexHeating.SelectedIndex = 0
-        cmbNewHeatingSolutionsHeating.SelectedIndex = 0
+        cmbMivaDexHeating.SelectedIndex = 0
 
         REClearLabelUNO()
         REClearTextBoxUNO()
@@ -179,7 +264,7 @@ Partial Public Class frmMain
     Private Sub RETestUNO()
         cmbMilazoHeating.SelectedIndex = 0
         cmbDorvoVexHeating.SelectedIndex = 0
-        cmbNewHeatingSolutionsHeating.SelectedIndex = 0
+        cmbMivaDexHeating.SelectedIndex = 0
 
         REClearLabelUNO()
         REClearTextBoxUNO()
@@ -347,7 +432,7 @@ Partial Public Class frmMain
         End If
     End Function
 
-    Private Sub Button47_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button47_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button47.Click
         ' Lists the shared heating-coil state one value per line, using vbCr and tab alignment.
         ShowMessage("GEOMETRIA__RE    " & vbTab & GEOMETRIA__RE & _
         vbCr & "TUBI__RE   " & vbTab & vbTab & TUBI__RE & _
@@ -369,7 +454,7 @@ Partial Public Class frmMain
    vbCr & "FATTORE_SICUREZZA__RE   " & vbTab & FATTORE_SICUREZZA__RE & _
              vbCr & "TUBI_SALTATI__RE   " & vbTab & TUBI_SALTATI__RE)
     End Sub
-    Private Sub Button38_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button38_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button38.Click
         ' Geometria della batteria
         ActualCoilType = COIL_TYPE.HEATING
 
@@ -384,7 +469,7 @@ Partial Public Class frmMain
 
     End Sub
 
-    Private Sub Button39_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button39_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button39.Click
         ' header
         Dim lang As Integer
         Dim FORM_8 As New Form4
@@ -395,7 +480,7 @@ Partial Public Class frmMain
 
     End Sub
 
-    Private Sub Button44_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button44_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button44.Click
         ' interasse tubi e pettine
         Dim lang As Integer
         Dim FORM_10 As New frmFinsSpacingHeating
@@ -407,7 +492,7 @@ Partial Public Class frmMain
     End Sub
 
 
-    Private Sub Button43_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button43_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button43.Click
         ' finned tubes
         Dim lang As Integer
         Dim FORM_12 As New frmFinsTypeHeating
@@ -418,7 +503,7 @@ Partial Public Class frmMain
         FORM_12.ShowDialog()
 
     End Sub
-    Private Sub Button49_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button49_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button49.Click
         ' Fluido lato tubo
         Dim lang As Integer
         Dim FORM_13 As New frmFluidHeating
@@ -439,7 +524,7 @@ Partial Public Class frmMain
         FORM_13.ShowDialog()
     End Sub
 
-    Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
         ' Spessori tubi e alette
         Dim lang As Integer
         Dim FORM_3 As New Form8
@@ -453,7 +538,7 @@ Partial Public Class frmMain
     End Sub
 
 
-    Private Sub Button45_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button45_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button45.Click
         Dim lang As Integer
         Dim FORM_14 As New Form9
 
@@ -466,7 +551,7 @@ Partial Public Class frmMain
         FORM_14.Text = ListBox4.Items(750 + lang)
         FORM_14.ShowDialog()
     End Sub
-    Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button7.Click
         ' Fattori economici
         Dim lang As Integer
         Dim FORM_2 As New Form10

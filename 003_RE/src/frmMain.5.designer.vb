@@ -31,6 +31,8 @@ Partial Class frmMain
     Friend WithEvents Label520 As System.Windows.Forms.Label
     Friend WithEvents GroupBox38 As System.Windows.Forms.GroupBox
     Friend WithEvents lblCondensanteAriaPerditaDiCarico As System.Windows.Forms.Label
+    Friend WithEvents lblReynolsCondensator As System.Windows.Forms.Label
+    Friend WithEvents lblTitleReynolsCondensator As System.Windows.Forms.Label
     Friend WithEvents Label528 As System.Windows.Forms.Label
     Friend WithEvents Label529 As System.Windows.Forms.Label
     Friend WithEvents Label530 As System.Windows.Forms.Label

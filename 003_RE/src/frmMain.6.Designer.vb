@@ -36,4 +36,6 @@ Partial Class frmMain
     Friend WithEvents ListBox3 As System.Windows.Forms.ListBox
     Friend WithEvents RichTextBox1 As System.Windows.Forms.RichTextBox
     Friend WithEvents ListBox4 As System.Windows.Forms.ListBox
+    Friend WithEvents TabControl1 As System.Windows.Forms.TabControl
+    Friend WithEvents TabPage10 As System.Windows.Forms.TabPage
 End Class

@@ -196,6 +196,9 @@ Partial Public Class frmMain
 
 #Region "Click and Load"
 
+    Private loaded As Boolean = False
+    Private loadedFormDpi As Boolean = False
+
     Private Sub Form1_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
         Try
             lblRequestCode.Text = "Request code: " & regCtl.lblRequestCode.Text
@@ -213,7 +216,7 @@ Partial Public Class frmMain
 
             Try
                 ' If the setting cannot be read, PDFFolder keeps its current value.
-                PDFFolder = GetREcalcValue("PDFFolder")
+                PDFFolder = GetZenreVanValue("PDFFolder")
             Catch
             End Try
 
@@ -260,6 +263,12 @@ Partial Public Class frmMain
                 SQL_Config.Read()
                 ConfCountry = SQL_Config("Lingua")
                 ConfPrint = SQL_Config("Stampa")
+                ' The configured user's price right, from the Users database; no row gives False.
+                Dim ComUser As New OleDbCommand("SELECT [PermCanSeePrice] FROM [Users] WHERE [Utente] = ?", UsersDBConnection)
+                ComUser.Parameters.AddWithValue("@Utente", SQL_Config("Utente"))
+                Dim SQL_User As OleDbDataReader = ComUser.ExecuteReader
+                PermCanSeePrice = SQL_User.Read() AndAlso SQL_User("PermCanSeePrice")
+                SQL_User.Close()
             Catch ex As Exception
             Finally
                 Try

@@ -1,5 +1,20 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class frmMain
     Inherits System.Windows.Forms.Form
+
+    'Form esegue l'override del metodo Dispose per pulire l'elenco dei componenti.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing Then
+            If Not (components Is Nothing) Then
+                components.Dispose()
+            End If
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
+    'Richiesto da Progettazione Windows Form
+    Private components As System.ComponentModel.IContainer
 
     'NOTA: la procedura che segue è richiesta da Progettazione Windows Form
     'Può essere modificata in Progettazione Windows Form.  
@@ -663,14 +678,14 @@ Partial Class frmMain
         Me.radioPDFFolder = New System.Windows.Forms.RadioButton
         Me.radioPDFUseTemp = New System.Windows.Forms.RadioButton
         Me.lblTimeOutMonorec = New System.Windows.Forms.Label
-        Me.lblTimeOutZenrevan = New System.Windows.Forms.Label
+        Me.lblTimeOutRecalc = New System.Windows.Forms.Label
         Me.txtMonorecTimeOut = New System.Windows.Forms.TextBox
         Me.picConfUser = New System.Windows.Forms.PictureBox
         Me.cmbLinguaStampa = New System.Windows.Forms.ComboBox
         Me.cmbPaese = New System.Windows.Forms.ComboBox
         Me.lblLinguaStampa = New System.Windows.Forms.Label
         Me.lblPaese = New System.Windows.Forms.Label
-        Me.txtZenreVanTimeOut = New System.Windows.Forms.TextBox
+        Me.txtREcalcTimeOut = New System.Windows.Forms.TextBox
         Me.lblTempoAttesa = New System.Windows.Forms.Label
         Me.lblBatteriaEvaporante = New System.Windows.Forms.Label
         Me.lblBatteriaCondensante = New System.Windows.Forms.Label

@@ -17,6 +17,16 @@ Partial Public Class frmMain
     Public Shared ALTEZZA_slm__DUE__RE As Double
     Public Shared FATTORE_SPORCAMENTO__DUE__RE As Double
     Public Shared FATTORE_SICUREZZA__DUE__RE As Double
+    Public Shared FLUIDO_NOME__DUE__RE As String
+    Public Shared FLUIDO_CAL_SPEC__DUE__RE As Double
+    Public Shared FLUIDO_PES_SPEC__DUE__RE As Double
+    Public Shared FLUIDO_VISC__DUE__RE As Double
+    Public Shared FLUIDO_COND__DUE__RE As Double
+    Public Shared FLUID_NAME__DUE__RE As String
+    Public Shared FLUID_SPEC_HEAD__DUE__RE As Double
+    Public Shared FLUID_SPEC_WEIGHT__DUE__RE As Double
+    Public Shared FLUID_VISCOSITY__DUE__RE As Double
+    Public Shared FLUID_CONDUCTIVITY__DUE__RE As Double
 
 #Region "Sezione dichiarazioni Sottomaschere"
 

@@ -30,10 +30,10 @@ Partial Public Class frmMain
         REInputNumerico(TextBox213.Text, NumericQty, False) : If Not (NumericQty) Then ShowMessage("Specify Air Humidity In" & vbCrLf & "Default value:   " & umidità__RE(TextBox214.Text) & " %", "ZenreVan", MessageBoxButtons.OK, MessageBoxIcon.Exclamation) : TextBox213.Text = umidità__RE(TextBox214.Text)
 
         ' Temp. out, capacity and number of rows are alternatives, and one of them must be given.
-        ' When vVentMatika is True, none of them is required.
-        REInputNumerico(TextBox212.Text, NumericQty, False) : If Not (NumericQty) And TextBox221.Text = "" And txtNRows_Cooling.Text = "" And vVentMatika = False Then ShowMessage("Specify Temp.Out/Capacity/N.Rows", "ZenreVan", MessageBoxButtons.OK, MessageBoxIcon.Exclamation) : RECheckMyInputDUE = NumericQty : Exit Function
-        REInputNumerico(TextBox221.Text, NumericQty, False) : If Not (NumericQty) And TextBox212.Text = "" And txtNRows_Cooling.Text = "" And vVentMatika = False Then ShowMessage("Specify Temp.Out/Capacity/N.Rows", "ZenreVan", MessageBoxButtons.OK, MessageBoxIcon.Exclamation) : RECheckMyInputDUE = NumericQty : Exit Function
-        REInputNumerico(txtNRows_Cooling.Text, NumericQty, False) : If Not (NumericQty) And TextBox212.Text = "" And TextBox221.Text = "" And vVentMatika = False Then ShowMessage("Specify Temp.Out/Capacity/N.Rows", "ZenreVan", MessageBoxButtons.OK, MessageBoxIcon.Exclamation) : RECheckMyInputDUE = NumericQty : Exit Function
+        ' When vDorvoVex is True, none of them is required.
+        REInputNumerico(TextBox212.Text, NumericQty, False) : If Not (NumericQty) And TextBox221.Text = "" And txtNRows_Cooling.Text = "" And vDorvoVex = False Then ShowMessage("Specify Temp.Out/Capacity/N.Rows", "ZenreVan", MessageBoxButtons.OK, MessageBoxIcon.Exclamation) : RECheckMyInputDUE = NumericQty : Exit Function
+        REInputNumerico(TextBox221.Text, NumericQty, False) : If Not (NumericQty) And TextBox212.Text = "" And txtNRows_Cooling.Text = "" And vDorvoVex = False Then ShowMessage("Specify Temp.Out/Capacity/N.Rows", "ZenreVan", MessageBoxButtons.OK, MessageBoxIcon.Exclamation) : RECheckMyInputDUE = NumericQty : Exit Function
+        REInputNumerico(txtNRows_Cooling.Text, NumericQty, False) : If Not (NumericQty) And TextBox212.Text = "" And TextBox221.Text = "" And vDorvoVex = False Then ShowMessage("Specify Temp.Out/Capacity/N.Rows", "ZenreVan", MessageBoxButtons.OK, MessageBoxIcon.Exclamation) : RECheckMyInputDUE = NumericQty : Exit Function
 
         REInputNumerico(TextBox219.Text, NumericQty, False) : If Not (NumericQty) Then ShowMessage("Specify Fluid Temp. In", "ZenreVan", MessageBoxButtons.OK, MessageBoxIcon.Exclamation) : RECheckMyInputDUE = NumericQty : Exit Function
         ' This exit never assigns the return value, and every earlier assignment is followed by
@@ -125,7 +125,7 @@ Partial Public Class frmMain
 
         ' Same reset as RETestTRE. REGetInputTRE runs last so that it sees
         ' GEOMETRIA__Evaporator__RE = 0 and the cleared fields.
-        cmbNewHeatingSolutionsEvaporating.SelectedIndex = 0
+        cmbMivaDexEvaporating.SelectedIndex = 0
         REClearLabelTRE()
         REClearTextBoxTRE()
         ComboBox22.SelectedIndex = 0
@@ -136,7 +136,7 @@ Partial Public Class frmMain
         RETestTRE()
     End Sub
     Private Sub RETestTRE()
-        cmbNewHeatingSolutionsEvaporating.SelectedIndex = 0
+        cmbMivaDexEvaporating.SelectedIndex = 0
         REClearLabelTRE()
         REClearTextBoxTRE()
         ComboBox22.SelectedIndex = 0

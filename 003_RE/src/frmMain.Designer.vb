@@ -59,6 +59,7 @@ Partial Public Class frmMain
     Friend WithEvents pan4D As System.Windows.Forms.Panel
     Public WithEvents picMain4D As System.Windows.Forms.PictureBox
     Friend WithEvents panFendavia As System.Windows.Forms.Panel
+    Public WithEvents picFendavia As System.Windows.Forms.PictureBox
     Public WithEvents picMainFendavia As System.Windows.Forms.PictureBox
     Friend WithEvents lbl4D As System.Windows.Forms.Label
     Public WithEvents pic4D As System.Windows.Forms.PictureBox

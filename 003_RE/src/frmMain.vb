@@ -116,6 +116,13 @@ Partial Public Class frmMain
     ''' Shared like printList, so its contents also persist across form instances until cleared.
     ''' </summary>
     Public Shared text__STAMPA__RE As List(Of String) = New List(Of String)
+    Public Shared operator__STAMPA__RE As String
+    Public Shared client__STAMPA__RE As String
+    Public Shared attention_of__STAMPA__RE As String
+    Public Shared your_rif__STAMPA__RE As String
+    Public Shared our_rif__STAMPA__RE As String
+    Public Shared header__STAMPA__RE As String
+    Public Shared trailer__STAMPA__RE As String
 
     'Print variables
     Public Shared FLUID_PERC_DEHUMIDIFICATION As Double = 100.0
@@ -164,7 +171,7 @@ Partial Public Class frmMain
     ''' Text is a String. Using it as a number needs an explicit parse that copes with empty or
     ''' non-numeric input.
     ''' </summary>
-    Friend WithEvents txtZenreVanTimeOut As System.Windows.Forms.TextBox
+    Friend WithEvents txtREcalcTimeOut As System.Windows.Forms.TextBox
     Friend WithEvents cmbLinguaStampa As System.Windows.Forms.ComboBox
     Friend WithEvents cmbPaese As System.Windows.Forms.ComboBox
     Friend WithEvents lblLinguaStampa As System.Windows.Forms.Label

@@ -17,8 +17,9 @@ Partial Public Class frmMonorec
             If cmbInNumberOfCircuits2.Text = "" And cmbInNumberOfCircuits1.Text = "" Then Call SharedFunctions.ShowMessage("Specify Number of Circuits   ", "  REcalc", MessageBoxButtons.OK, MessageBoxIcon.Exclamation) : Exit Sub
         End If
 
-        Call input_S1()
-        Call input_E1()
+        ' A missing input stops the calculation.
+        If Not input_S1() Then Exit Sub
+        If Not input_E1() Then Exit Sub
 
         ' Implicit conversion from the combo text; non-numeric text throws InvalidCastException.
         Dim nr_pezzi_secA As Integer = cmbNrPiecesS.Text

@@ -233,9 +233,9 @@ Public Class frmTubeTypeCondensing
                 RadioButton16.Checked = True
             ElseIf frmMain.TUBI__Condenser__RE = 18 Then
                 radioAL80.Checked = True
-            ElseIf frmMain.TUBI__DUE__RE = 19 Then
+            ElseIf frmMain.TUBI__Condenser__RE = 19 Then
                 radioInox50.Checked = True
-            ElseIf frmMain.TUBI__DUE__RE = 20 Then
+            ElseIf frmMain.TUBI__Condenser__RE = 20 Then
                 radioCU70.Checked = True
             End If
 

@@ -1,0 +1,18 @@
+''' <summary>
+''' Headers of the evaporating coil (button "Collett."): the two diameters the calculation passes
+''' as header values, COLLETTORE_dd_evap and COLLETTORE_dd_cond.
+''' </summary>
+Public Class Form28
+    Inherits frmHeader
+
+    Public Sub New()
+        MyBase.New()
+        ' Set before the caller translates the two groups.
+        GroupBox1.Tag = "Evaporating"
+        GroupBox2.Tag = "Condensing"
+    End Sub
+
+    Protected Overrides Sub Coil(ByVal save As Boolean)
+        Exchange(save, False, frmMain.COLLETTORE_dd_evap__Evaporator__RE, frmMain.COLLETTORE_dd_cond__Evaporator__RE)
+    End Sub
+End Class

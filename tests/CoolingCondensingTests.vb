@@ -1,0 +1,81 @@
+Imports System.Reflection
+Imports RE
+
+' The cooling and condensing calculations, behind the licence check: the tests create frmMain
+' themselves, as Program.Main does once registered, fill a panel with its Test button and press
+' its Calcola button.
+Public Class CoolingCondensingTests
+
+  Private Const Hidden As BindingFlags = BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public
+
+  ' Controls are Friend in RE, so they are reached by name.
+  Private Shared Function Ctl(f As frmMain, name As String) As Object
+    Return GetType(frmMain).GetProperty(name, Hidden).GetValue(f)
+  End Function
+
+  Private Shared Function Num(f As frmMain, name As String) As Double
+    Return CDbl(Ctl(f, name).Text)
+  End Function
+
+  ' Raises the button's own Click, so whatever the window wired to it runs; any message box it
+  ' opens is closed and its text returned.
+  Private Shared Function Press(f As frmMain, button As String) As List(Of String)
+    Dim shown As New List(Of String)
+    Dim closer As New Timer With {.Interval = 100}
+    AddHandler closer.Tick, Sub()
+                              For Each box As Form In Application.OpenForms.Cast(Of Form).ToList()
+                                If box.GetType().Name = "MessageBoxForm" Then
+                                  shown.Add(box.GetType().GetField("msgbox_text", Hidden).GetValue(box))
+                                  box.Close()
+                                End If
+                              Next
+                            End Sub
+    closer.Start()
+    GetType(Control).GetMethod("OnClick", Hidden).Invoke(Ctl(f, button), {EventArgs.Empty})
+    closer.Stop()
+    Return shown
+  End Function
+
+  Private Shared Function OpenPanel(pic As String, testButton As String) As frmMain
+    Dim f As New frmMain
+    f.Show()
+    GetType(frmMain).GetMethod(pic, Hidden).Invoke(f, {Nothing, EventArgs.Empty})
+    Press(f, testButton)
+    Return f
+  End Function
+
+  <Fact> Public Sub CoolingDehumidifiesWarmHumidAir()
+    Dim f As frmMain = OpenPanel("picRaffreddante_Click", "Button53")
+    Assert.Empty(Press(f, "btnCalcCoolingCoil"))
+
+    Assert.NotEqual("", Ctl(f, "TextBox230").Text)
+    Assert.Equal(32, Num(f, "Label270"))
+    Assert.True(Num(f, "Label268") < 32)
+    ' Drier: less water per kg of air at the outlet, and condensed water shown.
+    Assert.True(Num(f, "Label526") < Num(f, "Label525"))
+    Assert.True(Num(f, "Label354") > 0)
+    Assert.True(Num(f, "Label304") > 0)
+    f.Hide()
+  End Sub
+
+  <Fact> Public Sub CondensingHeatsTheAir()
+    Dim f As frmMain = OpenPanel("picCondensante_Click", "Button93")
+    Assert.Empty(Press(f, "btnCalcCondensingCoil"))
+
+    Assert.NotEqual("", Ctl(f, "TextBox250").Text)
+    Assert.Equal(32, Num(f, "Label531"))
+    Assert.True(Num(f, "Label529") > 32)
+    Assert.Equal(45, Num(f, "Label514"))
+    Assert.True(Num(f, "Label500") > 0)
+    f.Hide()
+  End Sub
+
+  <Fact> Public Sub CoolingWithoutAirInletTemperatureIsRefused()
+    Dim f As frmMain = OpenPanel("picRaffreddante_Click", "Button53")
+    Ctl(f, "TextBox214").Text = ""
+    Assert.Equal({"Specify Air Temp. In"}, Press(f, "btnCalcCoolingCoil"))
+    Assert.Equal("", Ctl(f, "TextBox230").Text)
+    f.Hide()
+  End Sub
+
+End Class
