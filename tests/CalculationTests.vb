@@ -1,10 +1,10 @@
 Imports System.Reflection
 Imports RE
 
-' The cooling and condensing calculations, behind the licence check: the tests create frmMain
+' The four coil calculations, behind the licence check: the tests create frmMain
 ' themselves, as Program.Main does once registered, fill a panel with its Test button and press
 ' its Calcola button.
-Public Class CoolingCondensingTests
+Public Class CalculationTests
 
   Private Const Hidden As BindingFlags = BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public
 
@@ -43,6 +43,40 @@ Public Class CoolingCondensingTests
     Press(f, testButton)
     Return f
   End Function
+
+  <Fact> Public Sub HeatingCapacityFollowsTheAirFlow()
+    Dim f As frmMain = OpenPanel("picRiscaldante_Click", "Button34")
+    Assert.Empty(Press(f, "btnCalcHeatingCoil"))
+    Dim capacity As Double = Num(f, "Label219")
+    Assert.NotEqual("", Ctl(f, "TextBox210").Text)
+
+    Ctl(f, "TextBox193").Text = 3.5
+    Assert.Empty(Press(f, "btnCalcHeatingCoil"))
+    Assert.True(Num(f, "Label219") > capacity)
+    f.Hide()
+  End Sub
+
+  <Fact> Public Sub HeatingRefusesMissingAndInvalidLength()
+    Dim f As frmMain = OpenPanel("picRiscaldante_Click", "Button34")
+    Ctl(f, "TextBox205").Text = ""
+    Assert.Equal({"Specify Lenght"}, Press(f, "btnCalcHeatingCoil"))
+    Ctl(f, "TextBox205").Text = 20000
+    Assert.Contains("Invalid length", Press(f, "btnCalcHeatingCoil").Single())
+    Assert.Equal("", Ctl(f, "TextBox210").Text)
+    f.Hide()
+  End Sub
+
+  <Fact> Public Sub EvaporatingCapacityFollowsTheAirFlow()
+    Dim f As frmMain = OpenPanel("picEvaporante_Click", "Button77")
+    Assert.Empty(Press(f, "btnCalcEvaporatingCoil"))
+    Dim capacity As Double = Num(f, "Label405")
+    Assert.NotEqual("", Ctl(f, "TextBox231").Text)
+
+    Ctl(f, "TextBox248").Text = 3.5
+    Assert.Empty(Press(f, "btnCalcEvaporatingCoil"))
+    Assert.True(Num(f, "Label405") > capacity)
+    f.Hide()
+  End Sub
 
   <Fact> Public Sub CoolingDehumidifiesWarmHumidAir()
     Dim f As frmMain = OpenPanel("picRaffreddante_Click", "Button53")

@@ -12,7 +12,7 @@ Public Class LicenceTests
     AddHandler t.Tick, Sub()
                          Dim register As Form = Nothing, other As Form = Nothing
                          For Each f As Form In Application.OpenForms
-                           If TypeOf f Is frmRegister Then register = f Else If f IsNot loading Then other = f
+                           If TypeOf f Is frmRegister Then register = f Else If f.GetType().Name = "MessageBoxForm" Then other = f
                          Next
                          If other IsNot Nothing Then
                            refusal = other.Text
