@@ -6,6 +6,7 @@ Imports RE
 ' themselves, open each dialog with its panel button as the user does, make a choice there, press
 ' its OK and calculate; the choice must reach the calculation.
 Public Class DialogsTests
+  Implements IDisposable
 
   Private Const Hidden As BindingFlags = BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public
 
@@ -18,16 +19,26 @@ Public Class DialogsTests
     GetType(Control).GetMethod("OnClick", Hidden).Invoke(Ctl(o, name), {EventArgs.Empty})
   End Sub
 
+  Private win As frmMain
+
   ' A new main window on a coil panel, with that coil's defaults and the Test button's values.
-  Private Shared Function Panel(coil As String) As frmMain
+  Private Function Panel(coil As String) As frmMain
     frmMain.GEOMETRIA__RE = 0
     frmMain.GEOMETRIA__Evaporator__RE = 0
     Dim f As New frmMain
+    win = f
     f.Show()
     GetType(frmMain).GetMethod("pic" & coil & "_Click", Hidden).Invoke(f, {Nothing, EventArgs.Empty})
     Press(f, If(coil = "Riscaldante", "Button34", "Button77"))
     Return f
   End Function
+
+  ' The next window takes the coils' defaults again.
+  Public Sub Dispose() Implements IDisposable.Dispose
+    If win IsNot Nothing Then win.Hide()
+    frmMain.GEOMETRIA__RE = 0
+    frmMain.GEOMETRIA__Evaporator__RE = 0
+  End Sub
 
   ' Presses a button of f. The modal dialog it opens gets the choices, pairs of control name and
   ' value (True checks, a number selects a list item, a text is typed), and its OK button is
@@ -94,13 +105,20 @@ Public Class DialogsTests
 
   <Fact> Public Sub CondensingTubeDialogShowsTheCondenserTube()
     ' The condenser's stainless tube, while the cooling coil has copper.
+    Dim cooling As Integer = frmMain.TUBI__DUE__RE
     frmMain.GEOMETRIA__Condenser__RE = 12
     frmMain.TUBI__Condenser__RE = 19
     frmMain.TUBI__DUE__RE = 1
     Dim d As New frmTubeTypeCondensing
-    d.Show()
-    Assert.True(Ctl(d, "radioInox50").Checked)
-    d.Close()
+    Try
+      d.Show()
+      Assert.True(Ctl(d, "radioInox50").Checked)
+    Finally
+      d.Close()
+      ' The condensing panel takes its defaults again when next opened.
+      frmMain.GEOMETRIA__Condenser__RE = 0
+      frmMain.TUBI__DUE__RE = cooling
+    End Try
   End Sub
 
   <Fact> Public Sub FinChosenInTheDialogGivesTheCoilCode()

@@ -104,7 +104,7 @@ Partial Class Form30
         '
         Me.lblAltitudeUnit.Location = New System.Drawing.Point(262, 16)
         Me.lblAltitudeUnit.Name = "lblAltitudeUnit"
-        Me.lblAltitudeUnit.Size = New System.Drawing.Size(72, 16)
+        Me.lblAltitudeUnit.Size = New System.Drawing.Size(110, 16)
         Me.lblAltitudeUnit.TabIndex = 2
         Me.lblAltitudeUnit.Text = "m"
         '
@@ -127,7 +127,7 @@ Partial Class Form30
         '
         Me.lblFoulingUnit.Location = New System.Drawing.Point(262, 44)
         Me.lblFoulingUnit.Name = "lblFoulingUnit"
-        Me.lblFoulingUnit.Size = New System.Drawing.Size(72, 16)
+        Me.lblFoulingUnit.Size = New System.Drawing.Size(110, 16)
         Me.lblFoulingUnit.TabIndex = 5
         Me.lblFoulingUnit.Text = "*10^-4 m²K/W"
         '
@@ -151,7 +151,7 @@ Partial Class Form30
         '
         Me.lblDehumidificationPerc.Location = New System.Drawing.Point(262, 72)
         Me.lblDehumidificationPerc.Name = "lblDehumidificationPerc"
-        Me.lblDehumidificationPerc.Size = New System.Drawing.Size(72, 16)
+        Me.lblDehumidificationPerc.Size = New System.Drawing.Size(110, 16)
         Me.lblDehumidificationPerc.TabIndex = 8
         Me.lblDehumidificationPerc.Text = "%"
         '
@@ -162,7 +162,7 @@ Partial Class Form30
         Me.GroupBox1.Controls.Add(Me.lblSafetyPerc)
         Me.GroupBox1.Location = New System.Drawing.Point(8, 96)
         Me.GroupBox1.Name = "GroupBox1"
-        Me.GroupBox1.Size = New System.Drawing.Size(328, 48)
+        Me.GroupBox1.Size = New System.Drawing.Size(368, 48)
         Me.GroupBox1.TabIndex = 9
         Me.GroupBox1.TabStop = False
         Me.GroupBox1.Text = "Fattore di Sicurezza"
@@ -197,7 +197,7 @@ Partial Class Form30
         Me.GroupBox2.Controls.Add(Me.RadioButton7)
         Me.GroupBox2.Location = New System.Drawing.Point(8, 152)
         Me.GroupBox2.Name = "GroupBox2"
-        Me.GroupBox2.Size = New System.Drawing.Size(328, 92)
+        Me.GroupBox2.Size = New System.Drawing.Size(368, 92)
         Me.GroupBox2.TabIndex = 13
         Me.GroupBox2.TabStop = False
         Me.GroupBox2.Text = "Definizione Aria"
@@ -206,7 +206,7 @@ Partial Class Form30
         '
         Me.RadioButton5.Location = New System.Drawing.Point(8, 18)
         Me.RadioButton5.Name = "RadioButton5"
-        Me.RadioButton5.Size = New System.Drawing.Size(312, 20)
+        Me.RadioButton5.Size = New System.Drawing.Size(352, 20)
         Me.RadioButton5.TabIndex = 14
         Me.RadioButton5.Text = "Aria alle Condizioni Reali"
         '
@@ -214,7 +214,7 @@ Partial Class Form30
         '
         Me.RadioButton6.Location = New System.Drawing.Point(8, 42)
         Me.RadioButton6.Name = "RadioButton6"
-        Me.RadioButton6.Size = New System.Drawing.Size(312, 20)
+        Me.RadioButton6.Size = New System.Drawing.Size(352, 20)
         Me.RadioButton6.TabIndex = 15
         Me.RadioButton6.Text = "Aria Standard"
         '
@@ -222,7 +222,7 @@ Partial Class Form30
         '
         Me.RadioButton7.Location = New System.Drawing.Point(8, 66)
         Me.RadioButton7.Name = "RadioButton7"
-        Me.RadioButton7.Size = New System.Drawing.Size(312, 20)
+        Me.RadioButton7.Size = New System.Drawing.Size(352, 20)
         Me.RadioButton7.TabIndex = 16
         Me.RadioButton7.Text = "Aria Standard (70 °F)"
         '
@@ -239,7 +239,7 @@ Partial Class Form30
         Me.GroupBox3.Controls.Add(Me.lblSubcoolingUnit)
         Me.GroupBox3.Location = New System.Drawing.Point(8, 252)
         Me.GroupBox3.Name = "GroupBox3"
-        Me.GroupBox3.Size = New System.Drawing.Size(328, 100)
+        Me.GroupBox3.Size = New System.Drawing.Size(368, 100)
         Me.GroupBox3.TabIndex = 17
         Me.GroupBox3.TabStop = False
         Me.GroupBox3.Text = "Refrigerante"
@@ -326,7 +326,7 @@ Partial Class Form30
         Me.GroupBox4.Controls.Add(Me.lblMaxDpUnit)
         Me.GroupBox4.Location = New System.Drawing.Point(8, 360)
         Me.GroupBox4.Name = "GroupBox4"
-        Me.GroupBox4.Size = New System.Drawing.Size(328, 100)
+        Me.GroupBox4.Size = New System.Drawing.Size(368, 100)
         Me.GroupBox4.TabIndex = 27
         Me.GroupBox4.TabStop = False
         Me.GroupBox4.Text = "Limiti di Progetto"
@@ -336,7 +336,7 @@ Partial Class Form30
         Me.Label2.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label2.Location = New System.Drawing.Point(8, 18)
         Me.Label2.Name = "Label2"
-        Me.Label2.Size = New System.Drawing.Size(312, 16)
+        Me.Label2.Size = New System.Drawing.Size(352, 16)
         Me.Label2.TabIndex = 28
         Me.Label2.Text = "Lato Fluido"
         '
@@ -352,22 +352,22 @@ Partial Class Form30
         '
         Me.Label16.Location = New System.Drawing.Point(128, 44)
         Me.Label16.Name = "Label16"
-        Me.Label16.Size = New System.Drawing.Size(88, 16)
+        Me.Label16.Size = New System.Drawing.Size(120, 16)
         Me.Label16.TabIndex = 30
         Me.Label16.Text = "Consigliata"
         '
         'txtRecommended
         '
-        Me.txtRecommended.Location = New System.Drawing.Point(216, 40)
+        Me.txtRecommended.Location = New System.Drawing.Point(248, 40)
         Me.txtRecommended.Name = "txtRecommended"
         Me.txtRecommended.ReadOnly = True
-        Me.txtRecommended.Size = New System.Drawing.Size(48, 20)
+        Me.txtRecommended.Size = New System.Drawing.Size(56, 20)
         Me.txtRecommended.TabIndex = 31
         Me.txtRecommended.TabStop = False
         '
         'lblRecommendedUnit
         '
-        Me.lblRecommendedUnit.Location = New System.Drawing.Point(270, 44)
+        Me.lblRecommendedUnit.Location = New System.Drawing.Point(310, 44)
         Me.lblRecommendedUnit.Name = "lblRecommendedUnit"
         Me.lblRecommendedUnit.Size = New System.Drawing.Size(48, 16)
         Me.lblRecommendedUnit.TabIndex = 32
@@ -385,20 +385,20 @@ Partial Class Form30
         '
         Me.Label18.Location = New System.Drawing.Point(128, 72)
         Me.Label18.Name = "Label18"
-        Me.Label18.Size = New System.Drawing.Size(88, 16)
+        Me.Label18.Size = New System.Drawing.Size(120, 16)
         Me.Label18.TabIndex = 34
         Me.Label18.Text = "Massima Ammessa"
         '
         'txtMaxDp
         '
-        Me.txtMaxDp.Location = New System.Drawing.Point(216, 68)
+        Me.txtMaxDp.Location = New System.Drawing.Point(248, 68)
         Me.txtMaxDp.Name = "txtMaxDp"
-        Me.txtMaxDp.Size = New System.Drawing.Size(48, 20)
+        Me.txtMaxDp.Size = New System.Drawing.Size(56, 20)
         Me.txtMaxDp.TabIndex = 35
         '
         'lblMaxDpUnit
         '
-        Me.lblMaxDpUnit.Location = New System.Drawing.Point(270, 72)
+        Me.lblMaxDpUnit.Location = New System.Drawing.Point(310, 72)
         Me.lblMaxDpUnit.Name = "lblMaxDpUnit"
         Me.lblMaxDpUnit.Size = New System.Drawing.Size(48, 16)
         Me.lblMaxDpUnit.TabIndex = 36
@@ -407,7 +407,7 @@ Partial Class Form30
         'Button1
         '
         Me.Button1.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Button1.Location = New System.Drawing.Point(126, 472)
+        Me.Button1.Location = New System.Drawing.Point(146, 472)
         Me.Button1.Name = "Button1"
         Me.Button1.Size = New System.Drawing.Size(88, 32)
         Me.Button1.TabIndex = 37
@@ -417,7 +417,7 @@ Partial Class Form30
         '
         Me.AcceptButton = Me.Button1
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.None
-        Me.ClientSize = New System.Drawing.Size(344, 516)
+        Me.ClientSize = New System.Drawing.Size(384, 516)
         Me.Controls.Add(Me.Label7)
         Me.Controls.Add(Me.txtAltitude)
         Me.Controls.Add(Me.lblAltitudeUnit)

@@ -98,7 +98,7 @@ Partial Class Form40
         '
         Me.lblAltitudeUnit.Location = New System.Drawing.Point(262, 16)
         Me.lblAltitudeUnit.Name = "lblAltitudeUnit"
-        Me.lblAltitudeUnit.Size = New System.Drawing.Size(72, 16)
+        Me.lblAltitudeUnit.Size = New System.Drawing.Size(110, 16)
         Me.lblAltitudeUnit.TabIndex = 2
         Me.lblAltitudeUnit.Text = "m"
         '
@@ -121,7 +121,7 @@ Partial Class Form40
         '
         Me.lblFoulingUnit.Location = New System.Drawing.Point(262, 44)
         Me.lblFoulingUnit.Name = "lblFoulingUnit"
-        Me.lblFoulingUnit.Size = New System.Drawing.Size(72, 16)
+        Me.lblFoulingUnit.Size = New System.Drawing.Size(110, 16)
         Me.lblFoulingUnit.TabIndex = 5
         Me.lblFoulingUnit.Text = "*10^-4 m²K/W"
         '
@@ -145,7 +145,7 @@ Partial Class Form40
         '
         Me.lblDehumidificationPerc.Location = New System.Drawing.Point(262, 72)
         Me.lblDehumidificationPerc.Name = "lblDehumidificationPerc"
-        Me.lblDehumidificationPerc.Size = New System.Drawing.Size(72, 16)
+        Me.lblDehumidificationPerc.Size = New System.Drawing.Size(110, 16)
         Me.lblDehumidificationPerc.TabIndex = 8
         Me.lblDehumidificationPerc.Text = "%"
         '
@@ -156,7 +156,7 @@ Partial Class Form40
         Me.GroupBox1.Controls.Add(Me.lblSafetyPerc)
         Me.GroupBox1.Location = New System.Drawing.Point(8, 96)
         Me.GroupBox1.Name = "GroupBox1"
-        Me.GroupBox1.Size = New System.Drawing.Size(328, 48)
+        Me.GroupBox1.Size = New System.Drawing.Size(368, 48)
         Me.GroupBox1.TabIndex = 9
         Me.GroupBox1.TabStop = False
         Me.GroupBox1.Text = "Fattore di Sicurezza"
@@ -191,7 +191,7 @@ Partial Class Form40
         Me.GroupBox2.Controls.Add(Me.RadioButton7)
         Me.GroupBox2.Location = New System.Drawing.Point(8, 152)
         Me.GroupBox2.Name = "GroupBox2"
-        Me.GroupBox2.Size = New System.Drawing.Size(328, 92)
+        Me.GroupBox2.Size = New System.Drawing.Size(368, 92)
         Me.GroupBox2.TabIndex = 13
         Me.GroupBox2.TabStop = False
         Me.GroupBox2.Text = "Definizione Aria"
@@ -200,7 +200,7 @@ Partial Class Form40
         '
         Me.RadioButton5.Location = New System.Drawing.Point(8, 18)
         Me.RadioButton5.Name = "RadioButton5"
-        Me.RadioButton5.Size = New System.Drawing.Size(312, 20)
+        Me.RadioButton5.Size = New System.Drawing.Size(352, 20)
         Me.RadioButton5.TabIndex = 14
         Me.RadioButton5.Text = "Aria alle Condizioni Reali"
         '
@@ -208,7 +208,7 @@ Partial Class Form40
         '
         Me.RadioButton6.Location = New System.Drawing.Point(8, 42)
         Me.RadioButton6.Name = "RadioButton6"
-        Me.RadioButton6.Size = New System.Drawing.Size(312, 20)
+        Me.RadioButton6.Size = New System.Drawing.Size(352, 20)
         Me.RadioButton6.TabIndex = 15
         Me.RadioButton6.Text = "Aria Standard"
         '
@@ -216,7 +216,7 @@ Partial Class Form40
         '
         Me.RadioButton7.Location = New System.Drawing.Point(8, 66)
         Me.RadioButton7.Name = "RadioButton7"
-        Me.RadioButton7.Size = New System.Drawing.Size(312, 20)
+        Me.RadioButton7.Size = New System.Drawing.Size(352, 20)
         Me.RadioButton7.TabIndex = 16
         Me.RadioButton7.Text = "Aria Standard (70 °F)"
         '
@@ -230,7 +230,7 @@ Partial Class Form40
         Me.GroupBox3.Controls.Add(Me.lblSubcoolingUnit)
         Me.GroupBox3.Location = New System.Drawing.Point(8, 252)
         Me.GroupBox3.Name = "GroupBox3"
-        Me.GroupBox3.Size = New System.Drawing.Size(328, 76)
+        Me.GroupBox3.Size = New System.Drawing.Size(368, 76)
         Me.GroupBox3.TabIndex = 17
         Me.GroupBox3.TabStop = False
         Me.GroupBox3.Text = "Refrigerante"
@@ -294,7 +294,7 @@ Partial Class Form40
         Me.GroupBox4.Controls.Add(Me.lblMaxDpUnit)
         Me.GroupBox4.Location = New System.Drawing.Point(8, 336)
         Me.GroupBox4.Name = "GroupBox4"
-        Me.GroupBox4.Size = New System.Drawing.Size(328, 100)
+        Me.GroupBox4.Size = New System.Drawing.Size(368, 100)
         Me.GroupBox4.TabIndex = 24
         Me.GroupBox4.TabStop = False
         Me.GroupBox4.Text = "Limiti di Progetto"
@@ -304,7 +304,7 @@ Partial Class Form40
         Me.Label2.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label2.Location = New System.Drawing.Point(8, 18)
         Me.Label2.Name = "Label2"
-        Me.Label2.Size = New System.Drawing.Size(312, 16)
+        Me.Label2.Size = New System.Drawing.Size(352, 16)
         Me.Label2.TabIndex = 25
         Me.Label2.Text = "Lato Fluido"
         '
@@ -320,22 +320,22 @@ Partial Class Form40
         '
         Me.Label12.Location = New System.Drawing.Point(128, 44)
         Me.Label12.Name = "Label12"
-        Me.Label12.Size = New System.Drawing.Size(88, 16)
+        Me.Label12.Size = New System.Drawing.Size(120, 16)
         Me.Label12.TabIndex = 27
         Me.Label12.Text = "Consigliata"
         '
         'txtRecommended
         '
-        Me.txtRecommended.Location = New System.Drawing.Point(216, 40)
+        Me.txtRecommended.Location = New System.Drawing.Point(248, 40)
         Me.txtRecommended.Name = "txtRecommended"
         Me.txtRecommended.ReadOnly = True
-        Me.txtRecommended.Size = New System.Drawing.Size(48, 20)
+        Me.txtRecommended.Size = New System.Drawing.Size(56, 20)
         Me.txtRecommended.TabIndex = 28
         Me.txtRecommended.TabStop = False
         '
         'lblRecommendedUnit
         '
-        Me.lblRecommendedUnit.Location = New System.Drawing.Point(270, 44)
+        Me.lblRecommendedUnit.Location = New System.Drawing.Point(310, 44)
         Me.lblRecommendedUnit.Name = "lblRecommendedUnit"
         Me.lblRecommendedUnit.Size = New System.Drawing.Size(48, 16)
         Me.lblRecommendedUnit.TabIndex = 29
@@ -353,20 +353,20 @@ Partial Class Form40
         '
         Me.Label16.Location = New System.Drawing.Point(128, 72)
         Me.Label16.Name = "Label16"
-        Me.Label16.Size = New System.Drawing.Size(88, 16)
+        Me.Label16.Size = New System.Drawing.Size(120, 16)
         Me.Label16.TabIndex = 31
         Me.Label16.Text = "Massima Ammessa"
         '
         'txtMaxDp
         '
-        Me.txtMaxDp.Location = New System.Drawing.Point(216, 68)
+        Me.txtMaxDp.Location = New System.Drawing.Point(248, 68)
         Me.txtMaxDp.Name = "txtMaxDp"
-        Me.txtMaxDp.Size = New System.Drawing.Size(48, 20)
+        Me.txtMaxDp.Size = New System.Drawing.Size(56, 20)
         Me.txtMaxDp.TabIndex = 32
         '
         'lblMaxDpUnit
         '
-        Me.lblMaxDpUnit.Location = New System.Drawing.Point(270, 72)
+        Me.lblMaxDpUnit.Location = New System.Drawing.Point(310, 72)
         Me.lblMaxDpUnit.Name = "lblMaxDpUnit"
         Me.lblMaxDpUnit.Size = New System.Drawing.Size(48, 16)
         Me.lblMaxDpUnit.TabIndex = 33
@@ -375,7 +375,7 @@ Partial Class Form40
         'Button1
         '
         Me.Button1.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Button1.Location = New System.Drawing.Point(126, 448)
+        Me.Button1.Location = New System.Drawing.Point(146, 448)
         Me.Button1.Name = "Button1"
         Me.Button1.Size = New System.Drawing.Size(88, 32)
         Me.Button1.TabIndex = 34
@@ -385,7 +385,7 @@ Partial Class Form40
         '
         Me.AcceptButton = Me.Button1
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.None
-        Me.ClientSize = New System.Drawing.Size(344, 492)
+        Me.ClientSize = New System.Drawing.Size(384, 492)
         Me.Controls.Add(Me.Label7)
         Me.Controls.Add(Me.txtAltitude)
         Me.Controls.Add(Me.lblAltitudeUnit)
