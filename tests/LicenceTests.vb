@@ -35,14 +35,11 @@ Public Class LicenceTests
   End Sub
 
   ' The installer's AfterInstall step gives everyone full control of DIR; on Linux the ACL call fails
-  ' and is swallowed, so the install still completes.
+  ' and is swallowed. Mono's Install raises no AfterInstall, so the test raises it as installutil does.
   <Fact> Public Sub InstallerRunsAfterInstallAndSwallowsTheAclFailure()
-    Dim dir As String = IO.Directory.CreateDirectory(IO.Path.Combine(IO.Path.GetTempPath(), "recalc-install")).FullName
-    Dim installer As New ZenreVanInstaller
-    installer.Context = New Configuration.Install.InstallContext(Nothing, New String() {"/DIR=" & dir})
-    Dim state As New Collections.Hashtable
-    installer.Install(state)
-    Assert.True(IO.Directory.Exists(dir))
+    Dim installer As New ZenreVanInstaller With {.Context = New Configuration.Install.InstallContext()}
+    installer.Context.Parameters("DIR") = IO.Directory.CreateDirectory(IO.Path.Combine(IO.Path.GetTempPath(), "recalc-install")).FullName
+    GetType(Configuration.Install.Installer).GetMethod("OnAfterInstall", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(installer, {New Collections.Hashtable})
   End Sub
 
 End Class
