@@ -196,7 +196,12 @@ Public Class DialogsTests
     ' Given rows want a given number of circuits.
     Dialog(f, "Button45", "Button1", "RadioButton3", True)
     Ctl(f, "TextBox207").Text = "20"
-    Ctl(f, "txtNRows_Heating").Text = "4"
+    ' Rows typed and left, as the user does: the not-used-tubes button appears.
+    Dim rows As TextBox = Ctl(f, "txtNRows_Heating")
+    rows.Text = "4"
+    rows.Modified = True
+    GetType(Control).GetMethod("OnLeave", Hidden).Invoke(rows, {EventArgs.Empty})
+    Assert.True(Ctl(f, "Button114").Visible)
     Calculate(f, "btnCalcHeatingCoil")
     Dim surface As Double = CDbl(Ctl(f, "Label237").Text)
     Assert.Equal("", Dialog(f, "Button114", "Button1", "TextBox1", "3"))

@@ -70,6 +70,11 @@ Public Class FrmAllTests
     Dim tOut As Double = Num(fluid, "lblResultTOut")
     Assert.InRange(tOut, 0, 69)
     Assert.InRange(1 * 4.19 * (90 - tOut) / Num(f.heating_capacityDataInstance, "lblResultCapacity"), 0.9, 1.1)
+
+    ' Test data again after the typed flow rate: the outlet temperature drives the fluid side.
+    Press(Ctl(f, "lblTest"))
+    Assert.Empty(Press(Ctl(f, "btnStart")))
+    Assert.InRange(Num(fluid, "lblResultTOut"), 69.9, 70.1)
     f.Hide()
   End Sub
 

@@ -139,6 +139,9 @@ Public Class MonorecTests
       Ctl(f, "Button15").PerformClick()
       Assert.Equal(0.2, frmMonorec.FATTORE_SICUREZZA__RE_E1)
       Assert.Equal(1, frmMonorec.FLUIDO__RE)
+      ' The window shows them at once, as PRINT copies them.
+      Assert.Equal("Water", Ctl(f, "Label61").Text)
+      Assert.Equal("S.F. = 20 %", Ctl(f, "txtFluidInCapacity1").Text)
 
       Calc(f)
       Assert.True(Num(f, "lblTotalCapacity") < capacity)

@@ -140,8 +140,6 @@ Public Class PrintTests
     choose.Start()
     Answering(Sub() Raise(Ctl(f, "Button63"), "OnClick"))
     choose.Dispose()
-    ' The main window reads the case back when it is activated again after the dialog.
-    If frmMain.SAVE__FILE = 2 Then Answering(Sub() f.Form1_activated(Nothing, EventArgs.Empty))
 
     Assert.Equal(before, inputs.Select(Function(n) CStr(Ctl(f, n).Text)).ToArray())
     Assert.Equal(code, Ctl(f, "TextBox210").Text)

@@ -590,8 +590,8 @@ Public Class FrmAll
 
             heating_fluidDataInstance.cmbType.SelectedIndex = 0
             heating_fluidDataInstance.txtTin.Text = 90
-            heating_fluidDataInstance.txtTOut.Text = 70
             heating_fluidDataInstance.txtFlowRate.Text = ""
+            heating_fluidDataInstance.txtTOut.Text = 70
             heating_fluidDataInstance.cmbFlowRateUnit.SelectedIndex = 0
 
             ' These strings must match the list entries exactly as they are written.
@@ -621,8 +621,8 @@ Public Class FrmAll
 
             cooling_fluidDataInstance.cmbType.SelectedIndex = 0
             cooling_fluidDataInstance.txtTin.Text = 7
-            cooling_fluidDataInstance.txtTOut.Text = 12
             cooling_fluidDataInstance.txtFlowRate.Text = ""
+            cooling_fluidDataInstance.txtTOut.Text = 12
             cooling_fluidDataInstance.cmbFlowRateUnit.SelectedIndex = 0
 
             cooling_coilDataInstance.cmbGeometry.SelectedItem = "S22-10"

@@ -290,8 +290,8 @@ Partial Public Class frmMain
     End Sub
     '--------------------------------------------------------------------------------------------
 
-    Private Sub TextBox_Modified(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox192.Leave, TextBox193.Leave, TextBox196.Leave, TextBox198.Leave, TextBox199.Leave
-        ' This is wired only to the Leave events of 192, 193, 196, 198 and 199. Changes to
+    Private Sub TextBox_Modified(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox192.Leave, TextBox193.Leave, TextBox196.Leave, TextBox198.Leave, TextBox199.Leave, txtNRows_Heating.Leave
+        ' This is wired to the Leave events of 192, 193, 196, 198, 199 and txtNRows_Heating. Changes to
         ' TextBox204 or TextBox197 are handled the next time one of those boxes loses focus.
         TextBox_Mod()
     End Sub
