@@ -25,11 +25,12 @@ Public Class DialogsTests
   Private Function Panel(coil As String) As frmMain
     frmMain.GEOMETRIA__RE = 0
     frmMain.GEOMETRIA__Evaporator__RE = 0
+    frmMain.GEOMETRIA__Condenser__RE = 0
     Dim f As New frmMain
     win = f
     f.Show()
     GetType(frmMain).GetMethod("pic" & coil & "_Click", Hidden).Invoke(f, {Nothing, EventArgs.Empty})
-    Press(f, If(coil = "Riscaldante", "Button34", "Button77"))
+    Press(f, If(coil = "Riscaldante", "Button34", If(coil = "Condensante", "Button93", "Button77")))
     Return f
   End Function
 
@@ -38,6 +39,7 @@ Public Class DialogsTests
     If win IsNot Nothing Then win.Hide()
     frmMain.GEOMETRIA__RE = 0
     frmMain.GEOMETRIA__Evaporator__RE = 0
+    frmMain.GEOMETRIA__Condenser__RE = 0
   End Sub
 
   ' Presses a button of f. The modal dialog it opens gets the choices, pairs of control name and
@@ -180,6 +182,17 @@ Public Class DialogsTests
     Calculate(f, "btnCalcEvaporatingCoil")
     Assert.InRange(CDbl(Ctl(f, "Label379").Text), 84.0, 85.0)   ' kPa at 1500 m
     Assert.Equal(8.0, CDbl(Ctl(f, "Label412").Text))
+  End Sub
+
+  <Fact> Public Sub TechnicalDataOfTheCondenserAreCalculated()
+    Dim f = Panel("Condensante")
+    Calculate(f, "btnCalcCondensingCoil")
+    Dim capacity As Double = CDbl(Ctl(f, "Label500").Text)
+    Assert.Equal("", Dialog(f, "Button80", "Button1", "txtAltitude", "1500", "txtSafety", "10", "txtSubcooling", "9"))
+    Assert.Equal(1500.0, frmMain.ALTEZZA_slm__Condenser__RE)
+    Assert.Equal(9.0, frmMain.T1_D_SOTT__Condenser__RE)
+    Calculate(f, "btnCalcCondensingCoil")
+    Assert.True(CDbl(Ctl(f, "Label500").Text) < capacity)
   End Sub
 
   <Fact> Public Sub SafetyFactorOutOfRangeKeepsTheDialogOpenAndStoresNothing()
