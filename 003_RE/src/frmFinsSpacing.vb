@@ -6,6 +6,7 @@
 ''' (1.6 to 6 mm), 16 for radio14 (1.4 mm), 21 for the free value of TextBox1.
 ''' </summary>
 Public MustInherit Class frmFinsSpacing
+    Inherits frmFinsSpacingLayout
     Dim loadedFormDpi As Boolean = False
 
     ''' <summary>Returns Exchange with the coil's fields.</summary>

@@ -1,4 +1,5 @@
 Public Class frmFinsSpacingHeating
+    Inherits frmFinsSpacingLayout
     Dim loadedFormDpi As Boolean = False
 
     Private Sub Form5_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load

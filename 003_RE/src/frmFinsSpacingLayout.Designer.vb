@@ -1,5 +1,6 @@
+'The fin spacing dialog ("Passo") of the four coils: frmFinsSpacingHeating and frmFinsSpacing.
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
-Partial Class frmFinsSpacingHeating
+Partial Public Class frmFinsSpacingLayout
     Inherits System.Windows.Forms.Form
 
     'Form overrides dispose to clean up the component list.
@@ -259,7 +260,7 @@ Partial Class frmFinsSpacingHeating
         Me.radio14.TabIndex = 57
         Me.radio14.Text = "1.4"
         '
-        'frmFinsSpacingHeating
+        'frmFinsSpacingLayout
         '
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.None
         Me.ClientSize = New System.Drawing.Size(216, 333)
@@ -287,7 +288,7 @@ Partial Class frmFinsSpacingHeating
         Me.MaximumSize = New System.Drawing.Size(224, 360)
         Me.MinimizeBox = False
         Me.MinimumSize = New System.Drawing.Size(224, 360)
-        Me.Name = "frmFinsSpacingHeating"
+        Me.Name = "frmFinsSpacingLayout"
         Me.Text = "Passo"
         Me.ResumeLayout(False)
         Me.PerformLayout()
