@@ -1,4 +1,3 @@
-Imports System.Reflection
 Imports RE
 
 ' The four coil calculations, behind the licence check: the tests create frmMain
@@ -6,40 +5,16 @@ Imports RE
 ' its Calcola button.
 Public Class CalculationTests
 
-  Private Const Hidden As BindingFlags = BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public
-
-  ' Controls are Friend in RE, so they are reached by name.
-  Private Shared Function Ctl(f As frmMain, name As String) As Object
-    Return GetType(frmMain).GetProperty(name, Hidden).GetValue(f)
-  End Function
-
-  Private Shared Function Num(f As frmMain, name As String) As Double
-    Return CDbl(Ctl(f, name).Text)
-  End Function
-
   ' Raises the button's own Click, so whatever the window wired to it runs; any message box it
   ' opens is closed and its text returned.
   Private Shared Function Press(f As frmMain, button As String) As List(Of String)
-    Dim shown As New List(Of String)
-    Dim closer As New Timer With {.Interval = 100}
-    AddHandler closer.Tick, Sub()
-                              For Each box As Form In Application.OpenForms.Cast(Of Form).ToList()
-                                If box.GetType().Name = "MessageBoxForm" Then
-                                  shown.Add(box.GetType().GetField("msgbox_text", Hidden).GetValue(box))
-                                  box.Close()
-                                End If
-                              Next
-                            End Sub
-    closer.Start()
-    GetType(Control).GetMethod("OnClick", Hidden).Invoke(Ctl(f, button), {EventArgs.Empty})
-    closer.Stop()
-    Return shown
+    Return Answering(Sub() Raise(Ctl(f, button)))
   End Function
 
   Private Shared Function OpenPanel(pic As String, testButton As String) As frmMain
     Dim f As New frmMain
     f.Show()
-    GetType(frmMain).GetMethod(pic, Hidden).Invoke(f, {Nothing, EventArgs.Empty})
+    Click(f, pic)
     Press(f, testButton)
     Return f
   End Function

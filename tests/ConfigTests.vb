@@ -1,21 +1,9 @@
-Imports System.Reflection
 Imports RE
 
 ' The configuration job: texts from the Language table, the language and PDF folder kept by the
 ' configuration page and found again when the main window starts the next time. The tests begin
 ' behind the licence check: they create frmMain themselves, as Program.Main does once registered.
 Public Class ConfigTests
-
-  Private Const Hidden As BindingFlags = BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public
-
-  ' The window's controls and handlers are Friend/Private in RE, so they are reached by name.
-  Private Shared Function Ctl(f As frmMain, name As String) As Object
-    Return GetType(frmMain).GetProperty(name, Hidden).GetValue(f)
-  End Function
-
-  Private Shared Sub Click(f As frmMain, handler As String)
-    GetType(frmMain).GetMethod(handler, Hidden).Invoke(f, {Nothing, EventArgs.Empty})
-  End Sub
 
   Private Shared Sub SetGlobal(name As String, value As Object)
     GetType(frmMain).Assembly.GetType("RE.GlobalVars").GetField(name).SetValue(Nothing, value)

@@ -1,5 +1,4 @@
 Imports System.Linq
-Imports System.Reflection
 Imports RE
 
 ' The option dialogs of the four coil panels, behind the licence check: the tests create frmMain
@@ -8,15 +7,9 @@ Imports RE
 Public Class DialogsTests
   Implements IDisposable
 
-  Private Const Hidden As BindingFlags = BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public
-
-  Private Shared Function Ctl(o As Object, name As String) As Object
-    Return o.GetType().GetProperty(name, Hidden).GetValue(o)
-  End Function
-
   ' Raises the control's Click, so whatever the form wired to it runs.
   Private Shared Sub Press(o As Object, name As String)
-    GetType(Control).GetMethod("OnClick", Hidden).Invoke(Ctl(o, name), {EventArgs.Empty})
+    Raise(Ctl(o, name))
   End Sub
 
   Private win As frmMain
@@ -29,7 +22,7 @@ Public Class DialogsTests
     Dim f As New frmMain
     win = f
     f.Show()
-    GetType(frmMain).GetMethod("pic" & coil & "_Click", Hidden).Invoke(f, {Nothing, EventArgs.Empty})
+    Click(f, "pic" & coil & "_Click")
     Press(f, If(coil = "Riscaldante", "Button34", If(coil = "Condensante", "Button93", "Button77")))
     Return f
   End Function
@@ -213,7 +206,7 @@ Public Class DialogsTests
     Dim rows As TextBox = Ctl(f, "txtNRows_Heating")
     rows.Text = "4"
     rows.Modified = True
-    GetType(Control).GetMethod("OnLeave", Hidden).Invoke(rows, {EventArgs.Empty})
+    Raise(rows, "OnLeave")
     Assert.True(Ctl(f, "Button114").Visible)
     Calculate(f, "btnCalcHeatingCoil")
     Dim surface As Double = CDbl(Ctl(f, "Label237").Text)

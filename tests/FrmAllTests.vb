@@ -1,5 +1,4 @@
 Imports System.Globalization
-Imports System.Reflection
 Imports System.Threading
 Imports RE
 
@@ -8,33 +7,9 @@ Imports RE
 ' in its main menu, fill the Test data and press Start.
 Public Class FrmAllTests
 
-  Private Const Hidden As BindingFlags = BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public
-
-  ' Controls and handlers are Friend/Private in RE, so they are reached by name.
-  Private Shared Function Ctl(o As Object, name As String) As Object
-    Return o.GetType().GetProperty(name, Hidden).GetValue(o)
-  End Function
-
-  Private Shared Function Num(panel As Object, label As String) As Double
-    Return CDbl(Ctl(panel, label).Text)
-  End Function
-
   ' Raises the control's own Click; any message box it opens is closed and its text returned.
   Private Shared Function Press(c As Control) As List(Of String)
-    Dim shown As New List(Of String)
-    Dim closer As New Windows.Forms.Timer With {.Interval = 100}
-    AddHandler closer.Tick, Sub()
-                              For Each box As Form In Application.OpenForms.Cast(Of Form).ToList()
-                                If box.GetType().Name = "MessageBoxForm" Then
-                                  shown.Add(box.GetType().GetField("msgbox_text", Hidden).GetValue(box))
-                                  box.Close()
-                                End If
-                              Next
-                            End Sub
-    closer.Start()
-    GetType(Control).GetMethod("OnClick", Hidden).Invoke(c, {EventArgs.Empty})
-    closer.Stop()
-    Return shown
+    Return Answering(Sub() Raise(c))
   End Function
 
   ' Opens FrmAll on a coil page ("Heating", "Cooling"...) with its Test data filled in. frmMain,

@@ -1,25 +1,8 @@
-Imports System.Reflection
 Imports RE
 
 ' The main window, behind the licence check: the tests create frmMain themselves, as Program.Main
 ' does once registered, and use it through its own handlers and controls.
 Public Class FrmMainTests
-
-  Private Const Hidden As BindingFlags = BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public
-
-  ' Controls and handlers are Friend/Private in RE, so they are reached by name.
-  Private Shared Function Ctl(f As frmMain, name As String) As Object
-    Return GetType(frmMain).GetProperty(name, Hidden).GetValue(f)
-  End Function
-
-  Private Shared Sub Click(f As frmMain, handler As String)
-    GetType(frmMain).GetMethod(handler, Hidden).Invoke(f, {Nothing, EventArgs.Empty})
-  End Sub
-
-  ' Raises a control's own event (Click, Leave...), so whatever the window wired to it runs.
-  Private Shared Sub Raise(c As Control, onEvent As String)
-    GetType(Control).GetMethod(onEvent, Hidden).Invoke(c, {EventArgs.Empty})
-  End Sub
 
   Private Shared Function OpenWindow() As frmMain
     Dim f As New frmMain

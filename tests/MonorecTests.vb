@@ -9,20 +9,10 @@ Imports RE
 ' frmMonorec themselves, as frmMain does once the engine accepts the recovery password.
 Public Class MonorecTests
 
-  Private Const Hidden As BindingFlags = BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public
-
   Public Sub New()
     ' frmMain sets this culture at its start; the window reads and shows numbers with it.
     Thread.CurrentThread.CurrentCulture = New CultureInfo("it-IT", False)
   End Sub
-
-  Private Shared Function Ctl(f As Object, name As String) As Object
-    Return f.GetType().GetProperty(name, Hidden).GetValue(f)
-  End Function
-
-  Private Shared Function Num(f As Object, name As String) As Double
-    Return CDbl(Ctl(f, name).Text)
-  End Function
 
   ' While a dialog of the program is open (its own window or a message box), the action gets it.
   Private Shared Function OnDialog(action As Action(Of Form)) As System.Windows.Forms.Timer
@@ -100,7 +90,7 @@ Public Class MonorecTests
     Dim f As frmMonorec = Open(22, 50, -5, 80)
     Dim circuits1 As ComboBox = Ctl(f, "cmbInNumberOfCircuits1")
     ' A click on a circuits box lists the counts that suit each coil's tubes and rows.
-    GetType(Control).GetMethod("OnClick", Hidden).Invoke(circuits1, {EventArgs.Empty})
+    Raise(circuits1)
     Assert.Contains(CObj(16), circuits1.Items.Cast(Of Object))
     circuits1.Text = "16"
     Ctl(f, "cmbInNumberOfCircuits2").Text = "16"
@@ -168,10 +158,10 @@ Public Class MonorecTests
 
       ' Print on the sheet shows the print panel; its OK writes the PDF (then the program opens it
       ' in the PDF viewer, if any: a message box here).
-      sheet.GetType().GetMethod("picPrint_Click", Hidden).Invoke(sheet, {Nothing, EventArgs.Empty})
-      Dim panel As Object = sheet.GetType().GetField("DimPrintElement", Hidden).GetValue(sheet)
+      Click(sheet, "picPrint_Click")
+      Dim panel As Object = Ctl(sheet, "DimPrintElement")
       Dim viewer As System.Windows.Forms.Timer = OnDialog(Sub(d) d.Close())
-      panel.GetType().GetMethod("picOK_Click", Hidden).Invoke(panel, {Nothing, EventArgs.Empty})
+      Click(panel, "picOK_Click")
       viewer.Stop()
 
       Dim pdf() As String = IO.Directory.GetFiles(folder, "*.pdf")

@@ -1,4 +1,3 @@
-Imports System.Reflection
 Imports RE
 
 ' Prices: the Prezzo buttons follow the user's right in the Users database, frmPrices takes the base
@@ -6,34 +5,13 @@ Imports RE
 ' check: they create frmMain (or the price windows) themselves, as the program does once registered.
 Public Class PricesTests
 
-  Private Const Hidden As BindingFlags = BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public
   ' Form61's surcharge factor (k_muratura).
   Private Const K As Double = 0.10845594880879217 * 1.27
-
-  ' Controls are Friend in RE, so they are reached by name.
-  Private Shared Function Ctl(f As Object, name As String) As Object
-    Return f.GetType().GetProperty(name, Hidden).GetValue(f)
-  End Function
 
   ' Raises the control's own Click; any message box it opens is closed and its text returned, and
   ' any other dialog of the program is given to onDialog.
   Private Shared Function Press(f As Object, button As String, Optional onDialog As Action(Of Form) = Nothing) As List(Of String)
-    Dim shown As New List(Of String)
-    Dim closer As New Timer With {.Interval = 100}
-    AddHandler closer.Tick, Sub()
-                              For Each d As Form In Application.OpenForms.Cast(Of Form).ToList()
-                                If d.GetType().Name = "MessageBoxForm" Then
-                                  shown.Add(d.GetType().GetField("msgbox_text", Hidden).GetValue(d))
-                                  d.Close()
-                                ElseIf d.Modal AndAlso onDialog IsNot Nothing Then
-                                  onDialog(d)
-                                End If
-                              Next
-                            End Sub
-    closer.Start()
-    GetType(Control).GetMethod("OnClick", Hidden).Invoke(Ctl(f, button), {EventArgs.Empty})
-    closer.Stop()
-    Return shown
+    Return Answering(Sub() Raise(Ctl(f, button)), onDialog)
   End Function
 
   ' A code as the engine writes it: rows at 14-15, tubes at 17-19, length at 20-23.
@@ -46,7 +24,7 @@ Public Class PricesTests
   <Fact> Public Sub PriceWindowOfACalculatedHeatingCoilShowsThePriceControlsError()
     Dim f As New frmMain
     f.Show()
-    f.GetType().GetMethod("picRiscaldante_Click", Hidden).Invoke(f, {Nothing, EventArgs.Empty})
+    Click(f, "picRiscaldante_Click")
     Press(f, "Button34")
     Assert.Empty(Press(f, "btnCalcHeatingCoil"))
     Assert.True(Ctl(f, "Button48").Enabled)

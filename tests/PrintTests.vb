@@ -1,5 +1,4 @@
 Imports System.Drawing
-Imports System.Reflection
 Imports RE
 
 ' The result sheet and report (Stampa): DimResult, DimPrint, the PDF, the case saved to REstore and
@@ -7,46 +6,11 @@ Imports RE
 ' licence check: the tests create frmMain themselves, as Program.Main does once registered.
 Public Class PrintTests
 
-  Private Const Hidden As BindingFlags = BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public
-
-  ' Controls, fields and handlers are Friend/Private in RE, so they are reached by name.
-  Private Shared Function Ctl(o As Object, name As String) As Object
-    Dim p As PropertyInfo = o.GetType().GetProperty(name, Hidden)
-    If p IsNot Nothing Then Return p.GetValue(o)
-    Return o.GetType().GetField(name, Hidden).GetValue(o)
-  End Function
-
-  ' Raises a control's own event, so whatever the program wired to it runs.
-  Private Shared Sub Raise(c As Object, onEvent As String)
-    GetType(Control).GetMethod(onEvent, Hidden).Invoke(c, {EventArgs.Empty})
-  End Sub
-
-  ' Runs the action and answers every message box it shows (OK), returning their texts.
-  Private Shared Function Answering(action As Action) As List(Of String)
-    Dim texts As New List(Of String)
-    Dim t As New Timer With {.Interval = 200}
-    AddHandler t.Tick, Sub()
-                         For Each box As Form In Application.OpenForms.Cast(Of Form).ToList()
-                           If box.GetType().Name = "MessageBoxForm" Then
-                             texts.Add(CStr(box.GetType().GetField("msgbox_text", Hidden).GetValue(box)))
-                             box.Close()
-                           End If
-                         Next
-                       End Sub
-    t.Start()
-    Try
-      action()
-    Finally
-      t.Dispose()
-    End Try
-    Return texts
-  End Function
-
   ' A heating coil calculated from the Test values, on a shown main window.
   Private Shared Function CalculatedHeating() As frmMain
     Dim f As New frmMain
     f.Show()
-    GetType(frmMain).GetMethod("picRiscaldante_Click", Hidden).Invoke(f, {Nothing, EventArgs.Empty})
+    Click(f, "picRiscaldante_Click")
     Raise(Ctl(f, "Button34"), "OnClick")
     Answering(Sub() Raise(Ctl(f, "btnCalcHeatingCoil"), "OnClick"))
     Assert.NotEqual("", Ctl(f, "TextBox210").Text)
@@ -150,7 +114,7 @@ Public Class PrintTests
   <Fact> Public Sub SheetWithoutResultIsRefused()
     Dim f As New frmMain
     f.Show()
-    GetType(frmMain).GetMethod("picRiscaldante_Click", Hidden).Invoke(f, {Nothing, EventArgs.Empty})
+    Click(f, "picRiscaldante_Click")
     Ctl(f, "TextBox210").Text = ""
     Dim said As List(Of String) = Answering(Sub() Raise(Ctl(f, "Button102"), "OnClick"))
     Assert.Equal({"Press Calc to get data and then Print"}, said.ToArray())
