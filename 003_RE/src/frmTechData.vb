@@ -1,7 +1,8 @@
 ''' <summary>
 ''' Technical data dialog ("Dati Tecnici") of the four coils: Form10 heating, Form20 cooling,
-''' Form30 evaporating and Form40 condensing. Each lays out these common controls in its own
-''' designer (the captions come from ListBox4, set by the caller) and hands its coil's fields to
+''' Form30 evaporating and Form40 condensing. Form10 and Form30 lay out these common controls in
+''' their designers, Form20 and Form40 take those layouts (the captions come from ListBox4, set by
+''' the caller), and each hands its coil's fields to
 ''' Exchange: altitude, fouling and safety factor, the fluid-side pressure-drop limit and the air
 ''' definition, plus the dehumidification percentage shared by all coils. The values are shown in
 ''' the units of the coil panel: m, 10^-4 m²K/W, %, kPa.
