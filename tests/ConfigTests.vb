@@ -52,6 +52,7 @@ Public Class ConfigTests
       Assert.Equal("Italiano", Ctl(f, "cmbPaese").Text)
       Assert.True(Ctl(f, "radioPDFFolder").Checked)
       Assert.Equal(folder, Ctl(f, "txtPDFFolder").Text)
+      f.Hide()
     Finally
       SaveConfiguration("English", Nothing)
     End Try
@@ -67,6 +68,7 @@ Public Class ConfigTests
       Assert.Equal("Configuration", Ctl(f, "lblConfiguration").Text)
       Click(f, "lblConfiguration_Click")
       Assert.Equal("English", Ctl(f, "cmbPaese").Text)
+      f.Hide()
     Finally
       RunOnConf("INSERT INTO [Configurazione] (Utente, Lingua, Stampa) VALUES (?, ?, ?)", "admin", "English", "English")
     End Try

@@ -94,6 +94,7 @@ Public Class DialogsTests
     Dim f = Panel("Riscaldante")
     Assert.Equal("", Dialog(f, "Button39", "Button1", "radioCU50_1", True))
     Assert.Equal(4, frmMain.TUBI__RE)
+    Assert.Equal("CU-.50", Ctl(f, "TextBox202").Text)   ' the panel's summary, printed on the sheet
     Calculate(f, "btnCalcHeatingCoil")
     Assert.Contains("CU50", Ctl(f, "TextBox210").Text)
   End Sub
@@ -212,7 +213,6 @@ Public Class DialogsTests
     Dim surface As Double = CDbl(Ctl(f, "Label237").Text)
     Assert.Equal("", Dialog(f, "Button114", "Button1", "TextBox1", "3"))
     Assert.Equal(3.0, frmMain.TUBI_SALTATI__RE)
-    f.Form1_activated(Nothing, Nothing)   ' as when the window is active again after the dialog
     Assert.Equal("3", Ctl(f, "Button114").Text)
     Calculate(f, "btnCalcHeatingCoil")
     Assert.True(CDbl(Ctl(f, "Label237").Text) < surface)

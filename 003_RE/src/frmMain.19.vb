@@ -359,8 +359,6 @@ Partial Public Class frmMain
         TranslateCtl(MySubForm.Label1)
         ' ShowDialog is modal, so this method returns only after the form is closed.
         MySubForm.ShowDialog()
-        ' Mono raises no Activated when the dialog closes: the chosen case is read back here.
-        Form1_activated(Me, EventArgs.Empty)
 
     End Function
 

@@ -586,6 +586,14 @@ Partial Public Class frmMain
     End Sub
 
     ''' <summary>
+    ''' Mono raises no Activated when a modal dialog or message box closes: it enables this window
+    ''' again. A shown window then runs Form1_activated, as Activated does on Windows.
+    ''' </summary>
+    Private Sub frmMain_EnabledChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.EnabledChanged
+        If Enabled And Visible Then Form1_activated(sender, e)
+    End Sub
+
+    ''' <summary>
     ''' Activated also fires each time a modal dialog opened from this form closes. So values set in
     ''' a dialog are read back here before any save or reload.
     ''' </summary>

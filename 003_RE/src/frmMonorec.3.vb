@@ -129,6 +129,14 @@ Partial Public Class frmMonorec
         DpiLabel(Me)
     End Sub
 
+    ''' <summary>
+    ''' Mono raises no Activated when a modal dialog or message box closes: it enables this window
+    ''' again. A shown window then runs Form70_activated, as Activated does on Windows.
+    ''' </summary>
+    Private Sub frmMonorec_EnabledChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.EnabledChanged
+        If Enabled And Visible Then Form70_activated(sender, e)
+    End Sub
+
     Private Sub Form70_activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
         ' Runs on every activation, so the label follows any change other forms make to the shared
         ' fluid fields. For codes 7 to 9, FLUIDO_bis__RE is a variant index, not a percentage. An

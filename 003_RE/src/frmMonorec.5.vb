@@ -370,13 +370,11 @@ Partial Public Class frmMonorec
     Private Sub Button15_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button15.Click
         Dim fluid As New Form71()
         fluid.ShowDialog(Me)
-        Form70_activated(Me, EventArgs.Empty)
     End Sub
 
     Private Sub Button17_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button17.Click
         Dim techData As New frmMonorecTechData()
         techData.ShowDialog(Me)
-        Form70_activated(Me, EventArgs.Empty)
     End Sub
 
     ''' <summary>
