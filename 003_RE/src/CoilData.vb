@@ -442,7 +442,8 @@ Public Class CoilData
     End Sub
     Private Sub LoadFinsMaterialAndThicknessS3512()
         cmbFinsMaterialAndThickness.Items.Clear()
-        Dim s As Double = CType(cmbFinsSpacing.Text.Replace(".", ","), Double)
+        Dim s As Double
+        If Not Double.TryParse(cmbFinsSpacing.Text.Replace(".", ","), s) Then Exit Sub
         Dim lista As New List(Of String)
         lista.Add("AL-.25")
         lista.Add("AL-.11")
