@@ -27,7 +27,7 @@ Module DataFileFunctions
 	End Function
 	
 	''' <summary>
-	''' Returns True unless the file's coil type differs from the open tab. On a mismatch it returns
+	''' Returns True unless the file cannot be read or its coil type differs from the open tab. On a mismatch it returns
 	''' False before any design input or field is changed.
 	''' </summary>
 	Function ReadDataFileOld(ByVal fileNumber As String, ByRef frm As frmMain) As Boolean
@@ -78,8 +78,13 @@ Module DataFileFunctions
 					mySavedDataArray.Add(filedata) 'Inserisci riga letta in array
 				End If
 			Loop Until sReader.Peek = -1 'Continua fino a Fine file
+		Catch ex As Exception When TypeOf ex Is System.IO.IOException OrElse TypeOf ex Is UnauthorizedAccessException
+			frmMain.SAVE__FILE = 0
+			ShowMessage("Cannot read this file: " & ex.Message, "REcalc", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+			ReadDataFileOld = False
+			Exit Function
 		Catch
-			' Any read failure leaves a single "-1" entry, and that entry is what the coil-type
+			' Any other read failure leaves a single "-1" entry, and that entry is what the coil-type
 			' check below compares.
 			mySavedDataArray.Clear()
 			mySavedDataArray.Add("-1")
