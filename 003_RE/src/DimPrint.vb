@@ -84,6 +84,7 @@ Public Class DimPrint
         Me.mainForm = mainForm
         Me.dimResult = dimResult
         Me.textToPrint = textToPrint
+        Me.PermCanModify = PermCanModify
         Me.DRAWING = DRAWING
         Me.CODE_DRAWING = CODEDRAWING
         Me.fileStampaRec = fileStampaREC
@@ -124,6 +125,7 @@ Public Class DimPrint
         Me.mainForm = mainForm
         Me.dimResult = dimResult
         Me.values = values
+        Me.PermCanModify = PermCanModify
         Me.DRAWING = DRAWING
         Me.CODE_DRAWING = CODEDRAWING
         Me.fileStampaRec = fileStampaREC
@@ -464,7 +466,7 @@ Public Class DimPrint
         End If
     End Function
 
-    Private Sub txt_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtOperator.Enter, txtClient.Enter, txtAttentionOf.Enter, txtYourRif.FontChanged, txtOurRif.FontChanged, txtDate.FontChanged, txtHeader.FontChanged, txtTrailer.FontChanged
+    Private Sub txt_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtOperator.Enter, txtClient.Enter, txtAttentionOf.Enter, txtYourRif.Enter, txtOurRif.Enter, txtDate.Enter, txtHeader.Enter, txtTrailer.Enter
         Try
             ' The cast failure is swallowed, so a sender that is not a TextBox is ignored.
             Dim txt As TextBox = CType(sender, TextBox)
