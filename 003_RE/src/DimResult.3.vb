@@ -81,7 +81,6 @@ Partial Class DimResult
                 AddValueToList(arrTmp, lblEvGasAcqua.Text, "", lblEvGasAcquaVal.Text, "", "", "", PrintFunctions.AuxPrintType.NORMALTAB)
                 AddValueToList(arrTmp, lblEvGasAcquaCondensata.Text, "", lblEvGasAcquaCondensataVal.Text, "", "", "", PrintFunctions.AuxPrintType.NORMALTAB)
                 AddValueToList(arrTmp, lblEvGasSHF.Text, "", lblEvGasSHFVal.Text, "", "", "", PrintFunctions.AuxPrintType.NORMALTAB)
-                AddValueToList(arrTmp, lblEvGasCadutaPressione.Text, "", lblEvGasCadutaPressioneVal.Text, "", "", "", PrintFunctions.AuxPrintType.NORMALTAB)
 
                 AddSpaceToList(arrTmp)
 
@@ -91,7 +90,6 @@ Partial Class DimResult
                 AddValueToList(arrTmp, lblEvTempSottoraffreddamento.Text, "", lblEvTempSottoraffreddamentoVal.Text, "", "", "", PrintFunctions.AuxPrintType.NORMALTAB)
                 AddValueToList(arrTmp, lblEvTitoloValpore.Text, "", lblEvTitoloVaporeVal.Text, "", "", "", PrintFunctions.AuxPrintType.NORMALTAB)
                 AddValueToList(arrTmp, lblFluidoTempEvaporazione.Text, "", lblFluidoTempEvaporazioneVal.Text, "", "", "", PrintFunctions.AuxPrintType.NORMALTAB)
-                AddValueToList(arrTmp, lblEvTitoloValpore.Text, "", lblEvTitoloVaporeVal.Text, "", "", "", PrintFunctions.AuxPrintType.NORMALTAB)
                 AddValueToList(arrTmp, lblEvTempSurriscaldamento.Text, "", lblEvTempSurriscaldamentoVal.Text, "", "", "", PrintFunctions.AuxPrintType.NORMALTAB)
                 AddValueToList(arrTmp, lblEvFluidoInternoCadutaPressione.Text, "", lblEvFluidoInternoCadutaPressioneVal.Text, "", "", "", PrintFunctions.AuxPrintType.NORMALTAB)
 
