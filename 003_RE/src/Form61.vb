@@ -1,3 +1,4 @@
+Imports System.Linq
 Imports System.Windows.Forms
 
 Public Class Form61
@@ -267,9 +268,11 @@ Public Class Form61
     Private Sub Form61_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles MyBase.Closing
         ' The form cannot be closed while a result is open.
         If _RESULT_PRICE_ACTIVATE = True Then
-            Dim frm62 As New Form62
-            frm62.attiva61 = Me
-            frm62.Activate()
+            Dim frm62 As Form62 = Application.OpenForms.OfType(Of Form62)().FirstOrDefault()
+            If frm62 IsNot Nothing Then
+                frm62.attiva61 = Me
+                frm62.Activate()
+            End If
             e.Cancel = True
         Else
             ' attiva60 must be assigned by the opener before this form closes, or this line throws
