@@ -142,22 +142,25 @@ Public Class Form71
             ' Water needs no concentration, so FLUIDO_bis__RE is reset to zero.
             frmMonorec.FLUIDO_bis__RE = 0.0
         ElseIf RadioButton2.Checked = True Then
-            ' Each property is written as soon as it parses. If a later field fails, code 10 and
-            ' the earlier fields are already stored. The name is taken as typed, with no check.
+            ' Every property is parsed first, and code 10 and all fields are stored only when
+            ' every field parses. The name is taken as typed, with no check.
+            Dim calSpec As Double = REInputNumerico(TextBox95.Text, ok, True)
+            If Not ok Then Exit Sub
+            Dim pesSpec As Double = REInputNumerico(TextBox94.Text, ok, True)
+            If Not ok Then Exit Sub
+            Dim visc As Double = REInputNumerico(TextBox93.Text, ok, True)
+            If Not ok Then Exit Sub
+            Dim cond As Double = REInputNumerico(TextBox92.Text, ok, True)
+            If Not ok Then Exit Sub
             frmMonorec.FLUIDO__RE = 10
             frmMonorec.FLUIDO_NOME__RE = TextBox96.Text
-            frmMonorec.FLUIDO_CAL_SPEC__RE = REInputNumerico(TextBox95.Text, ok, True)
-            If Not ok Then Exit Sub
-            frmMonorec.FLUIDO_PES_SPEC__RE = REInputNumerico(TextBox94.Text, ok, True)
-            If Not ok Then Exit Sub
-            frmMonorec.FLUIDO_VISC__RE = REInputNumerico(TextBox93.Text, ok, True)
-            If Not ok Then Exit Sub
-            frmMonorec.FLUIDO_COND__RE = REInputNumerico(TextBox92.Text, ok, True)
-            If Not ok Then Exit Sub
+            frmMonorec.FLUIDO_CAL_SPEC__RE = calSpec
+            frmMonorec.FLUIDO_PES_SPEC__RE = pesSpec
+            frmMonorec.FLUIDO_VISC__RE = visc
+            frmMonorec.FLUIDO_COND__RE = cond
         ElseIf RadioButton3.Checked = True Then
-            ' The fluid code is set before the percentage is checked. If the check fails, the new
-            ' code stays paired with the previous FLUIDO_bis__RE.
-            frmMonorec.FLUIDO__RE = 2
+            ' The fluid code is set only after the percentage passes its check, together with
+            ' FLUIDO_bis__RE.
             Percent = REInputNumerico(TextBox91.Text, ok, True)
             If Not ok Then Exit Sub
             ' Both bounds are inclusive: 10 and 60 pass, 9.9 and 60.1 are rejected.
@@ -165,45 +168,46 @@ Public Class Form71
                 ShowMessage("Out of Range: 10-60 %")
                 Exit Sub
             End If
+            frmMonorec.FLUIDO__RE = 2
             frmMonorec.FLUIDO_bis__RE = Percent
         ElseIf RadioButton4.Checked = True Then
-            frmMonorec.FLUIDO__RE = 3
             Percent = REInputNumerico(TextBox90.Text, ok, True)
             If Not ok Then Exit Sub
             If Percent < 10.0 Or Percent > 60.0 Then
                 ShowMessage("Out of Range: 10-60 %")
                 Exit Sub
             End If
+            frmMonorec.FLUIDO__RE = 3
             frmMonorec.FLUIDO_bis__RE = Percent
             If Not ok Then Exit Sub
         ElseIf RadioButton5.Checked = True Then
-            frmMonorec.FLUIDO__RE = 4
             Percent = REInputNumerico(TextBox139.Text, ok, True)
             If Not ok Then Exit Sub
             If Percent < 40.0 Or Percent > 100.0 Then
                 ShowMessage("Out of Range: 40-100 %")
                 Exit Sub
             End If
+            frmMonorec.FLUIDO__RE = 4
             frmMonorec.FLUIDO_bis__RE = Percent
             If Not ok Then Exit Sub
         ElseIf RadioButton6.Checked = True Then
-            frmMonorec.FLUIDO__RE = 5
             Percent = REInputNumerico(TextBox140.Text, ok, True)
             If Not ok Then Exit Sub
             If Percent < 20.0 Or Percent > 60.0 Then
                 ShowMessage("Out of Range: 20-60 %")
                 Exit Sub
             End If
+            frmMonorec.FLUIDO__RE = 5
             frmMonorec.FLUIDO_bis__RE = Percent
             If Not ok Then Exit Sub
         ElseIf RadioButton7.Checked = True Then
-            frmMonorec.FLUIDO__RE = 6
             Percent = REInputNumerico(TextBox141.Text, ok, True)
             If Not ok Then Exit Sub
             If Percent < 20.0 Or Percent > 60.0 Then
                 ShowMessage("Out of Range: 20-60 %")
                 Exit Sub
             End If
+            frmMonorec.FLUIDO__RE = 6
             frmMonorec.FLUIDO_bis__RE = Percent
             If Not ok Then Exit Sub
         ElseIf RadioButton8.Checked = True Then
