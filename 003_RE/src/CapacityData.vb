@@ -32,7 +32,7 @@ Public Class CapacityData
 
     Public Sub Prepare()
 
-        GUIFunctions.PrepareControl(txtCapacity, ActualCalcType = CALC_TYPE.PROJECT)
+        GUIFunctions.PrepareControl(txtCapacity, ActualCalcType = CALC_TYPE.PROJECT AndAlso airDataInstance.txtTOut.Text = "")
 
         ' PrepareControl runs on every call, but the air list is filled only once, so the user's
         ' choice survives later calls.

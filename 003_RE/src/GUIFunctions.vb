@@ -21,6 +21,7 @@ Module GUIFunctions
             ctl.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
             If ctl.Tag IsNot Nothing Then
                 ctl.Text = ctl.Tag
+                ctl.Tag = Nothing
             End If
         Else
             ' Only the first disable stores the text, so repeated disables do not overwrite it
@@ -49,9 +50,11 @@ Module GUIFunctions
         Else
             ctl.BackColor = System.Drawing.Color.DarkGray
             ' Stores the selected item, or the typed text when nothing is selected.
-            ctl.Tag = ctl.SelectedItem
             If ctl.Tag Is Nothing Then
-                ctl.Tag = ctl.Text
+                ctl.Tag = ctl.SelectedItem
+                If ctl.Tag Is Nothing Then
+                    ctl.Tag = ctl.Text
+                End If
             End If
             ctl.SelectedItem = Nothing
             ctl.Text = ""
