@@ -12,7 +12,10 @@ Public Class Globals
         ' The "DPI" tag marks a container as done, so a second call cannot shrink its fonts again.
         If (container.Tag IsNot Nothing AndAlso container.Tag.ToString = "DPI") Then Exit Sub
         container.Tag = "DPI"
-        Dim dpix As Single = container.CreateGraphics().DpiX
+        Dim dpix As Single
+        Using g As Graphics = container.CreateGraphics()
+            dpix = g.DpiX
+        End Using
         For Each ctl As Control In container.Controls
             If TypeOf ctl Is Label Then
                 Dim lbl As Label = CType(ctl, Label)
