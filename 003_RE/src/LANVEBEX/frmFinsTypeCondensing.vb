@@ -336,7 +336,7 @@ Public Class frmFinsTypeCondensing
             RadioButton11.Enabled = False
             ' Each free-pitch step drops the next thinnest fin. Example: free pitch 6 leaves
             ' AL-.18 to AL-.25 (RadioButton23 to 26), and only when REcalcAllFinsTypes is set.
-            ' Above 12 no branch matches, so these buttons keep their designer default of enabled.
+            ' Above 12 all six are disabled.
             If frmMain.PASSO_LIBERO__Condenser__RE <= 3.5 Then
                 RadioButton21.Enabled = GlobalVars.regCtl.REcalcAllFinsTypes
                 RadioButton22.Enabled = GlobalVars.regCtl.REcalcAllFinsTypes
@@ -379,6 +379,13 @@ Public Class frmFinsTypeCondensing
                 RadioButton24.Enabled = False
                 RadioButton25.Enabled = False
                 RadioButton26.Enabled = GlobalVars.regCtl.REcalcAllFinsTypes
+            Else
+                RadioButton21.Enabled = False
+                RadioButton22.Enabled = False
+                RadioButton23.Enabled = False
+                RadioButton24.Enabled = False
+                RadioButton25.Enabled = False
+                RadioButton26.Enabled = False
             End If
 
             ' Values 21 to 30 are restored only inside this branch. With any other pitch a stored
