@@ -265,9 +265,9 @@ Public Module PrintFunctions
             Try
                 Dim app As String = System.IO.Directory.GetCurrentDirectory()
                 image = Image.GetInstance(app + "\REbmp\LOGO.bmp")
-                image.SetAbsolutePosition(75, 50)
-                ' The logo is stretched to 660 × 70 points regardless of its own proportions.
-                image.ScaleAbsolute(660, 70)
+                image.SetAbsolutePosition(document.LeftMargin, document.PageSize.Height - document.TopMargin - 70)
+                ' The logo is stretched to the printable width and 70 points high regardless of its own proportions.
+                image.ScaleAbsolute(document.PageSize.Width - document.LeftMargin - document.RightMargin, 70)
             Catch
 
                 document.Add(New Paragraph(New Phrase("DORTETIA S.p.A.", carattere2)))
@@ -412,6 +412,7 @@ Public Module PrintFunctions
         Dim RETURN_VALUE As Boolean = False
         Dim nPages As Integer = 1
         Dim cb As PdfContentByte
+        Dim fs As FileStream = Nothing
 
         Try
 
@@ -422,12 +423,14 @@ Public Module PrintFunctions
                 ' FileMode.Create overwrites an earlier report with the same name. If the stream
                 ' cannot be opened, for example because that file is open elsewhere or the name
                 ' holds characters the file system rejects, a fresh temp name is used instead.
-                wri = PdfWriter.GetInstance(doc, New FileStream(PDFFile, FileMode.Create))
+                fs = New FileStream(PDFFile, FileMode.Create)
+                wri = PdfWriter.GetInstance(doc, fs)
             Catch ex As Exception
                 ' GetTempFileName creates an empty .tmp file. Appending .pdf gives a different
                 ' path, and that path is the one written.
                 PDFFile = System.IO.Path.GetTempFileName + ".pdf"
-                wri = PdfWriter.GetInstance(doc, New FileStream(PDFFile, FileMode.Create))
+                fs = New FileStream(PDFFile, FileMode.Create)
+                wri = PdfWriter.GetInstance(doc, fs)
             End Try
             doc.Open()
             cb = wri.DirectContent
@@ -610,7 +613,8 @@ Public Module PrintFunctions
                 ' breaks.
                 If Not trailer Is Nothing AndAlso Not trailer = "" Then
                     y1 = DrawLine(doc, cb, 0, y1)
-                    PrintTrailer(trailer, doc, cb, y1 - 5)
+                    y1 -= 5
+                    PrintTrailer(trailer, doc, cb, y1)
                 End If
 
                 ExperimentalFluid(fluid, y1, doc, cb)
@@ -625,6 +629,7 @@ Public Module PrintFunctions
             RETURN_VALUE = True
 
         Catch ex As Exception
+            If fs IsNot Nothing Then fs.Close()
             ShowMessage(ex.ToString)
         End Try
 
@@ -709,16 +714,19 @@ Public Module PrintFunctions
         Dim RETURN_VALUE As Boolean = False
         Dim nPages As Integer = 1
         Dim cb As PdfContentByte
+        Dim fs As FileStream = Nothing
 
         Try
             Dim doc As New Document
             Dim PDFFile As String = GetTemporaryFileName(client, yourRif, ourRif, ".pdf")
             Dim wri As PdfWriter = Nothing
             Try
-                wri = PdfWriter.GetInstance(doc, New FileStream(PDFFile, FileMode.Create))
+                fs = New FileStream(PDFFile, FileMode.Create)
+                wri = PdfWriter.GetInstance(doc, fs)
             Catch ex As Exception
                 PDFFile = System.IO.Path.GetTempFileName + ".pdf"
-                wri = PdfWriter.GetInstance(doc, New FileStream(PDFFile, FileMode.Create))
+                fs = New FileStream(PDFFile, FileMode.Create)
+                wri = PdfWriter.GetInstance(doc, fs)
             End Try
             doc.Open()
             cb = wri.DirectContent
@@ -863,7 +871,8 @@ Public Module PrintFunctions
 
                 If Not trailer Is Nothing AndAlso Not trailer = "" Then
                     y1 = DrawLine(doc, cb, 0, y1)
-                    PrintTrailer(trailer, doc, cb, y1 - 5)
+                    y1 -= 5
+                    PrintTrailer(trailer, doc, cb, y1)
                 End If
 
                 ExperimentalFluid(fluid, y1, doc, cb)
@@ -877,6 +886,7 @@ Public Module PrintFunctions
             RETURN_VALUE = True
 
         Catch ex As Exception
+            If fs IsNot Nothing Then fs.Close()
             ShowMessage(ex.ToString)
         End Try
 
