@@ -19,6 +19,7 @@ Public Class ctlPrintMonorecResult
     Private DimPrintPanel As Panel = Nothing
     Private LastString As String = ""
     Private rtb As RichTextBox = Nothing
+    Private LabelFonts As New Dictionary(Of FontStyle, Font)
     Dim loadedFormDpi As Boolean = False
 #End Region
 
@@ -234,7 +235,7 @@ Public Class ctlPrintMonorecResult
 
         ' This also drops the buttons, the labels and the text box from the previous render. The
         ' buttons are placed again further down.
-        Me.Controls.Clear()
+        ClearRenderedControls()
 
         'Cancello eventuali istanze della console e dello stampante
         Try
@@ -248,6 +249,7 @@ Public Class ctlPrintMonorecResult
         Catch ex As Exception
         End Try
 
+        If DimPrintPanel IsNot Nothing Then DimPrintPanel.Dispose()
         DimPrintElement = Nothing
         DimPrintPanel = Nothing
 
@@ -306,7 +308,7 @@ Public Class ctlPrintMonorecResult
         picCancel.Top = Me.Height - picCancel.Height - 20
         picPrint.Top = picCancel.Top
 
-        Me.Controls.Clear()
+        ClearRenderedControls()
 
         'Cancello eventuali istanze della console e dello stampante
         Try
@@ -319,6 +321,7 @@ Public Class ctlPrintMonorecResult
         Catch ex As Exception
         End Try
 
+        If DimPrintPanel IsNot Nothing Then DimPrintPanel.Dispose()
         DimPrintElement = Nothing
         DimPrintPanel = Nothing
 
@@ -548,11 +551,23 @@ Public Class ctlPrintMonorecResult
     ''' </summary>
     Private Sub GetLabel(ByVal s As String, ByVal fontStyle As FontStyle, ByVal x As Integer, ByVal y As Integer)
         Dim LabelL As New Label
-        LabelL.Font = New Font(New FontFamily("Verdana"), 8.25, fontStyle)
+        If Not LabelFonts.ContainsKey(fontStyle) Then
+            LabelFonts(fontStyle) = New Font("Verdana", 8.25F, fontStyle)
+        End If
+        LabelL.Font = LabelFonts(fontStyle)
         LabelL.AutoSize = True
         LabelL.Location = New Point(x, y)
         LabelL.Text = s
         Me.Controls.Add(LabelL)
+    End Sub
+
+    Private Sub ClearRenderedControls()
+        Dim old(Me.Controls.Count - 1) As Control
+        Me.Controls.CopyTo(old, 0)
+        Me.Controls.Clear()
+        For Each c As Control In old
+            If c IsNot picCancel AndAlso c IsNot picPrint Then c.Dispose()
+        Next
     End Sub
 
 #End Region
