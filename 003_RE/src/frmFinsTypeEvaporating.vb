@@ -252,7 +252,8 @@ Public Class frmFinsTypeEvaporating
         End If
         ' Restores codes 1-11 onto RadioButton1-11. Checked is set even when the button was
         ' disabled above, so a stored type that no longer fits stays selected and is written back
-        ' on OK. Codes 21-30 are restored only inside the pitch-21 block.
+        ' on OK. Codes 27-30 are also restored here. Codes 21-26 are restored only inside the
+        ' pitch-21 block.
         If frmMain.ALETTE__Evaporator__RE = 1 Then
             RadioButton1.Checked = True
         ElseIf frmMain.ALETTE__Evaporator__RE = 2 Then
@@ -275,6 +276,14 @@ Public Class frmFinsTypeEvaporating
             RadioButton10.Checked = True
         ElseIf frmMain.ALETTE__Evaporator__RE = 11 Then
             RadioButton11.Checked = True
+        ElseIf frmMain.ALETTE__Evaporator__RE = 27 Then
+            radioAP12_2.Checked = True
+        ElseIf frmMain.ALETTE__Evaporator__RE = 28 Then
+            radioAP20.Checked = True
+        ElseIf frmMain.ALETTE__Evaporator__RE = 29 Then
+            radioAL14.Checked = True
+        ElseIf frmMain.ALETTE__Evaporator__RE = 30 Then
+            radioAP15_2.Checked = True
         End If
         chkTurboFin.Checked = frmMain.TurboFin_Evaporator
         chkRippleEdge.Checked = frmMain.RippleEdgeFin_Evaporator
@@ -296,8 +305,7 @@ Public Class frmFinsTypeEvaporating
 
             ' Each step of free pitch drops the thinnest remaining type, and the rest are enabled
             ' only when REcalcAllFinsTypes is set. For example, a free pitch of 6 leaves AL-.18,
-            ' AL-.20, AL-.23 and AL-.25. Above 12 no branch matches, and all six keep their
-            ' default enabled state.
+            ' AL-.20, AL-.23 and AL-.25. Above 12 all six are disabled.
             If frmMain.PASSO_LIBERO__Evaporator__RE <= 3.5 Then
                 RadioButton21.Enabled = regCtl.REcalcAllFinsTypes
                 RadioButton22.Enabled = regCtl.REcalcAllFinsTypes
@@ -340,6 +348,13 @@ Public Class frmFinsTypeEvaporating
                 RadioButton24.Enabled = False
                 RadioButton25.Enabled = False
                 RadioButton26.Enabled = regCtl.REcalcAllFinsTypes
+            Else
+                RadioButton21.Enabled = False
+                RadioButton22.Enabled = False
+                RadioButton23.Enabled = False
+                RadioButton24.Enabled = False
+                RadioButton25.Enabled = False
+                RadioButton26.Enabled = False
             End If
             ' Codes 27-30 map to radioAP12_2, radioAP20, radioAL14 and radioAP15_2. This mapping
             ' must match the one in Button1_Click.
