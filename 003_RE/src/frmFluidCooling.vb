@@ -128,24 +128,25 @@ Public Class frmFluidCooling
             ' previous fluid.
             frmMain.FLUIDO_bis__DUE__RE = 0
         ElseIf RadioButton2.Checked = True Then
+            ' Every property is read first. Code 10, the name and the properties are stored in
+            ' frmMain only after all reads succeed.
+            Dim cal As Double = REInputNumerico(TextBox95.Text, pp, True)
+            If pp = False Then Exit Sub
+            Dim pes As Double = REInputNumerico(TextBox94.Text, pp, True)
+            If pp = False Then Exit Sub
+            Dim visc As Double = REInputNumerico(TextBox93.Text, pp, True)
+            If pp = False Then Exit Sub
+            Dim cond As Double = REInputNumerico(TextBox92.Text, pp, True)
+            If pp = False Then Exit Sub
             frmMain.FLUIDO__DUE__RE = 10
             frmMain.FLUIDO_bis__DUE__RE = 0
-
-            ' Each property is written as soon as it is read. If a later read fails, code 10, the
-            ' name and the earlier properties are already stored in frmMain.
             frmMain.FLUIDO_NOME__DUE__RE = TextBox96.Text
-            frmMain.FLUIDO_CAL_SPEC__DUE__RE = REInputNumerico(TextBox95.Text, pp, True)
-            If pp = False Then Exit Sub
-            frmMain.FLUIDO_PES_SPEC__DUE__RE = REInputNumerico(TextBox94.Text, pp, True)
-            If pp = False Then Exit Sub
-            frmMain.FLUIDO_VISC__DUE__RE = REInputNumerico(TextBox93.Text, pp, True)
-            If pp = False Then Exit Sub
-            frmMain.FLUIDO_COND__DUE__RE = REInputNumerico(TextBox92.Text, pp, True)
-            If pp = False Then Exit Sub
+            frmMain.FLUIDO_CAL_SPEC__DUE__RE = cal
+            frmMain.FLUIDO_PES_SPEC__DUE__RE = pes
+            frmMain.FLUIDO_VISC__DUE__RE = visc
+            frmMain.FLUIDO_COND__DUE__RE = cond
         ElseIf RadioButton3.Checked = True Then
-            ' The code is stored before the range check. An out-of-range entry therefore leaves
-            ' the new code paired with the previous FLUIDO_bis__DUE__RE.
-            frmMain.FLUIDO__DUE__RE = 2
+            ' The code is stored only after the range check, together with the concentration.
             Dim conc As Double = REInputNumerico(TextBox91.Text, pp, True)
             If pp = False Then Exit Sub
             ' Bounds are inclusive, so 10 and 60 pass and 9.9 is rejected. The same 10-60 range
@@ -154,45 +155,46 @@ Public Class frmFluidCooling
                 ShowMessage("Out of Range: 10-60 %")
                 Exit Sub
             End If
+            frmMain.FLUIDO__DUE__RE = 2
             frmMain.FLUIDO_bis__DUE__RE = conc
         ElseIf RadioButton4.Checked = True Then
-            frmMain.FLUIDO__DUE__RE = 3
             Dim conc As Double = REInputNumerico(TextBox90.Text, pp, True)
             If pp = False Then Exit Sub
             If conc < 10 Or conc > 60 Then
                 ShowMessage("Out of Range: 10-60 %")
                 Exit Sub
             End If
+            frmMain.FLUIDO__DUE__RE = 3
             frmMain.FLUIDO_bis__DUE__RE = conc
             If pp = False Then Exit Sub
         ElseIf RadioButton5.Checked = True Then
-            frmMain.FLUIDO__DUE__RE = 4
             Dim conc As Double = REInputNumerico(TextBox139.Text, pp, True)
             If pp = False Then Exit Sub
             If conc < 40 Or conc > 100 Then
                 ShowMessage("Out of Range: 40-100 %")
                 Exit Sub
             End If
+            frmMain.FLUIDO__DUE__RE = 4
             frmMain.FLUIDO_bis__DUE__RE = conc
             If pp = False Then Exit Sub
         ElseIf RadioButton6.Checked = True Then
-            frmMain.FLUIDO__DUE__RE = 5
             Dim conc As Double = REInputNumerico(TextBox140.Text, pp, True)
             If pp = False Then Exit Sub
             If conc < 20 Or conc > 60 Then
                 ShowMessage("Out of Range: 20-60 %")
                 Exit Sub
             End If
+            frmMain.FLUIDO__DUE__RE = 5
             frmMain.FLUIDO_bis__DUE__RE = conc
             If pp = False Then Exit Sub
         ElseIf RadioButton7.Checked = True Then
-            frmMain.FLUIDO__DUE__RE = 6
             Dim conc As Double = REInputNumerico(TextBox141.Text, pp, True)
             If pp = False Then Exit Sub
             If conc < 20 Or conc > 60 Then
                 ShowMessage("Out of Range: 20-60 %")
                 Exit Sub
             End If
+            frmMain.FLUIDO__DUE__RE = 6
             frmMain.FLUIDO_bis__DUE__RE = conc
             If pp = False Then Exit Sub
         ElseIf RadioButton8.Checked = True Then
@@ -207,13 +209,13 @@ Public Class frmFluidCooling
             frmMain.FLUIDO__DUE__RE = 9
             frmMain.FLUIDO_bis__DUE__RE = ComboBox9.SelectedIndex
         ElseIf radioEthanol.Checked = True Then
-            frmMain.FLUIDO__DUE__RE = 11
             Dim conc As Double = REInputNumerico(txtEthanol.Text, pp, True)
             If pp = False Then Exit Sub
             If conc < 10 Or conc > 60 Then
                 ShowMessage("Out of Range: 10-60 %")
                 Exit Sub
             End If
+            frmMain.FLUIDO__DUE__RE = 11
             frmMain.FLUIDO_bis__DUE__RE = conc
             If pp = False Then Exit Sub
         End If
