@@ -44,6 +44,7 @@ Partial Public Class frmMain
         End If
 
         dlg.ShowDialog()
+        dlg.Dispose()
     End Sub
 
 #Region "Dati input/output TRE"
