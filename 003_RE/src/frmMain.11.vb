@@ -97,6 +97,11 @@ Partial Public Class frmMain
         End If
 
         If TextBox245.Text <> "" Then
+            REInputNumerico(TextBox245.Text, Ok, False)
+            If Ok = False Then 'Air OUT
+                ShowMessage("Specify Temp.Out/Capacity/N.Rows", "REcalc", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+                Return False
+            End If
             ' The air must leave colder than it enters: an Air Temp. Out equal to or above Air
             ' Temp. In is rejected. The check runs only when Temp. Out is filled in, because
             ' capacity or N.Rows can replace it.
@@ -271,7 +276,7 @@ Partial Public Class frmMain
                 Dim DigitLenght As Double
                 DigitLenght = REConvertiNumero(_DigitLenght)
 
-                If GEOMETRIA__Condenser__RE = 1 Or GEOMETRIA__Condenser__RE = 2 Or GEOMETRIA__Evaporator__RE = 4 Then
+                If GEOMETRIA__Condenser__RE = 1 Or GEOMETRIA__Condenser__RE = 2 Or GEOMETRIA__Condenser__RE = 4 Then
                     ' Int rounds down, so the length snaps to the largest whole multiple of the
                     ' geometry's step not above the entry, e.g. 1000 with step 35 gives 28 x 35 =
                     ' 980, and with step 40.5 gives 24 x 40.5 = 972. A geometry not listed leaves
