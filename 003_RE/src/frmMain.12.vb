@@ -56,7 +56,7 @@ Partial Public Class frmMain
             TUBI__Condenser__RE = 2
             PASSO__Condenser__RE = 4
             ALETTE__Condenser__RE = 1
-            TurboFin_Evaporator = False
+            TurboFin_Condenser = False
             FLUIDO__Condenser__RE = FLUIDOb__FILE
             COLLETTORE__Condenser__RE = 1
             COLLETTORE_dd_evap__Condenser__RE = 10
