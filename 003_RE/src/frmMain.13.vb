@@ -71,7 +71,7 @@ Partial Public Class frmMain
         With TextBox264
             REInputNumerico(.Text, blnValExit, False)
         End With
-        If blnValExit = False And TextBox259.Text = "" And txtNRows_Condensing.Text = "" Then
+        If blnValExit = False And (TextBox264.Text <> "" Or (TextBox259.Text = "" And txtNRows_Condensing.Text = "")) Then
             ShowMessage("Specify Temp.Out/Capacity/N.Rows", "REcalc", MessageBoxButtons.OK, MessageBoxIcon.Warning)
             Return blnValExit
         End If
@@ -160,6 +160,14 @@ Partial Public Class frmMain
         End If
 
 
+        With TextBox260
+            REInputNumerico(.Text, blnValExit, False)
+        End With
+        If blnValExit = False Then
+            ShowMessage("Specify Subcooling Temp.", "REcalc", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+            Return blnValExit
+        End If
+
         ' This comparison runs whether or not Temp. Out is given.
         If CDbl(TextBox266.Text) >= CDbl(TextBox260.Text) Then
             ShowMessage("Attention! Air Temp. In > Subcooling Temp.   ", "REcalc", MessageBoxButtons.OK, MessageBoxIcon.Warning)
@@ -174,31 +182,35 @@ Partial Public Class frmMain
 #End Region
 
     Private Sub Button114_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button114.Click
-        Dim F As New Form41
-        ' Label1 is translated with its own call besides the form. The text is set before
-        ' ShowDialog opens the dialog modally.
-        TranslateCtl(F)
-        TranslateCtl(F.Label1)
-        F.ShowDialog()
+        Using F As New Form41
+            ' Label1 is translated with its own call besides the form. The text is set before
+            ' ShowDialog opens the dialog modally.
+            TranslateCtl(F)
+            TranslateCtl(F.Label1)
+            F.ShowDialog()
+        End Using
     End Sub
     Private Sub Button115_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button115.Click
-        Dim F As New Form12
-        TranslateCtl(F)
-        TranslateCtl(F.Label1)
-        F.ShowDialog()
+        Using F As New Form12
+            TranslateCtl(F)
+            TranslateCtl(F.Label1)
+            F.ShowDialog()
+        End Using
 
     End Sub
     Private Sub Button116_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button116.Click
-        Dim F As New Form22
-        TranslateCtl(F)
-        TranslateCtl(F.Label1)
-        F.ShowDialog()
+        Using F As New Form22
+            TranslateCtl(F)
+            TranslateCtl(F.Label1)
+            F.ShowDialog()
+        End Using
     End Sub
     Private Sub Button117_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button117.Click
-        Dim F As New Form32
-        TranslateCtl(F)
-        TranslateCtl(F.Label1)
-        F.ShowDialog()
+        Using F As New Form32
+            TranslateCtl(F)
+            TranslateCtl(F.Label1)
+            F.ShowDialog()
+        End Using
     End Sub
 
 End Class
