@@ -102,8 +102,8 @@ Partial Public Class frmMain
         strHeadingExternalGasPressureDrop = "Pressure Drop"
         strHeadingInternalGas = "Internal Fluid:"
         strHeadingInternalGasFlow = "Flow Rate"
-        strHeadingInternalGasVelocity = "Condensing Temp."
-        strHeadingInternalGasTemp = "Hot Gas Temp."
+        strHeadingInternalGasVelocity = "Velocity"
+        strHeadingInternalGasTemp = "Inlet and Outlet Temp."
         strHeadingInternalGasPressureDrop = "Pressure Drop"
         strHeadingSpace = "CAPACITY:"
         strHeadingFatDec = ""
@@ -282,7 +282,7 @@ Partial Public Class frmMain
                 SpecificFluidConductivityText = ListBox4.Items(1640 + lang)
                 SpecificFluidConductivityVal = CDbl(String.Format("{0:F2}", CDbl(FLUID_CONDUCTIVITY__RE))) & " W/m k"
 
-                TextBox191.Text = TextBox191.Text & vbCrLf & vbCrLf & ListBox4.Items(1600 + lang) & vbTab & vbTab & vbTab & FLUID_NAME__RE & vbCrLf & ListBox4.Items(1610 + lang) & vbTab & vbTab & CDbl(String.Format("{0:F0}", CDbl(FLUID_SPEC_HEAD__RE))) & vbTab & "J/kg k" & vbTab & vbTab & ListBox4.Items(1630 + lang) & vbTab & CDbl(String.Format("{0:F2}", CDbl(FLUID_VISCOSITY__RE))) & vbTab & "mPa s" & vbCr & ListBox4.Items(1620 + lang) & vbTab & vbTab & CDbl(String.Format("{0:F0}", CDbl(FLUID_SPEC_WEIGHT__RE))) & vbTab & "kg/m3" & vbTab & vbTab & ListBox4.Items(1640 + lang) & vbTab & CDbl(String.Format("{0:F2}", CDbl(FLUID_CONDUCTIVITY__RE))) & vbTab & "W/m k"
+                TextBox191.Text = TextBox191.Text & vbCrLf & vbCrLf & ListBox4.Items(1600 + lang) & vbTab & vbTab & vbTab & FLUID_NAME__RE & vbCrLf & ListBox4.Items(1610 + lang) & vbTab & vbTab & CDbl(String.Format("{0:F0}", CDbl(FLUID_SPEC_HEAD__RE))) & vbTab & "J/kg k" & vbTab & vbTab & ListBox4.Items(1630 + lang) & vbTab & CDbl(String.Format("{0:F2}", CDbl(FLUID_VISCOSITY__RE))) & vbTab & "mPa s" & vbCrLf & ListBox4.Items(1620 + lang) & vbTab & vbTab & CDbl(String.Format("{0:F0}", CDbl(FLUID_SPEC_WEIGHT__RE))) & vbTab & "kg/m3" & vbTab & vbTab & ListBox4.Items(1640 + lang) & vbTab & CDbl(String.Format("{0:F2}", CDbl(FLUID_CONDUCTIVITY__RE))) & vbTab & "W/m k"
 
             End If
 
@@ -324,7 +324,7 @@ Partial Public Class frmMain
             If FLUIDO__RE <> 1 Then
                 TextBox191.Text = TextBox191.Text & vbCrLf & vbCrLf & "Fluid Name:" & vbTab & vbTab & vbTab & FLUID_NAME__RE &
                     vbCrLf & "    Specific Heat           " & vbTab & vbTab & CDbl(String.Format("{0:F0}", CDbl(FLUID_SPEC_HEAD__RE))) & vbTab & "J/kg k" & vbTab & vbTab & "Viscosity         " & vbTab & CDbl(String.Format("{0:F2}", CDbl(FLUID_VISCOSITY__RE))) & vbTab & "mPa s" &
-                    vbCr & "    Specific Weight         " & vbTab & vbTab & CDbl(String.Format("{0:F0}", CDbl(FLUID_SPEC_WEIGHT__RE))) & vbTab & "kg/m3" & vbTab & vbTab & "Conductivity      " & vbTab & CDbl(String.Format("{0:F2}", CDbl(FLUID_CONDUCTIVITY__RE))) & vbTab & "W/m k"
+                    vbCrLf & "    Specific Weight         " & vbTab & vbTab & CDbl(String.Format("{0:F0}", CDbl(FLUID_SPEC_WEIGHT__RE))) & vbTab & "kg/m3" & vbTab & vbTab & "Conductivity      " & vbTab & CDbl(String.Format("{0:F2}", CDbl(FLUID_CONDUCTIVITY__RE))) & vbTab & "W/m k"
             End If
 
 #End Region
