@@ -244,7 +244,7 @@ Partial Public Class frmMain
             ListBox2.Items.Item(3) = PASSO__Condenser__RE
             ListBox2.Items.Item(4) = PASSO_LIBERO__Condenser__RE
             ListBox2.Items.Item(5) = ALETTE__Condenser__RE
-            ListBox2.Items.Item(6) = TurboFin_Evaporator
+            ListBox2.Items.Item(6) = TurboFin_Condenser
             ListBox2.Items.Item(7) = FLUIDO__Condenser__RE
             ListBox2.Items.Item(9) = COLLETTORE__Condenser__RE
             ListBox2.Items.Item(10) = COLLETTORE_dd_evap__Condenser__RE
