@@ -10,9 +10,10 @@ Partial Public Class frmMain
     ''' partly filled.
     ''' </summary>
     Function Reader_Language__FILE()
+        Dim rdrLanguage As OleDb.OleDbDataReader = Nothing
         Try
             Dim cmdLanguage As New OleDb.OleDbCommand("SELECT * FROM [Language] ORDER BY [Lg_id]", LangDBConnection)
-            Dim rdrLanguage As OleDb.OleDbDataReader = cmdLanguage.ExecuteReader()
+            rdrLanguage = cmdLanguage.ExecuteReader()
 
             ' The first Read is spent on this check, so the Do...Loop While below handles row one
             ' before it reads again. An empty table returns here and adds nothing to ListBox4.
@@ -42,12 +43,14 @@ Partial Public Class frmMain
             rdrLanguage = Nothing
         Catch ex As Exception
 
+        Finally
+            If rdrLanguage IsNot Nothing Then rdrLanguage.Close()
         End Try
     End Function
 
     ''' <summary>
     ''' The settings file is read line by line in a fixed order: language, second language, then
-    ''' three flow values (only when vAircoil is False), then fluid.
+    ''' three flow values (kept only when vAircoil is False), a zero placeholder, then fluid.
     ''' </summary>
     Function Reader_Set__FILE()
         Dim filenum As Integer = FreeFile()
@@ -59,9 +62,12 @@ Partial Public Class frmMain
                 PORTATA2_m3h__FILE = 0
                 PORTATA1_lh__FILE = 0
                 PORTATA1b_lh__FILE = 0
+                LineInput(filenum)
+                LineInput(filenum)
+                LineInput(filenum)
             Else
-                ' These three lines are read only when vAircoil is False. With vAircoil set, the
-                ' next line read goes to FLUIDOb__FILE instead.
+                ' These three lines are kept only when vAircoil is False. With vAircoil set, they
+                ' are read and discarded.
                 PORTATA2_m3h__FILE = CInt(LineInput(filenum))
                 PORTATA1_lh__FILE = CInt(LineInput(filenum))
                 PORTATA1b_lh__FILE = CInt(LineInput(filenum))
@@ -69,6 +75,7 @@ Partial Public Class frmMain
             ' DEFINIZIONE_ARIA__FILE and SCONTO__FILE never come from the file. They are always 2
             ' and 0 after a load.
             DEFINIZIONE_ARIA__FILE = 2
+            LineInput(filenum)
             FLUIDOb__FILE = CInt(LineInput(filenum))
             SCONTO__FILE = 0
 
@@ -366,10 +373,10 @@ Partial Public Class frmMain
         panConfiguration.Size = New Size(10, 10)
         ' reset location
         panelMain.Location = New Point(145, 12)
-        panelBatteriaCondensante.Size = CType(New Point(131, 1), Size)
-        panelBatteriaEvaporante.Size = CType(New Point(145, 1), Size)
-        panelBatteriaRaffreddante.Size = CType(New Point(131, 12), Size)
-        panelBatteriaRiscaldante.Size = CType(New Point(131, 23), Size)
+        panelBatteriaCondensante.Location = New Point(131, 1)
+        panelBatteriaEvaporante.Location = New Point(145, 1)
+        panelBatteriaRaffreddante.Location = New Point(131, 12)
+        panelBatteriaRiscaldante.Location = New Point(131, 23)
         panConfiguration.Location = New Point(175, 12)
         lblWhat.Text = ""
     End Sub
