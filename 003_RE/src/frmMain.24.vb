@@ -215,6 +215,7 @@ Partial Public Class frmMain
 			update.Parameters.AddWithValue("@Lingua", cmbPaese.Text)
 			update.Parameters.AddWithValue("@Stampa", cmbLinguaStampa.Text)
 			Dim dr2 As OleDbDataReader = update.ExecuteReader
+			dr2.Close()
 			dr2 = Nothing
 		Catch ex As Exception
 		End Try
