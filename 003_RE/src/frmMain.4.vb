@@ -28,6 +28,7 @@ Partial Public Class frmMain
     Public Shared FLUIDOb__FILE__PONTE As Integer
 
     Dim vAircoil As Boolean
+    Private activationErrorShown As Boolean
     Public currentTab As TAB
 
     ' coil geometry
@@ -634,9 +635,13 @@ Partial Public Class frmMain
             ' The counter is refreshed after every activation, whether or not anything was saved
             ' or loaded.
             REcounter__FILE = GetDataFileCounter()
+            activationErrorShown = False
 
         Catch ex As Exception
-            MessageBox.Show(ex.ToString)
+            If Not activationErrorShown Then
+                activationErrorShown = True
+                MessageBox.Show(ex.ToString)
+            End If
         End Try
     End Sub
 
