@@ -74,6 +74,7 @@ Partial Public Class frmMain
         ' For example, 770 + 2 gives entry 772.
         Form33.Text = ListBox4.Items(770 + LANGUAGE__FILE)
         Form33.ShowDialog()
+        Form33.Dispose()
     End Sub
 
     'TYPE OF TUBES
@@ -83,6 +84,7 @@ Partial Public Class frmMain
         Dim lng As Integer = LANGUAGE__FILE
         frmTT.Text = ListBox4.Items(780 + lng)
         frmTT.ShowDialog()
+        frmTT.Dispose()
     End Sub
 
     'SPACING FINS
@@ -92,6 +94,7 @@ Partial Public Class frmMain
         Dim lng As Integer = LANGUAGE__FILE
         frmFTC.Text = ListBox4.Items(740 + lng)
         frmFTC.ShowDialog()
+        frmFTC.Dispose()
     End Sub
 
     Private Sub Button58_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button58.Click
@@ -103,6 +106,7 @@ Partial Public Class frmMain
         ' translated when the form appears.
         TranslateCtl(frmFT.INFO)
         frmFT.ShowDialog()
+        frmFT.Dispose()
     End Sub
 
     'FLUID
@@ -125,6 +129,7 @@ Partial Public Class frmMain
         TranslateCtl(frmFH.INFO)
 
         frmFH.ShowDialog()
+        frmFH.Dispose()
     End Sub
 
     Private Sub Button55_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button55.Click
@@ -135,6 +140,7 @@ Partial Public Class frmMain
         TranslateCtl(frmFC.GroupBox1)
         TranslateCtl(frmFC.GroupBox2)
         frmFC.ShowDialog()
+        frmFC.Dispose()
     End Sub
 
     Private Sub Button56_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button56.Click
@@ -148,6 +154,7 @@ Partial Public Class frmMain
         TranslateCtl(frmCT.RadioButton2)
         TranslateCtl(frmCT.RadioButton3)
         frmCT.ShowDialog()
+        frmCT.Dispose()
     End Sub
 
     'NOTES
@@ -181,6 +188,7 @@ Partial Public Class frmMain
             frmNts.lblDehumidificationPerc.Visible = False
         End If
         frmNts.ShowDialog()
+        frmNts.Dispose()
     End Sub
 #End Region
 
