@@ -52,6 +52,9 @@ Partial Public Class frmMain
         ' circuits.
         If Not (txtNRows_Cooling.Text = "") Then If TextBox222.Text = "Same" Or TextBox222.Text = "Opp." Then ShowMessage("Specify N.Circuits or Remove N.Rows", "ZenreVan", MessageBoxButtons.OK, MessageBoxIcon.Exclamation) : NumericQty = False : RECheckMyInputDUE = NumericQty : Exit Function
 
+        If Not (TextBox212.Text = "") Then REInputNumerico(TextBox212.Text, NumericQty, False) : If Not (NumericQty) Then ShowMessage("Specify Temp.Out/Capacity/N.Rows", "ZenreVan", MessageBoxButtons.OK, MessageBoxIcon.Exclamation) : RECheckMyInputDUE = NumericQty : Exit Function
+        If Not (TextBox218.Text = "") Then REInputNumerico(TextBox218.Text, NumericQty, False) : If Not (NumericQty) Then ShowMessage("Specify Fluid Temp.Out/Flow", "ZenreVan", MessageBoxButtons.OK, MessageBoxIcon.Exclamation) : RECheckMyInputDUE = NumericQty : Exit Function
+
         ' These checks run only after the numeric checks above. Because they use <= and >=, equal
         ' temperatures are rejected as well. Air in must be above air out.
         If Not (TextBox212.Text = "") Then If CDbl(TextBox214.Text) <= CDbl(TextBox212.Text) Then ShowMessage("Attention! Air Temp. In < Air Temp. Out", "ZenreVan", MessageBoxButtons.OK, MessageBoxIcon.Exclamation) : NumericQty = False : RECheckMyInputDUE = NumericQty : Exit Function
@@ -326,6 +329,7 @@ Partial Public Class frmMain
         ' offset, so the order of the entries in that list must not change.
         frm.Text = ListBox4.Items(770 + LANGUAGE__FILE)
         frm.ShowDialog()
+        frm.Dispose()
     End Sub
 
     Private Sub Button72_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button72.Click
@@ -363,6 +367,7 @@ Partial Public Class frmMain
             FLUIDO__Evaporator__RE = frm._fluid
             Form1_activated(Nothing, Nothing) 'CALL TO REFRESH LAYERS FROM FREON WINDOWS
         End If
+        frm.Dispose()
     End Sub
 
     Private Sub Button68_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button68.Click
