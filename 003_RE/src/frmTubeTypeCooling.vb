@@ -248,6 +248,7 @@ Public Class frmTubeTypeCooling
             radioAL60.Enabled = False
             If frmMain.TUBI__DUE__RE = 7 Then
                 radioCU40.Enabled = GlobalVars.regCtl.REcalcAllTubesTypes
+                radioCU25.Checked = True
             ElseIf frmMain.TUBI__DUE__RE = 23 Then
                 radioCU23.Checked = True
             ElseIf frmMain.TUBI__DUE__RE = 24 Then
