@@ -299,7 +299,7 @@ Partial Public Class frmMain
                 TextBox191.Text = TextBox191.Text & vbCrLf & vbCrLf & ListBox4.Items(1600 + currentTabB_USED) & vbTab & vbTab & vbTab & FLUID_NAME__DUE__RE &
                 vbCrLf & ListBox4.Items(1610 + currentTabB_USED) & vbTab & vbTab & CDbl(String.Format("{0:F0}", CDbl(FLUID_SPEC_HEAD__DUE__RE))) & vbTab & "J/kg k" &
                 vbTab & vbTab & ListBox4.Items(1630 + currentTabB_USED) & vbTab & CDbl(String.Format("{0:F2}", CDbl(FLUID_VISCOSITY__DUE__RE))) & vbTab & "mPa s" &
-                vbCr & ListBox4.Items(1620 + currentTabB_USED) & vbTab & vbTab & CDbl(String.Format("{0:F0}", CDbl(FLUID_SPEC_WEIGHT__DUE__RE))) & vbTab & "kg/m3" &
+                vbCrLf & ListBox4.Items(1620 + currentTabB_USED) & vbTab & vbTab & CDbl(String.Format("{0:F0}", CDbl(FLUID_SPEC_WEIGHT__DUE__RE))) & vbTab & "kg/m3" &
                 vbTab & vbTab & ListBox4.Items(1640 + currentTabB_USED) & vbTab & CDbl(String.Format("{0:F2}", CDbl(FLUID_CONDUCTIVITY__DUE__RE))) & vbTab & "W/m k"
 
             End If
@@ -331,7 +331,7 @@ Partial Public Class frmMain
                 TextBox191.Text = TextBox191.Text & vbCrLf & vbCrLf & "Fluid Name:" & vbTab & vbTab & vbTab & FLUID_NAME__DUE__RE &
                 vbCrLf & "    Specific Heat           " & vbTab & vbTab & CDbl(String.Format("{0:F0}", CDbl(FLUID_SPEC_HEAD__DUE__RE))) & vbTab & "J/kg k" &
                 vbTab & vbTab & "Viscosity         " & vbTab & CDbl(String.Format("{0:F2}", CDbl(FLUID_VISCOSITY__DUE__RE))) & vbTab & "mPa s" &
-                vbCr & "    Specific Weight         " & vbTab & vbTab & CDbl(String.Format("{0:F0}", CDbl(FLUID_SPEC_WEIGHT__DUE__RE))) & vbTab & "kg/m3" &
+                vbCrLf & "    Specific Weight         " & vbTab & vbTab & CDbl(String.Format("{0:F0}", CDbl(FLUID_SPEC_WEIGHT__DUE__RE))) & vbTab & "kg/m3" &
                 vbTab & vbTab & "Conductivity      " & vbTab & CDbl(String.Format("{0:F2}", CDbl(FLUID_CONDUCTIVITY__DUE__RE))) & vbTab & "W/m k"
             End If
         End If
