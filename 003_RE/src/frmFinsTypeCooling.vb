@@ -290,6 +290,14 @@ Public Class frmFinsTypeCooling
             Me.RadioButton10.Checked = True
         ElseIf frmMain.ALETTE__DUE__RE = 11 Then
             Me.RadioButton11.Checked = True
+        ElseIf frmMain.ALETTE__DUE__RE = 27 Then
+            Me.radioAP12_2.Checked = True
+        ElseIf frmMain.ALETTE__DUE__RE = 28 Then
+            Me.radioAP20.Checked = True
+        ElseIf frmMain.ALETTE__DUE__RE = 29 Then
+            Me.radioAL14.Checked = True
+        ElseIf frmMain.ALETTE__DUE__RE = 30 Then
+            Me.radioAP15_2.Checked = True
         End If
         chkTurboFin.Checked = frmMain.TurboFin_Cooler
         chkRippleEdge.Checked = frmMain.RippleEdgeFin_Cooler
@@ -360,10 +368,17 @@ Public Class frmFinsTypeCooling
                 Me.RadioButton24.Enabled = False
                 Me.RadioButton25.Enabled = False
                 Me.RadioButton26.Enabled = regCtl.ZenreVanAllFinsTypes
+            Else
+                Me.RadioButton21.Enabled = False
+                Me.RadioButton22.Enabled = False
+                Me.RadioButton23.Enabled = False
+                Me.RadioButton24.Enabled = False
+                Me.RadioButton25.Enabled = False
+                Me.RadioButton26.Enabled = False
             End If
 
-            ' Codes 21 to 30 are checked again only in the free pitch case. With any other pitch a
-            ' stored code of 21 or more leaves no button checked from this block.
+            ' Codes 21 to 26 are checked again only in the free pitch case. With any other pitch a
+            ' stored code from 21 to 26 leaves no button checked from this block.
             If frmMain.ALETTE__DUE__RE = 21 Then
                 Me.RadioButton21.Checked = True
             ElseIf frmMain.ALETTE__DUE__RE = 22 Then

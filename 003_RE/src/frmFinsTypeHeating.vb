@@ -271,6 +271,14 @@ Public Class frmFinsTypeHeating
             RadioButton10.Checked = True
         ElseIf frmMain.ALETTE__RE = 11 Then
             RadioButton11.Checked = True
+        ElseIf frmMain.ALETTE__RE = 27 Then
+            radioAP12_2.Checked = True
+        ElseIf frmMain.ALETTE__RE = 28 Then
+            radioAP20.Checked = True
+        ElseIf frmMain.ALETTE__RE = 29 Then
+            radioAL14.Checked = True
+        ElseIf frmMain.ALETTE__RE = 30 Then
+            radioAP15_2.Checked = True
         End If
 
         chkTurboFin.Checked = frmMain.TurboFin_Heater
@@ -336,9 +344,16 @@ Public Class frmFinsTypeHeating
                 RadioButton24.Enabled = False
                 RadioButton25.Enabled = False
                 RadioButton26.Enabled = GlobalVars.regCtl.ZenreVanAllFinsTypes
+            Else
+                RadioButton21.Enabled = False
+                RadioButton22.Enabled = False
+                RadioButton23.Enabled = False
+                RadioButton24.Enabled = False
+                RadioButton25.Enabled = False
+                RadioButton26.Enabled = False
             End If
-            ' Codes 21 to 30 are restored only on this path. With any other PASSO__RE, a stored
-            ' code from 21 to 30 leaves no button checked.
+            ' Codes 21 to 26 are restored only on this path. With any other PASSO__RE, a stored
+            ' code from 21 to 26 leaves no button checked.
             If frmMain.ALETTE__RE = 21 Then
                 RadioButton21.Checked = True
             ElseIf frmMain.ALETTE__RE = 22 Then

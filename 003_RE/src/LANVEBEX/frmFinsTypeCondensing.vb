@@ -312,6 +312,14 @@ Public Class frmFinsTypeCondensing
             RadioButton10.Checked = True
         ElseIf frmMain.ALETTE__Condenser__RE = 11 Then
             RadioButton11.Checked = True
+        ElseIf frmMain.ALETTE__Condenser__RE = 27 Then
+            radioAP12_2.Checked = True
+        ElseIf frmMain.ALETTE__Condenser__RE = 28 Then
+            radioAP20.Checked = True
+        ElseIf frmMain.ALETTE__Condenser__RE = 29 Then
+            radioAL14.Checked = True
+        ElseIf frmMain.ALETTE__Condenser__RE = 30 Then
+            radioAP15_2.Checked = True
         End If
         ' This copies the checkbox states into frmMain at load, before the user acts. Nothing here
         ' sets the checkboxes from frmMain first, so the stored flags take the checkboxes' current
@@ -388,8 +396,8 @@ Public Class frmFinsTypeCondensing
                 RadioButton26.Enabled = False
             End If
 
-            ' Values 21 to 30 are restored only inside this branch. With any other pitch a stored
-            ' 21 to 30 checks no button, and OK then leaves the value unchanged unless the user
+            ' Values 21 to 26 are restored only inside this branch. With any other pitch a stored
+            ' 21 to 26 checks no button, and OK then leaves the value unchanged unless the user
             ' picks one.
             If frmMain.ALETTE__Condenser__RE = 21 Then
                 RadioButton21.Checked = True
