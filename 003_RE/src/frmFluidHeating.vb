@@ -91,31 +91,26 @@ Public Class frmFluidHeating
             frmMain.FLUIDO_bis__RE = 0
         ElseIf RadioButton2.Checked Then
 
-            ' FLUIDO__RE is assigned before the properties are parsed. If a later property fails,
-            ' the main form keeps the new code along with whatever properties were already
-            ' written.
+            ' Every property is parsed first. Code 10, the name and the properties are stored in
+            ' frmMain only after all of them parse.
+            Dim cal As Double = REInputNumerico(TextBox95.Text, flgExit, True)
+            If (flgExit = False) Then Exit Sub
+            Dim pes As Double = REInputNumerico(TextBox94.Text, flgExit, True)
+            If (flgExit = False) Then Exit Sub
+            Dim visc As Double = REInputNumerico(TextBox93.Text, flgExit, True)
+            If (flgExit = False) Then Exit Sub
+            Dim cond As Double = REInputNumerico(TextBox92.Text, flgExit, True)
+            If (flgExit = False) Then Exit Sub
             frmMain.FLUIDO__RE = 10
             frmMain.FLUIDO_bis__RE = 0
             frmMain.FLUIDO_NOME__RE = TextBox96.Text
-            ' The properties are parsed and stored one at a time. A failure on viscosity, for
-            ' example, leaves specific heat and density already updated.
-            frmMain.FLUIDO_CAL_SPEC__RE = REInputNumerico(TextBox95.Text, flgExit, True)
-
-            If (flgExit = False) Then Exit Sub
-            frmMain.FLUIDO_PES_SPEC__RE = REInputNumerico(TextBox94.Text, flgExit, True)
-
-            If (flgExit = False) Then Exit Sub
-            frmMain.FLUIDO_VISC__RE = REInputNumerico(TextBox93.Text, flgExit, True)
-
-            If (flgExit = False) Then Exit Sub
-            frmMain.FLUIDO_COND__RE = REInputNumerico(TextBox92.Text, flgExit, True)
-
-            If (flgExit = False) Then Exit Sub
+            frmMain.FLUIDO_CAL_SPEC__RE = cal
+            frmMain.FLUIDO_PES_SPEC__RE = pes
+            frmMain.FLUIDO_VISC__RE = visc
+            frmMain.FLUIDO_COND__RE = cond
         ElseIf RadioButton3.Checked Then
 
-            ' The type code is stored before the range check. An out-of-range entry returns with
-            ' the new code and the previous FLUIDO_bis__RE.
-            frmMain.FLUIDO__RE = 2
+            ' The type code is stored only after the range check, together with the percentage.
             x = REInputNumerico(TextBox91.Text, flgExit, True)
 
             If (flgExit = False) Then Exit Sub
@@ -126,10 +121,10 @@ Public Class frmFluidHeating
                 Exit Sub
             End If
 
+            frmMain.FLUIDO__RE = 2
             frmMain.FLUIDO_bis__RE = x
         ElseIf RadioButton4.Checked Then
 
-            frmMain.FLUIDO__RE = 3
             x = REInputNumerico(TextBox90.Text, flgExit, True)
 
             If (flgExit = False) Then Exit Sub
@@ -139,12 +134,12 @@ Public Class frmFluidHeating
                 Exit Sub
             End If
 
+            frmMain.FLUIDO__RE = 3
             frmMain.FLUIDO_bis__RE = x
 
             If (flgExit = False) Then Exit Sub
         ElseIf RadioButton5.Checked Then
 
-            frmMain.FLUIDO__RE = 4
             x = REInputNumerico(TextBox139.Text, flgExit, True)
 
             If (flgExit = False) Then Exit Sub
@@ -155,12 +150,12 @@ Public Class frmFluidHeating
                 Exit Sub
             End If
 
+            frmMain.FLUIDO__RE = 4
             frmMain.FLUIDO_bis__RE = x
 
             If (flgExit = False) Then Exit Sub
         ElseIf RadioButton6.Checked Then
 
-            frmMain.FLUIDO__RE = 5
             x = REInputNumerico(TextBox140.Text, flgExit, True)
 
             If (flgExit = False) Then Exit Sub
@@ -170,12 +165,12 @@ Public Class frmFluidHeating
                 Exit Sub
             End If
 
+            frmMain.FLUIDO__RE = 5
             frmMain.FLUIDO_bis__RE = x
 
             If (flgExit = False) Then Exit Sub
         ElseIf RadioButton7.Checked Then
 
-            frmMain.FLUIDO__RE = 6
             x = REInputNumerico(TextBox141.Text, flgExit, True)
 
             If (flgExit = False) Then Exit Sub
@@ -185,6 +180,7 @@ Public Class frmFluidHeating
                 Exit Sub
             End If
 
+            frmMain.FLUIDO__RE = 6
             frmMain.FLUIDO_bis__RE = x
 
             If (flgExit = False) Then Exit Sub
@@ -205,7 +201,6 @@ Public Class frmFluidHeating
         ElseIf radioEthanol.Checked Then
 
             ' Ethanol uses the same 10-60 % bounds as the glycols.
-            frmMain.FLUIDO__RE = 11
             x = REInputNumerico(txtEthanol.Text, flgExit, True)
 
             If (flgExit = False) Then Exit Sub
@@ -215,6 +210,7 @@ Public Class frmFluidHeating
                 Exit Sub
             End If
 
+            frmMain.FLUIDO__RE = 11
             frmMain.FLUIDO_bis__RE = x
 
             If (flgExit = False) Then Exit Sub
