@@ -135,6 +135,12 @@ Partial Public Class frmMain
         End If
 
         If TextBox196.Text <> "" Then
+            REInputNumerico(TextBox196.Text, RE, False)
+            If RE = False Then
+                ShowMessage("Specify Temp.Out/Capacity/N.Rows", "REcalc", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+                RECheckMyInputUNO = RE
+                Exit Function
+            End If
             ' Equal temperatures are rejected too: air must leave strictly warmer than it enters.
             If CDbl(TextBox194.Text) >= CDbl(TextBox196.Text) Then
                 ShowMessage("Attention! Air Temp. In > Air Temp. Out", "REcalc", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
@@ -145,6 +151,12 @@ Partial Public Class frmMain
         End If
 
         If TextBox199.Text <> "" Then
+            REInputNumerico(TextBox199.Text, RE, False)
+            If RE = False Then
+                ShowMessage("Specify Fluid Temp.Out/Flow", "REcalc", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+                RECheckMyInputUNO = RE
+                Exit Function
+            End If
             ' The fluid must enter strictly warmer than it leaves.
             If CDbl(TextBox200.Text) <= CDbl(TextBox199.Text) Then
                 ShowMessage("Attention! Fluid Temp. In < Fluid Temp. Out", "REcalc", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
