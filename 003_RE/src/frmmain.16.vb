@@ -107,8 +107,8 @@ Partial Public Class frmMain
         RRafGasCadutaPRessione = "Pressure Drop"
         aFins0 = "Internal Fluid:"
         aFins1 = "Flow Rate"
-        aFins2 = "Condensing Temp."
-        aFins3 = "Hot Gas Temp."
+        aFins2 = "Velocity"
+        aFins3 = "Inlet and Outlet Temp."
         aFins4 = "Pressure Drop"
         RRafResa = "CAPACITY:"
         RRafFattoreSicurezza = "" ' Safety Factor
