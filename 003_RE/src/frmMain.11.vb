@@ -408,22 +408,26 @@ Partial Public Class frmMain
         ' an offset of 10 or more would land in the next text's block.
         Form140.Text = ListBox4.Items(770 + LANGUAGE__FILE)
         Form140.ShowDialog()
+        Form140.Dispose()
     End Sub
     Private Sub Button88_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button88.Click
         Dim Form13 As New frmTubeTypeCondensing '(Tube Type)
         Form13.Text = ListBox4.Items(780 + LANGUAGE__FILE)
         Form13.ShowDialog()
+        Form13.Dispose()
     End Sub
     Private Sub Button86_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button86.Click
         Dim Form34 As New frmFinsSpacingCondensing '(Fins Spacing)
         Form34.Text = ListBox4.Items(740 + LANGUAGE__FILE)
         Form34.ShowDialog()
+        Form34.Dispose()
     End Sub
     Private Sub Button87_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button87.Click
         Dim Form35 As New frmFinsTypeCondensing '(Fins Type)
         Form35.Text = ListBox4.Items(790 + LANGUAGE__FILE)
         TranslateCtl(Form35.INFO)
         Form35.ShowDialog()
+        Form35.Dispose()
     End Sub
 
     Private Sub Button95_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button95.Click
@@ -444,6 +448,7 @@ Partial Public Class frmMain
         TranslateCtl(Form38.GroupBox1)
         TranslateCtl(Form38.GroupBox2)
         Form38.ShowDialog()
+        Form38.Dispose()
     End Sub
     Private Sub Button85_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button85.Click
         Dim Form39 As New Form39
@@ -455,6 +460,7 @@ Partial Public Class frmMain
         TranslateCtl(Form39.RadioButton2)
         TranslateCtl(Form39.RadioButton3)
         Form39.ShowDialog()
+        Form39.Dispose()
     End Sub
     Private Sub Button80_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button80.Click
 
@@ -488,6 +494,7 @@ Partial Public Class frmMain
         End If
 
         Form40.ShowDialog()
+        Form40.Dispose()
     End Sub
 
     ''' <summary>

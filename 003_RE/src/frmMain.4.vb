@@ -467,6 +467,7 @@ Partial Public Class frmMain
         ' must stay within 0 to 9 to remain inside its block. An index past the list's end throws.
         form.Text = ListBox4.Items(770 + lang)
         form.ShowDialog()
+        form.Dispose()
 
     End Sub
 
@@ -478,6 +479,7 @@ Partial Public Class frmMain
         lang = LANGUAGE__FILE
         FORM_8.Text = ListBox4.Items(780 + lang)
         FORM_8.ShowDialog()
+        FORM_8.Dispose()
 
     End Sub
 
@@ -489,6 +491,7 @@ Partial Public Class frmMain
         lang = LANGUAGE__FILE
         FORM_10.Text = ListBox4.Items(740 + lang)
         FORM_10.ShowDialog()
+        FORM_10.Dispose()
 
     End Sub
 
@@ -502,6 +505,7 @@ Partial Public Class frmMain
         FORM_12.Text = ListBox4.Items(790 + lang)
         TranslateCtl(FORM_12.INFO)
         FORM_12.ShowDialog()
+        FORM_12.Dispose()
 
     End Sub
     Private Sub Button49_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button49.Click
@@ -523,6 +527,7 @@ Partial Public Class frmMain
         FORM_13.Label92.Text = ListBox4.Items(1540 + lang)
         TranslateCtl(FORM_13.INFO)
         FORM_13.ShowDialog()
+        FORM_13.Dispose()
     End Sub
 
     Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
@@ -535,6 +540,7 @@ Partial Public Class frmMain
         TranslateCtl(FORM_3.GroupBox1)
         TranslateCtl(FORM_3.GroupBox2)
         FORM_3.ShowDialog()
+        FORM_3.Dispose()
 
     End Sub
 
@@ -551,6 +557,7 @@ Partial Public Class frmMain
         lang = LANGUAGE__FILE
         FORM_14.Text = ListBox4.Items(750 + lang)
         FORM_14.ShowDialog()
+        FORM_14.Dispose()
     End Sub
     Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button7.Click
         ' Fattori economici
@@ -583,6 +590,7 @@ Partial Public Class frmMain
             FORM_2.lblDehumidificationPerc.Visible = False
         End If
         FORM_2.ShowDialog()
+        FORM_2.Dispose()
 
     End Sub
 

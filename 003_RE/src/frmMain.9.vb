@@ -337,6 +337,7 @@ Partial Public Class frmMain
 
         frm.Text = ListBox4.Items(780 + LANGUAGE__FILE)
         frm.ShowDialog()
+        frm.Dispose()
     End Sub
    
  
@@ -345,6 +346,7 @@ Partial Public Class frmMain
 
         frm.Text = ListBox4.Items(740 + LANGUAGE__FILE)
         frm.ShowDialog()
+        frm.Dispose()
     End Sub
 
     Private Sub Button71_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button71.Click
@@ -353,6 +355,7 @@ Partial Public Class frmMain
         ' Controls are translated before ShowDialog so that the dialog opens already translated.
         TranslateCtl(frm.INFO)
         frm.ShowDialog()
+        frm.Dispose()
     End Sub
 
     Private Sub Button79_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button79.Click
@@ -376,6 +379,7 @@ Partial Public Class frmMain
         TranslateCtl(frm.GroupBox1)
         TranslateCtl(frm.GroupBox2)
         frm.ShowDialog()
+        frm.Dispose()
     End Sub
 
     Private Sub Button69_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button69.Click
@@ -388,6 +392,7 @@ Partial Public Class frmMain
         TranslateCtl(frm.RadioButton2)
         TranslateCtl(frm.RadioButton3)
         frm.ShowDialog()
+        frm.Dispose()
     End Sub
 
 End Class
