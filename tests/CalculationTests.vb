@@ -81,8 +81,16 @@ Public Class CalculationTests
 
   <Fact> Public Sub CoolingWithoutAirInletTemperatureIsRefused()
     Dim f As frmMain = OpenPanel("picRaffreddante_Click", "Button53")
+    Dim tIn As String = Ctl(f, "TextBox214").Text
     Ctl(f, "TextBox214").Text = ""
     Assert.Equal({"Specify Air Temp. In"}, Press(f, "btnCalcCoolingCoil"))
+    Assert.Equal("", Ctl(f, "TextBox230").Text)
+
+    ' An Air Temp. Out that is not a number is refused too, though a capacity is given.
+    Ctl(f, "TextBox214").Text = tIn
+    Ctl(f, "TextBox212").Text = "x"
+    Ctl(f, "TextBox221").Text = "20"
+    Assert.Equal({"Specify Temp.Out/Capacity/N.Rows"}, Press(f, "btnCalcCoolingCoil"))
     Assert.Equal("", Ctl(f, "TextBox230").Text)
     f.Hide()
   End Sub

@@ -136,6 +136,10 @@ Public Class DialogsTests
 
   <Fact> Public Sub FluidChosenInTheDialogIsCalculated()
     Dim f = Panel("Riscaldante")
+    ' A percentage out of range keeps the dialog open and the fluid as it was.
+    Dim fluid As Integer = frmMain.FLUIDO__RE
+    Assert.Contains("Out of Range: 10-60 %", Dialog(f, "Button49", "Button1", "RadioButton3", True, "TextBox91", "70"))
+    Assert.Equal(fluid, frmMain.FLUIDO__RE)
     Assert.Equal("", Dialog(f, "Button49", "Button1", "RadioButton3", True, "TextBox91", "30"))
     Assert.Equal(2, frmMain.FLUIDO__RE)
     Assert.Equal(30.0, frmMain.FLUIDO_bis__RE)

@@ -68,9 +68,21 @@ Public Class FrmMainTests
 
     Dim settings As String = IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData), "Gardetro.txt")
     IO.File.Delete(settings)
-    Assert.Equal({"Exit application?"}, CloseAnswering(f, DialogResult.Yes))
-    Assert.False(f.Visible)
-    Assert.True(IO.File.Exists(settings))
+    Dim fluid As Integer = frmMain.FLUIDOb__FILE__PONTE
+    frmMain.FLUIDOb__FILE__PONTE = 6
+    Try
+      Assert.Equal({"Exit application?"}, CloseAnswering(f, DialogResult.Yes))
+      Assert.False(f.Visible)
+      Assert.True(IO.File.Exists(settings))
+
+      ' The next start reads the fluid back from the settings file.
+      frmMain.FLUIDOb__FILE = 0
+      OpenWindow().Hide()
+      Assert.Equal(6, frmMain.FLUIDOb__FILE)
+    Finally
+      frmMain.FLUIDOb__FILE__PONTE = fluid
+      f.Writer_Set__FILE()
+    End Try
   End Sub
 
   <Fact> Public Sub LiquidTemperatureOfABlendIsLoweredByItsGlide()
