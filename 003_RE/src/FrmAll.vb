@@ -1075,8 +1075,8 @@ Public Class FrmAll
             Dim oAirVelocity As Double
             Dim oAirTin As Double
             Dim oAirHumidityIn As Double
-            Dim oAirAux As Double
             Dim oAirTOut As Double
+            Dim oAirHumidityOut As Double
             Dim oAirPressureDrop As Double
             Dim oSHF As Double
             Dim oCondensedWater As Double
@@ -1169,7 +1169,7 @@ Public Class FrmAll
             ' as results.
             returnValue = REcalcFunctions.DLL(iMode, iGeometry, iTubesType, iFinSpacing, iFreeFinSpacing, iFinType, iFinOption, iTurboFin, iFluid, iFluidConcentration, iHeaderValue1, iHeaderValue2, iCircuitsType, iHeaderSettingType, iMaxAllowFluidPressureDrop, iAMSL, iFoulingFactor, iSafetyFactor, iTotFlowRate, iTotVelocity,
                 iTin, iHumidityIn, iTOut, iTIn_F_Fluid, iTOut_F_Fluid, iTBubble_F_Fluid, iTDewPoint_F_Fluid, iAux_F_Fluid, iMotorFlowRate_F_Fluid, iVelocity_F_Fluid, iCapacity, iLength, iHeight, iNRows, iNCircuits, iHeaderConfiguration, iCalcTime,
-                oAirFlowRate, oAirVelocity, oAirTin, oAirHumidityIn, oAirAux, oAirTOut, oAirPressureDrop, oSHF, oCondensedWater,
+                oAirFlowRate, oAirVelocity, oAirTin, oAirHumidityIn, oAirTOut, oAirHumidityOut, oAirPressureDrop, oSHF, oCondensedWater,
                 oFluidTin, oFluidTOut, oFluidAux1, oFluidAux2, oFluidAux3, oFluidFlowRate, oFluidVelocity, oFluidPressureDrop,
                 oCapacity, oMaxCapacity, oCapacityAux1, oCapacityAux2, oNRows, oNCircuits, oPrimarySurface, oSecondarySurface, oInsideVolume, oWeight, oCapacityAirPressureDrop, oHeader,
                 oAux1, oAux2, oAux3, oAux4, oAux5, oCoilCode, oMessage, TotalHeatLoad,
@@ -1204,9 +1204,9 @@ Public Class FrmAll
             airDataInstance.lblResultTin.Text = ToTwoDigits(oAirTin)
             ' Engine humidity is a fraction; 0.5 shows as 50.00.
             airDataInstance.lblResultHumidityIn.Text = ToTwoDigits(oAirHumidityIn * 100)
-            ' Slot 42 (oAirAux) is the outlet temperature; slot 43 (oAirTOut) the outlet humidity.
-            airDataInstance.lblResultTOut.Text = ToTwoDigits(oAirAux)
-            airDataInstance.lblResultHumidityOut.Text = ToTwoDigits(oAirTOut * 100)
+            ' Slot 42 is the outlet temperature and slot 43 the outlet humidity.
+            airDataInstance.lblResultTOut.Text = ToTwoDigits(oAirTOut)
+            airDataInstance.lblResultHumidityOut.Text = ToTwoDigits(oAirHumidityOut * 100)
             airDataInstance.lblResultPressureDrop.Text = ToTwoDigits(oAirPressureDrop)
 
             ' Only these two coil types show SHF and condensed water. Heating and condensing hide
