@@ -13,16 +13,16 @@ Partial Public Class frmMain
 
         '============CALCOLI=============
 
-        Dim HOTCOLD As String
+        Dim strAirDefinition As String
 
         ' The three air labels are padded to eight characters so the tab-separated columns after
         ' them stay aligned. The labelled sheet trims them.
         If DEFINIZIONE_ARIA__RE = 0 Then
-            HOTCOLD = "Air     "
+            strAirDefinition = "Air     "
         ElseIf DEFINIZIONE_ARIA__RE = 1 Then
-            HOTCOLD = "Air Std."
+            strAirDefinition = "Air Std."
         ElseIf DEFINIZIONE_ARIA__RE = 2 Then
-            HOTCOLD = "Air Std "
+            strAirDefinition = "Air Std "
         End If
 
         ' An empty TextBox210 means no calculation has run yet, so nothing is built or opened.
@@ -186,7 +186,7 @@ Partial Public Class frmMain
             GardetroFinVal3 = ListBox4.Items(1100 + lang).Trim
             GardetroTubeVal4 = CDbl(String.Format("{0:F1}", CDbl(Label242.Text))) & " dm3"
             GardetroFinVal4 = CDbl(String.Format("{0:F1}", CDbl(Label243.Text))) & " kg"
-            GardetroGasVal = HOTCOLD.Trim & " / " & CDbl(String.Format("{0:F2}", CDbl(Label255.Text))) & " kPa"
+            GardetroGasVal = strAirDefinition.Trim & " / " & CDbl(String.Format("{0:F2}", CDbl(Label255.Text))) & " kPa"
             ' m3/s times 3600 gives m3/h, e.g. 1.25 m3/s is 4500 m3/h. CInt rounds to the nearest
             ' whole number.
             GardetroGasFlowVal = CDbl(String.Format("{0:F2}", CDbl(Label84.Text))) & " m3/s = " & vbTab & CInt(CDbl(Label84.Text) * 3600) & " m3/h " & Label85.Text.Trim & " kg/s"
@@ -224,7 +224,7 @@ Partial Public Class frmMain
                    ListBox4.Items(1050 + lang) & vbTab & TextBox202.Text & vbTab & vbTab & ListBox4.Items(1070 + lang) & vbTab & CDbl(String.Format("{0:F1}", CDbl(Label236.Text))) & vbTab & "m2" & vbTab & ListBox4.Items(1090 + lang) & vbTab & CDbl(String.Format("{0:F1}", CDbl(Label242.Text))) & vbTab & "dm3" & vbCrLf &
                    ListBox4.Items(1060 + lang) & vbTab & TextBox208.Text & vbTab & vbTab & ListBox4.Items(1080 + lang) & vbTab & CDbl(String.Format("{0:F2}", CDbl(Label237.Text))) & vbTab & "m2" & vbTab & ListBox4.Items(1100 + lang) & vbTab & CDbl(String.Format("{0:F1}", CDbl(Label243.Text))) & vbTab & "kg" & vbCrLf &
                    vbCrLf &
-                   ListBox4.Items(1110 + lang) & vbTab & HOTCOLD & vbTab & "/" & vbTab & CDbl(String.Format("{0:F2}", CDbl(Label255.Text))) & vbTab & "kPa" & vbCrLf &
+                   ListBox4.Items(1110 + lang) & vbTab & strAirDefinition & vbTab & "/" & vbTab & CDbl(String.Format("{0:F2}", CDbl(Label255.Text))) & vbTab & "kPa" & vbCrLf &
                    ListBox4.Items(1120 + lang) & vbTab & CDbl(String.Format("{0:F2}", CDbl(Label84.Text))) & vbTab & "m3/s  " & vbTab & "=" & vbTab & CInt(CDbl(Label84.Text) * 3600) & vbTab & "m3/h" & vbTab & Label85.Text & vbTab & "kg/s" & vbCrLf &
                    ListBox4.Items(1130 + lang) & vbTab & Label191.Text & vbTab & "m/s" & vbCrLf &
                    ListBox4.Items(1140 + lang) & vbTab & CDbl(String.Format("{0:F1}", CDbl(Label192.Text))) & vbTab & "°C" & vbTab & "−>" & vbTab & CDbl(String.Format("{0:F1}", CDbl(Label194.Text))) & vbTab & "°C" & vbCrLf &
@@ -300,7 +300,7 @@ Partial Public Class frmMain
                 "Tube Material:" & vbTab & TextBox202.Text & vbTab & vbTab & "Ext. Surface:" & vbTab & Label236.Text & vbTab & "m2" & vbTab & "Volume:" & vbTab & Label242.Text & vbTab & "dm3" & vbCrLf & _
                 "Fin  Material:" & vbTab & TextBox208.Text & vbTab & vbTab & "Int. Surface:" & vbTab & Label237.Text & vbTab & _
                     "m2" & vbTab & "Weight:  " & vbTab & Label243.Text & vbTab & "kg" & vbCrLf & vbCrLf & _
-                    "External Gas:" & vbTab & vbTab & vbTab & HOTCOLD & vbTab & "/" & vbTab & Label255.Text & vbTab & "kPa" & vbCrLf & _
+                    "External Gas:" & vbTab & vbTab & vbTab & strAirDefinition & vbTab & "/" & vbTab & Label255.Text & vbTab & "kPa" & vbCrLf & _
                     "    Flow Rate" & vbTab & vbTab & vbTab & CDbl(String.Format("{0:F2}", CDbl(Label84.Text))) & vbTab & "m3/s  " & vbTab & "=" & vbTab & CInt(CDbl(Label84.Text) * 3600) & vbTab & "m3/h" & vbTab & Label85.Text & vbTab & "kg/s" & vbCrLf & _
                     "    Velocity" & vbTab & vbTab & vbTab & Label191.Text & vbTab & "m/s" & vbCrLf & _
                     "    Inlet and Outlet Temp.        " & vbTab & Label192.Text & vbTab & "°C" & vbTab & "−>" & vbTab & Label194.Text & vbTab & "°C" & vbCrLf & _

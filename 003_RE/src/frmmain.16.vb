@@ -8,7 +8,7 @@ Partial Public Class frmMain
     ''' </summary>
     Private Sub Button105_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button105.Click
 
-        Dim aristaff As String
+        Dim strAirDefinition As String
         Dim batteria As String
         Dim raffMaterialeTubi As String
         Dim raffMaterialeAlette As String
@@ -55,31 +55,31 @@ Partial Public Class frmMain
         Dim VRafViscosità As String
         Dim RRafConduttività As String
         Dim VRafConduttività As String
-        Dim aCold0 As String
-        Dim aCold1 As String
-        Dim aCold2 As String
-        Dim aCold3 As String
-        Dim aCold4 As String
-        Dim aFins0 As String
-        Dim aFins1 As String
-        Dim aFins2 As String
-        Dim aFins3 As String
-        Dim aFins4 As String
-        Dim DRILLING As String
-        Dim WIDE As String
-        Dim SIZE As String
-        Dim DIST1 As String
-        Dim DIST2 As String
-        Dim DIST3 As String
+        Dim strHeadingBatteria As String
+        Dim strHeadingTubeMaterial As String
+        Dim strHeadingFinMaterial As String
+        Dim strHeadingExternalGas As String
+        Dim strHeadingExternalGasFlow As String
+        Dim strHeadingInternalGas As String
+        Dim strHeadingInternalGasFlow As String
+        Dim strHeadingInternalGasVelocity As String
+        Dim strHeadingInternalGasTemp As String
+        Dim strHeadingInternalGasPressureDrop As String
+        Dim strHeadingExternalGasVelocity As String
+        Dim strHeadingExternalGasTemp As String
+        Dim strHeadingSHF As String
+        Dim strHeadingExternalGasHumidity As String
+        Dim strHeadingExternalGasWater As String
+        Dim strHeadingCondensedWater As String
         Dim results As DimResult
 
-        ' Only the values 0, 1 and 2 assign aristaff. The trailing spaces pad it to eight
+        ' Only the values 0, 1 and 2 assign strAirDefinition. The trailing spaces pad it to eight
         ' characters for the tab layout, and they are trimmed wherever it goes into a label.
         If DEFINIZIONE_ARIA__DUE__RE = 0 Then
-            aristaff = "Air     " 'AIR
+            strAirDefinition = "Air     " 'AIR
         Else
-            If DEFINIZIONE_ARIA__DUE__RE = 1 Then aristaff = "Air Std." ' AIR_STD
-            If DEFINIZIONE_ARIA__DUE__RE = 2 Then aristaff = "Air Std " ' AIR_STD_ENG
+            If DEFINIZIONE_ARIA__DUE__RE = 1 Then strAirDefinition = "Air Std." ' AIR_STD
+            If DEFINIZIONE_ARIA__DUE__RE = 2 Then strAirDefinition = "Air Std " ' AIR_STD_ENG
         End If
 
         ' TextBox230 stays empty until a calculation has run, so there is nothing to report
@@ -90,26 +90,26 @@ Partial Public Class frmMain
         End If
 
 
-        ' These are the English fallback captions. DIST2, DIST3, SIZE and the optional-row
-        ' captions stay empty here, so those label rows are blank when the language table is
-        ' missing.
-        aCold0 = "Cooling Coil: " & GardetroEstCode() & " "
-        aCold1 = "Tube Material:"
-        aCold2 = "Fin  Material:"
-        aCold3 = "External Gas:"
-        aCold4 = "Flow Rate"
-        DRILLING = "Velocity"
-        WIDE = "Inlet and Outlet Temp."
-        DIST1 = "Inlet and Outlet Rel. Humidity"
-        DIST2 = ""  ' Inlet and Outlet Water Contents
-        DIST3 = ""  ' Condensed Water
-        SIZE = ""   ' Sensible Heat Factor
+        ' These are the English fallback captions. strHeadingExternalGasWater,
+        ' strHeadingCondensedWater, strHeadingSHF and the optional-row captions stay empty here, so
+        ' those label rows are blank when the language table is missing.
+        strHeadingBatteria = "Cooling Coil: " & GardetroEstCode() & " "
+        strHeadingTubeMaterial = "Tube Material:"
+        strHeadingFinMaterial = "Fin  Material:"
+        strHeadingExternalGas = "External Gas:"
+        strHeadingExternalGasFlow = "Flow Rate"
+        strHeadingExternalGasVelocity = "Velocity"
+        strHeadingExternalGasTemp = "Inlet and Outlet Temp."
+        strHeadingExternalGasHumidity = "Inlet and Outlet Rel. Humidity"
+        strHeadingExternalGasWater = ""  ' Inlet and Outlet Water Contents
+        strHeadingCondensedWater = ""  ' Condensed Water
+        strHeadingSHF = ""   ' Sensible Heat Factor
         RRafGasCadutaPRessione = "Pressure Drop"
-        aFins0 = "Internal Fluid:"
-        aFins1 = "Flow Rate"
-        aFins2 = "Velocity"
-        aFins3 = "Inlet and Outlet Temp."
-        aFins4 = "Pressure Drop"
+        strHeadingInternalGas = "Internal Fluid:"
+        strHeadingInternalGasFlow = "Flow Rate"
+        strHeadingInternalGasVelocity = "Velocity"
+        strHeadingInternalGasTemp = "Inlet and Outlet Temp."
+        strHeadingInternalGasPressureDrop = "Pressure Drop"
         RRafResa = "CAPACITY:"
         RRafFattoreSicurezza = "" ' Safety Factor
         RRafFattoreFouling = "" ' Fouling Factor
@@ -166,26 +166,26 @@ Partial Public Class frmMain
         ' the whole English branch below is used instead.
         If ListBox4.Items(1020 + currentTabB_USED) <> "" Then
 
-            aCold0 = ListBox4.Items(1020 + currentTabB_USED) '"Cooling Coil"
-            aCold1 = ListBox4.Items(1050 + currentTabB_USED) '"Tube Material"
-            aCold2 = ListBox4.Items(1060 + currentTabB_USED) '"Fin Material"
-            aCold3 = ListBox4.Items(1110 + currentTabB_USED) '"External Gas"
-            aCold4 = ListBox4.Items(1120 + currentTabB_USED) '"Flow Rate"
-            DRILLING = ListBox4.Items(1130 + currentTabB_USED) '"Velocity"
-            WIDE = ListBox4.Items(1140 + currentTabB_USED) '"Inlet and Outlet Temp."
-            DIST1 = ListBox4.Items(1150 + currentTabB_USED) '"Inlet and Outlet Rel. Humidity"
-            DIST2 = ListBox4.Items(1160 + currentTabB_USED) '"Inlet and Outlet Water Contents"
-            DIST3 = ListBox4.Items(1170 + currentTabB_USED) '"Condensed Water"
-            SIZE = ListBox4.Items(1180 + currentTabB_USED) '"Sensible Heat Factor"
+            strHeadingBatteria = ListBox4.Items(1020 + currentTabB_USED) '"Cooling Coil"
+            strHeadingTubeMaterial = ListBox4.Items(1050 + currentTabB_USED) '"Tube Material"
+            strHeadingFinMaterial = ListBox4.Items(1060 + currentTabB_USED) '"Fin Material"
+            strHeadingExternalGas = ListBox4.Items(1110 + currentTabB_USED) '"External Gas"
+            strHeadingExternalGasFlow = ListBox4.Items(1120 + currentTabB_USED) '"Flow Rate"
+            strHeadingExternalGasVelocity = ListBox4.Items(1130 + currentTabB_USED) '"Velocity"
+            strHeadingExternalGasTemp = ListBox4.Items(1140 + currentTabB_USED) '"Inlet and Outlet Temp."
+            strHeadingExternalGasHumidity = ListBox4.Items(1150 + currentTabB_USED) '"Inlet and Outlet Rel. Humidity"
+            strHeadingExternalGasWater = ListBox4.Items(1160 + currentTabB_USED) '"Inlet and Outlet Water Contents"
+            strHeadingCondensedWater = ListBox4.Items(1170 + currentTabB_USED) '"Condensed Water"
+            strHeadingSHF = ListBox4.Items(1180 + currentTabB_USED) '"Sensible Heat Factor"
             RRafGasCadutaPRessione = ListBox4.Items(1190 + currentTabB_USED) '"Pressure drop"
-            aFins0 = ListBox4.Items(1210 + currentTabB_USED) '"Internal Fluid"
+            strHeadingInternalGas = ListBox4.Items(1210 + currentTabB_USED) '"Internal Fluid"
             ' The internal-fluid rows reuse the air-row keys 1120, 1130, 1140 and 1190. Their
             ' wording therefore matches the air rows, not the English "Condensing Temp." and
             ' "Hot Gas Temp." captions.
-            aFins1 = ListBox4.Items(1120 + currentTabB_USED) '"Flow Rate"
-            aFins2 = ListBox4.Items(1130 + currentTabB_USED)
-            aFins3 = ListBox4.Items(1140 + currentTabB_USED)
-            aFins4 = ListBox4.Items(1190 + currentTabB_USED) '"Pressure Drop"
+            strHeadingInternalGasFlow = ListBox4.Items(1120 + currentTabB_USED) '"Flow Rate"
+            strHeadingInternalGasVelocity = ListBox4.Items(1130 + currentTabB_USED)
+            strHeadingInternalGasTemp = ListBox4.Items(1140 + currentTabB_USED)
+            strHeadingInternalGasPressureDrop = ListBox4.Items(1190 + currentTabB_USED) '"Pressure Drop"
             RRafResa = ListBox4.Items(1310 + currentTabB_USED) '"CAPACITY:"
             raffMaterialeTubi = TextBox225.Text.Trim()
             raffMaterialeAlette = TextBox223.Text.Trim
@@ -205,7 +205,7 @@ Partial Public Class frmMain
             RRafGasVelocità2 = CDbl(String.Format("{0:F1}", CDbl(Label332.Text))) & " kg"
             ' Despite its name, VRafFluidoInterno holds the external air type and its pressure
             ' in kPa.
-            VRafFluidoInterno = aristaff.Trim() & " / " & CDbl(String.Format("{0:F2}", CDbl(Label349.Text))) & " kPa"
+            VRafFluidoInterno = strAirDefinition.Trim() & " / " & CDbl(String.Format("{0:F2}", CDbl(Label349.Text))) & " kPa"
             ' The m3/h figure uses the unrounded label value, not the F2 text. For 1.2345 m3/s
             ' this gives "1.23 m3/s = 4444 m3/h", not the 4428 m3/h that 1.23 would give. CInt
             ' rounds halves to even.
@@ -245,7 +245,7 @@ Partial Public Class frmMain
             TextBox191.Text = RRafGasPortata & vbTab & TextBox230.Text & vbCrLf & vbCrLf &
                 ListBox4.Items(1050 + currentTabB_USED) & vbTab & TextBox225.Text & vbTab & vbTab & ListBox4.Items(1070 + currentTabB_USED) & vbTab & CDbl(String.Format("{0:F1}", CDbl(Label336.Text))) & vbTab & "m2" & vbTab & ListBox4.Items(1090 + currentTabB_USED) & vbTab & CDbl(String.Format("{0:F1}", CDbl(Label330.Text))) & vbTab & "dm3" & vbCrLf &
                 ListBox4.Items(1060 + currentTabB_USED) & vbTab & TextBox223.Text & vbTab & vbTab & ListBox4.Items(1080 + currentTabB_USED) & vbTab & Label337.Text & vbTab & "m2" & vbTab & ListBox4.Items(1100 + currentTabB_USED) & vbTab & CDbl(String.Format("{0:F1}", CDbl(Label332.Text))) & vbTab & "kg" & vbCrLf & vbCrLf &
-                ListBox4.Items(1110 + currentTabB_USED) & vbTab & aristaff & vbTab & "/" & vbTab & CDbl(String.Format("{0:F2}", CDbl(Label349.Text))) & vbTab & "kPa" & vbCrLf &
+                ListBox4.Items(1110 + currentTabB_USED) & vbTab & strAirDefinition & vbTab & "/" & vbTab & CDbl(String.Format("{0:F2}", CDbl(Label349.Text))) & vbTab & "kPa" & vbCrLf &
                 ListBox4.Items(1120 + currentTabB_USED) & vbTab & CDbl(String.Format("{0:F2}", CDbl(Label521.Text))) & vbTab & "m3/s  " & vbTab & "=" & vbTab & CInt(Label521.Text * 3600) & vbTab & "m3/h" & vbTab & Label522.Text & vbTab & "kg/s" & vbCrLf &
                 ListBox4.Items(1130 + currentTabB_USED) & vbTab & Label271.Text & vbTab & "m/s" & vbCrLf &
                 ListBox4.Items(1140 + currentTabB_USED) & vbTab & CDbl(String.Format("{0:F1}", CDbl(Label270.Text))) & vbTab & "°C" & vbTab & "−>" & vbTab & CDbl(String.Format("{0:F1}", CDbl(Label268.Text))) & vbTab & "°C" & vbCrLf &
@@ -309,7 +309,7 @@ Partial Public Class frmMain
             TextBox191.Text = "Cooling Coil: " & GardetroEstCode() & "     " & vbTab & TextBox230.Text &
                 vbCrLf & vbCrLf & "Tube Material:" & vbTab & TextBox225.Text & vbTab & vbTab & "Ext. Surface:" & vbTab & Label336.Text & vbTab & "m2" & vbTab & "Volume:" & vbTab & Label330.Text & vbTab & "dm3" &
                 vbCrLf & "Fin  Material:" & vbTab & TextBox223.Text & vbTab & vbTab & "Int. Surface:" & vbTab & Label337.Text & vbTab & "m2" & vbTab & "Weight:  " & vbTab & Label332.Text & vbTab & "kg" &
-                vbCrLf & vbCrLf & "External Gas:" & vbTab & vbTab & vbTab & aristaff & vbTab & "/" & vbTab & Label349.Text & vbTab & "kPa" &
+                vbCrLf & vbCrLf & "External Gas:" & vbTab & vbTab & vbTab & strAirDefinition & vbTab & "/" & vbTab & Label349.Text & vbTab & "kPa" &
                 vbCrLf & "    Flow Rate" & vbTab & vbTab & vbTab & CDbl(String.Format("{0:F2}", CDbl(Label521.Text))) & vbTab & "m3/s  " & vbTab & "=" & vbTab & CInt(Label521.Text * 3600) & vbTab & "m3/h" & vbTab & Label522.Text & vbTab & "kg/s" &
                 vbCrLf & "    Velocity" & vbTab & vbTab & vbTab & Label271.Text & vbTab & "m/s" &
                 vbCrLf & "    Inlet and Outlet Temp.        " & vbTab & Label270.Text & vbTab & "°C" & vbTab & "−>" & vbTab & Label268.Text & vbTab & "°C" &
@@ -377,20 +377,20 @@ Partial Public Class frmMain
 
 
             ' Trim removes the padding that the tab layout needed.
-            results.lblBatteria.Text = aCold0.Trim
-            results.lblMaterialeTubi.Text = aCold1.Trim
-            results.lblMaterialeAlette.Text = aCold2.Trim
-            results.lblRafGas.Text = aCold3.Trim
-            results.lblRafGasPortata.Text = aCold4.Trim
-            results.lblRafGasVelocità.Text = DRILLING.Trim
-            results.lblRafGasTemp.Text = WIDE.Trim
-            results.lblRafGasUmidità.Text = DIST1.Trim
+            results.lblBatteria.Text = strHeadingBatteria.Trim
+            results.lblMaterialeTubi.Text = strHeadingTubeMaterial.Trim
+            results.lblMaterialeAlette.Text = strHeadingFinMaterial.Trim
+            results.lblRafGas.Text = strHeadingExternalGas.Trim
+            results.lblRafGasPortata.Text = strHeadingExternalGasFlow.Trim
+            results.lblRafGasVelocità.Text = strHeadingExternalGasVelocity.Trim
+            results.lblRafGasTemp.Text = strHeadingExternalGasTemp.Trim
+            results.lblRafGasUmidità.Text = strHeadingExternalGasHumidity.Trim
             results.lblRafGasCadutaPressione.Text = RRafGasCadutaPRessione.Trim
-            results.lblRafFluidoInterno.Text = aFins0.Trim
-            results.lblRafFluidoInternoPortata.Text = aFins1.Trim
-            results.lblRafFluidoInternoVelocità.Text = aFins2.Trim
-            results.lblRafFluidoInternoTemp.Text = aFins3.Trim
-            results.lblRafFluidoInternoCadutaPRessione.Text = aFins4.Trim
+            results.lblRafFluidoInterno.Text = strHeadingInternalGas.Trim
+            results.lblRafFluidoInternoPortata.Text = strHeadingInternalGasFlow.Trim
+            results.lblRafFluidoInternoVelocità.Text = strHeadingInternalGasVelocity.Trim
+            results.lblRafFluidoInternoTemp.Text = strHeadingInternalGasTemp.Trim
+            results.lblRafFluidoInternoCadutaPRessione.Text = strHeadingInternalGasPressureDrop.Trim
             results.lblRafResa.Text = RRafResa.Trim
             results.lblRafFattoreSicurezza.Text = RRafFattoreSicurezza.Trim
             results.lblRafFattoreFouling.Text = RRafFattoreFouling.Trim
@@ -420,12 +420,12 @@ Partial Public Class frmMain
             results.lblRafGasUmiditàVal.Text = RRafFluidoInternoVelocità2.Trim
             results.lblRafGasCadutaPressioneVal.Text = VRafFluidoInternoVelocità.Trim
             results.lblRafGasTempVal.Text = RRafFluidoInternoVelocità1.Trim
-            results.lblRafGasAcqua.Text = DIST2.Trim()
+            results.lblRafGasAcqua.Text = strHeadingExternalGasWater.Trim()
             results.lblRafGasAcquaVal.Text = VRafFluidoInternoVelocità1
-            results.lblRafGasAcquaCondensata.Text = DIST3.Trim()
+            results.lblRafGasAcquaCondensata.Text = strHeadingCondensedWater.Trim()
             results.lblRafGasAcquaCondensataVal.Text = VRafFluidoInternoVelocità2
 
-            results.lblRafGasSHF.Text = SIZE.Trim()
+            results.lblRafGasSHF.Text = strHeadingSHF.Trim()
             results.lblRafGasSHFVal.Text = VRafFluidoInternoVelocità3
             ' The sensible heat factor in Label355 splits the total capacity. With Qt = 10 kW
             ' and SHF = 0.8, the sensible part is 8 kW and the latent part is 2 kW, shown as "
