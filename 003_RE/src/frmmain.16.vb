@@ -12,31 +12,31 @@ Partial Public Class frmMain
         Dim batteria As String
         Dim raffMaterialeTubi As String
         Dim raffMaterialeAlette As String
-        Dim RRafGasPortata As String
-        Dim RRafGasPortata1 As String
-        Dim RRafGasPortata2 As String
-        Dim RRafGasVelocità1 As String
-        Dim RRafGasVelocità2 As String
+        Dim RRafBatteriaTesto As String
+        Dim raffTubi1 As String
+        Dim raffAlette1 As String
+        Dim raffTubi4 As String
+        Dim raffAlette4 As String
         Dim RRafGasCadutaPRessione As String
-        Dim VRafFluidoInterno As String
-        Dim RRafFluidoInternoPortata As String
-        Dim RRafFluidoInternoPortata1 As String
-        Dim RRafFluidoInternoPortata2 As String
-        Dim RRafFluidoInternoPortata3 As String
-        Dim RRafFluidoInternoPortata4 As String
-        Dim VRafFluidoInternoPortata As String
-        Dim VRafFluidoInternoPortata1 As String
-        Dim RRafFluidoInternoVelocità1 As String
-        Dim RRafFluidoInternoVelocità2 As String
-        Dim VRafFluidoInternoVelocità As String
-        Dim VRafFluidoInternoVelocità1 As String
-        Dim VRafFluidoInternoVelocità2 As String
-        Dim VRafFluidoInternoVelocità3 As String
+        Dim VRafGas As String
+        Dim VRafGasPortata As String
+        Dim raffTubi2 As String
+        Dim raffAlette2 As String
+        Dim raffTubi3 As String
+        Dim raffAlette3 As String
+        Dim VRafGasVelocità As String
+        Dim VRafGasCadutaPressioneTesto As String
+        Dim VRafGasTemp As String
+        Dim VRafGasUmidità As String
+        Dim VRafGasCadutaPressione As String
+        Dim VRafGasAcqua As String
+        Dim VRafGasAcquaCondensata As String
+        Dim VRafGasSHF As String
         Dim VRafFluidoInternoTemp As String
-        Dim VRafFluidoInternoPerdita As String
-        Dim UMRafFluidoInternoCadutaPRessione As String
-        Dim RRafFluidoInternoCadutaPRessione As String
-        Dim VRafFluidoInternoCadutaPRessione As String
+        Dim VRafFluidoInternoCadutaPressione As String
+        Dim VRafFluidoInterno As String
+        Dim VRafFluidoInternoPortata As String
+        Dim VRafFluidoInternoVelocità As String
         Dim RRafResa As String
         Dim VRafResa As String
         Dim RRafFattoreSicurezza As String
@@ -125,28 +125,28 @@ Partial Public Class frmMain
         batteria = TextBox230.Text
         raffMaterialeTubi = ""
         raffMaterialeAlette = ""
-        RRafGasPortata1 = ""
-        RRafFluidoInternoPortata1 = ""
-        RRafFluidoInternoPortata3 = ""
-        RRafGasPortata2 = ""
-        RRafFluidoInternoPortata2 = ""
-        RRafFluidoInternoPortata4 = ""
-        RRafGasVelocità1 = ""
-        RRafGasVelocità2 = ""
+        raffTubi1 = ""
+        raffTubi2 = ""
+        raffTubi3 = ""
+        raffAlette1 = ""
+        raffAlette2 = ""
+        raffAlette3 = ""
+        raffTubi4 = ""
+        raffAlette4 = ""
+        VRafGas = ""
+        VRafGasPortata = ""
+        VRafGasVelocità = ""
+        VRafGasTemp = ""
+        VRafGasUmidità = ""
+        VRafGasAcqua = ""
+        VRafGasAcquaCondensata = ""
+        VRafGasSHF = ""
+        VRafGasCadutaPressione = ""
         VRafFluidoInterno = ""
-        RRafFluidoInternoPortata = ""
         VRafFluidoInternoPortata = ""
-        RRafFluidoInternoVelocità1 = ""
-        RRafFluidoInternoVelocità2 = ""
-        VRafFluidoInternoVelocità1 = ""
-        VRafFluidoInternoVelocità2 = ""
-        VRafFluidoInternoVelocità3 = ""
         VRafFluidoInternoVelocità = ""
-        UMRafFluidoInternoCadutaPRessione = ""
-        RRafFluidoInternoCadutaPRessione = ""
-        VRafFluidoInternoCadutaPRessione = ""
         VRafFluidoInternoTemp = ""
-        VRafFluidoInternoPerdita = ""
+        VRafFluidoInternoCadutaPressione = ""
         VRafResa = ""
         VRafFattoreSicurezza = ""
         VRafFattoreFouling = ""
@@ -192,57 +192,55 @@ Partial Public Class frmMain
             ' Keys 1070 and 1080 fill the spots where the English layout prints "Ext.
             ' Surface:" and "Int. Surface:". Keys 1090 and 1100 fill the "Volume:" and
             ' "Weight:" spots.
-            RRafGasPortata1 = ListBox4.Items(1070 + currentTabB_USED).Trim()
-            RRafGasPortata2 = ListBox4.Items(1080 + currentTabB_USED).Trim()
+            raffTubi1 = ListBox4.Items(1070 + currentTabB_USED).Trim()
+            raffAlette1 = ListBox4.Items(1080 + currentTabB_USED).Trim()
             ' Rounding through F1 and then back through CDbl drops trailing zeros. "12.04"
             ' becomes "12.0" and prints as "12 m2", while "12.46" prints as "12.5 m2". Both
             ' steps use the current culture, so the decimal separator stays consistent.
-            RRafFluidoInternoPortata1 = CDbl(String.Format("{0:F1}", CDbl(Label336.Text))) & " m2"
-            RRafFluidoInternoPortata2 = Label337.Text & " m2"
-            RRafFluidoInternoPortata3 = ListBox4.Items(1090 + currentTabB_USED).Trim()
-            RRafFluidoInternoPortata4 = ListBox4.Items(1100 + currentTabB_USED).Trim()
-            RRafGasVelocità1 = CDbl(String.Format("{0:F1}", CDbl(Label330.Text))) & " dm3"
-            RRafGasVelocità2 = CDbl(String.Format("{0:F1}", CDbl(Label332.Text))) & " kg"
-            ' Despite its name, VRafFluidoInterno holds the external air type and its pressure
-            ' in kPa.
-            VRafFluidoInterno = strAirDefinition.Trim() & " / " & CDbl(String.Format("{0:F2}", CDbl(Label349.Text))) & " kPa"
+            raffTubi2 = CDbl(String.Format("{0:F1}", CDbl(Label336.Text))) & " m2"
+            raffAlette2 = Label337.Text & " m2"
+            raffTubi3 = ListBox4.Items(1090 + currentTabB_USED).Trim()
+            raffAlette3 = ListBox4.Items(1100 + currentTabB_USED).Trim()
+            raffTubi4 = CDbl(String.Format("{0:F1}", CDbl(Label330.Text))) & " dm3"
+            raffAlette4 = CDbl(String.Format("{0:F1}", CDbl(Label332.Text))) & " kg"
+            ' VRafGas holds the external air type and its pressure in kPa.
+            VRafGas = strAirDefinition.Trim() & " / " & CDbl(String.Format("{0:F2}", CDbl(Label349.Text))) & " kPa"
             ' The m3/h figure uses the unrounded label value, not the F2 text. For 1.2345 m3/s
             ' this gives "1.23 m3/s = 4444 m3/h", not the 4428 m3/h that 1.23 would give. CInt
             ' rounds halves to even.
-            RRafFluidoInternoPortata = CDbl(String.Format("{0:F2}", CDbl(Label521.Text))) & " m3/s = " & vbTab & CInt(Label521.Text * 3600) & " m3/h " & Label522.Text.Trim() & " kg/s"
-            VRafFluidoInternoPortata = Label271.Text.Trim() & " m/s"
-            RRafFluidoInternoVelocità1 = CDbl(String.Format("{0:F1}", CDbl(Label270.Text))) & " °C −> " & CDbl(String.Format("{0:F1}", CDbl(Label268.Text))) & " °C"
-            RRafFluidoInternoVelocità2 = CDbl(String.Format("{0:F1}", CDbl(Label269.Text))) & " % −> " & CDbl(String.Format("{0:F1}", CDbl(Label267.Text))) & " %"
-            VRafFluidoInternoVelocità1 = Label525.Text.Trim() & " g/kg −> " & Label526.Text.Trim() & " g/kg"
-            VRafFluidoInternoVelocità2 = Label354.Text.Trim() & " g/s"
-            VRafFluidoInternoVelocità3 = Label355.Text.Trim
+            VRafGasPortata = CDbl(String.Format("{0:F2}", CDbl(Label521.Text))) & " m3/s = " & vbTab & CInt(Label521.Text * 3600) & " m3/h " & Label522.Text.Trim() & " kg/s"
+            VRafGasVelocità = Label271.Text.Trim() & " m/s"
+            VRafGasTemp = CDbl(String.Format("{0:F1}", CDbl(Label270.Text))) & " °C −> " & CDbl(String.Format("{0:F1}", CDbl(Label268.Text))) & " °C"
+            VRafGasUmidità = CDbl(String.Format("{0:F1}", CDbl(Label269.Text))) & " % −> " & CDbl(String.Format("{0:F1}", CDbl(Label267.Text))) & " %"
+            VRafGasAcqua = Label525.Text.Trim() & " g/kg −> " & Label526.Text.Trim() & " g/kg"
+            VRafGasAcquaCondensata = Label354.Text.Trim() & " g/s"
+            VRafGasSHF = Label355.Text.Trim
             ' This is the label form of the air pressure drop, with a space before "Pa". The
             ' same value is built again further down with a tab, for the plain-text layout.
-            VRafFluidoInternoVelocità = CDbl(String.Format("{0:F0}", CDbl(lblRaffreddanteAriaPerditaDiCarico.Text))) & " Pa"
-            HandleDryData(VRafFluidoInternoVelocità, lblRaffreddanteAriaPerditaDiCarico_Dry.Text)
-            UMRafFluidoInternoCadutaPRessione = TextBox220.Text.Trim
+            VRafGasCadutaPressione = CDbl(String.Format("{0:F0}", CDbl(lblRaffreddanteAriaPerditaDiCarico.Text))) & " Pa"
+            HandleDryData(VRafGasCadutaPressione, lblRaffreddanteAriaPerditaDiCarico_Dry.Text)
+            VRafFluidoInterno = TextBox220.Text.Trim
             ' l/s times 3600 gives l/h. For example, 0.25 l/s is 900 l/h, again computed from
             ' the unrounded label text.
-            RRafFluidoInternoCadutaPRessione = GetFormatForTwoSignificantDigits(Label523.Text) & " l/s = " & CInt(Label523.Text * 3600) & " l/h " & GetFormatForTwoSignificantDigits(Label524.Text.Trim()) & " kg/s"
-            VRafFluidoInternoCadutaPRessione = Label288.Text.Trim() & " m/s"
+            VRafFluidoInternoPortata = GetFormatForTwoSignificantDigits(Label523.Text) & " l/s = " & CInt(Label523.Text * 3600) & " l/h " & GetFormatForTwoSignificantDigits(Label524.Text.Trim()) & " kg/s"
+            VRafFluidoInternoVelocità = Label288.Text.Trim() & " m/s"
             VRafFluidoInternoTemp = CDbl(String.Format("{0:F1}", CDbl(Label291.Text))) & " °C −> " & CDbl(String.Format("{0:F1}", CDbl(Label290.Text))) & " °C"
-            VRafFluidoInternoPerdita = CDbl(String.Format("{0:F1}", CDbl(Label287.Text))) & " kPa"
+            VRafFluidoInternoCadutaPressione = CDbl(String.Format("{0:F1}", CDbl(Label287.Text))) & " kPa"
             ' Key 1350 takes the place of the "CounterFlow Calculation" text that the English
             ' branch writes after kW.
             VRafResa = Label304.Text & " kW " & ListBox4.Items(1350 + currentTabB_USED)
             ' This tab-separated copy is the one embedded in TextBox191. The label copy was
             ' built separately above.
-            VRafFluidoInternoPortata1 = CDbl(String.Format("{0:F0}", CDbl(lblRaffreddanteAriaPerditaDiCarico.Text))) & vbTab & "Pa"
-            HandleDryData(VRafFluidoInternoPortata1, lblRaffreddanteAriaPerditaDiCarico_Dry.Text)
+            VRafGasCadutaPressioneTesto = CDbl(String.Format("{0:F0}", CDbl(lblRaffreddanteAriaPerditaDiCarico.Text))) & vbTab & "Pa"
+            HandleDryData(VRafGasCadutaPressioneTesto, lblRaffreddanteAriaPerditaDiCarico_Dry.Text)
 
-            ' RRafGasPortata only carries the "Cooling Coil" caption that heads the plain-text
-            ' report.
-            RRafGasPortata = ListBox4.Items(1020 + currentTabB_USED)
+            ' RRafBatteriaTesto carries the "Cooling Coil" caption that heads the plain-text report.
+            RRafBatteriaTesto = ListBox4.Items(1020 + currentTabB_USED)
 
 
             ' The row order and tab counts here set the plain-text report's layout. Each row
             ' pairs a translated caption with its value and unit.
-            TextBox191.Text = RRafGasPortata & vbTab & TextBox230.Text & vbCrLf & vbCrLf &
+            TextBox191.Text = RRafBatteriaTesto & vbTab & TextBox230.Text & vbCrLf & vbCrLf &
                 ListBox4.Items(1050 + currentTabB_USED) & vbTab & TextBox225.Text & vbTab & vbTab & ListBox4.Items(1070 + currentTabB_USED) & vbTab & CDbl(String.Format("{0:F1}", CDbl(Label336.Text))) & vbTab & "m2" & vbTab & ListBox4.Items(1090 + currentTabB_USED) & vbTab & CDbl(String.Format("{0:F1}", CDbl(Label330.Text))) & vbTab & "dm3" & vbCrLf &
                 ListBox4.Items(1060 + currentTabB_USED) & vbTab & TextBox223.Text & vbTab & vbTab & ListBox4.Items(1080 + currentTabB_USED) & vbTab & Label337.Text & vbTab & "m2" & vbTab & ListBox4.Items(1100 + currentTabB_USED) & vbTab & CDbl(String.Format("{0:F1}", CDbl(Label332.Text))) & vbTab & "kg" & vbCrLf & vbCrLf &
                 ListBox4.Items(1110 + currentTabB_USED) & vbTab & strAirDefinition & vbTab & "/" & vbTab & CDbl(String.Format("{0:F2}", CDbl(Label349.Text))) & vbTab & "kPa" & vbCrLf &
@@ -253,7 +251,7 @@ Partial Public Class frmMain
                 ListBox4.Items(1160 + currentTabB_USED) & vbTab & Label525.Text & vbTab & "g/kg" & vbTab & "−>" & vbTab & Label526.Text & vbTab & "g/kg" & vbCrLf &
                 ListBox4.Items(1170 + currentTabB_USED) & vbTab & Label354.Text & vbTab & "g/s" & vbCrLf &
                 ListBox4.Items(1180 + currentTabB_USED) & vbTab & Label355.Text & vbCrLf &
-                ListBox4.Items(1190 + currentTabB_USED) & vbTab & VRafFluidoInternoPortata1 & vbCrLf & vbCrLf &
+                ListBox4.Items(1190 + currentTabB_USED) & vbTab & VRafGasCadutaPressioneTesto & vbCrLf & vbCrLf &
                 ListBox4.Items(1210 + currentTabB_USED) & vbTab & TextBox220.Text & vbCrLf &
                 ListBox4.Items(1120 + currentTabB_USED) & vbTab & CDbl(String.Format("{0:F2}", CDbl(Label523.Text))) & vbTab & "l/s  " & vbTab & "=" & vbTab & CInt(Label523.Text * 3600) & vbTab & "l/h" & vbTab & Label524.Text & vbTab & "kg/s" & vbCrLf &
                 ListBox4.Items(1130 + currentTabB_USED) & vbTab & Label288.Text & vbTab & "m/s" & vbCrLf &
@@ -401,32 +399,30 @@ Partial Public Class frmMain
             results.lblRafViscosità.Text = RRafViscosità.Trim
             results.lblRafConduttività.Text = RRafConduttività.Trim
 
-            ' The value variables do not match the rows they fill by name. The assignments in
-            ' the translated branch show which figure each one holds.
             results.lblBatteriaVal.Text = batteria.Trim
             results.lblTubiVal0.Text = raffMaterialeTubi.Trim
             results.lblAletteVal0.Text = raffMaterialeAlette.Trim
-            results.lblTubiVal1.Text = RRafGasPortata1.Trim
-            results.lblAletteVal1.Text = RRafGasPortata2.Trim
-            results.lblTubiVal2.Text = RRafFluidoInternoPortata1.Trim
-            results.lblAletteVal2.Text = RRafFluidoInternoPortata2.Trim
-            results.lblTubiVal3.Text = RRafFluidoInternoPortata3.Trim
-            results.lblAletteVal3.Text = RRafFluidoInternoPortata4.Trim
-            results.lblTubiVal4.Text = RRafGasVelocità1.Trim
-            results.lblAletteVal4.Text = RRafGasVelocità2.Trim
-            results.lblRafGasVal.Text = VRafFluidoInterno.Trim
-            results.lblRafGasPortataVal.Text = RRafFluidoInternoPortata.Trim
-            results.lblRafGasVelocitàVal.Text = VRafFluidoInternoPortata.Trim
-            results.lblRafGasUmiditàVal.Text = RRafFluidoInternoVelocità2.Trim
-            results.lblRafGasCadutaPressioneVal.Text = VRafFluidoInternoVelocità.Trim
-            results.lblRafGasTempVal.Text = RRafFluidoInternoVelocità1.Trim
+            results.lblTubiVal1.Text = raffTubi1.Trim
+            results.lblAletteVal1.Text = raffAlette1.Trim
+            results.lblTubiVal2.Text = raffTubi2.Trim
+            results.lblAletteVal2.Text = raffAlette2.Trim
+            results.lblTubiVal3.Text = raffTubi3.Trim
+            results.lblAletteVal3.Text = raffAlette3.Trim
+            results.lblTubiVal4.Text = raffTubi4.Trim
+            results.lblAletteVal4.Text = raffAlette4.Trim
+            results.lblRafGasVal.Text = VRafGas.Trim
+            results.lblRafGasPortataVal.Text = VRafGasPortata.Trim
+            results.lblRafGasVelocitàVal.Text = VRafGasVelocità.Trim
+            results.lblRafGasUmiditàVal.Text = VRafGasUmidità.Trim
+            results.lblRafGasCadutaPressioneVal.Text = VRafGasCadutaPressione.Trim
+            results.lblRafGasTempVal.Text = VRafGasTemp.Trim
             results.lblRafGasAcqua.Text = strHeadingExternalGasWater.Trim()
-            results.lblRafGasAcquaVal.Text = VRafFluidoInternoVelocità1
+            results.lblRafGasAcquaVal.Text = VRafGasAcqua
             results.lblRafGasAcquaCondensata.Text = strHeadingCondensedWater.Trim()
-            results.lblRafGasAcquaCondensataVal.Text = VRafFluidoInternoVelocità2
+            results.lblRafGasAcquaCondensataVal.Text = VRafGasAcquaCondensata
 
             results.lblRafGasSHF.Text = strHeadingSHF.Trim()
-            results.lblRafGasSHFVal.Text = VRafFluidoInternoVelocità3
+            results.lblRafGasSHFVal.Text = VRafGasSHF
             ' The sensible heat factor in Label355 splits the total capacity. With Qt = 10 kW
             ' and SHF = 0.8, the sensible part is 8 kW and the latent part is 2 kW, shown as "
             ' (Qs: 8kW - Ql:2kW)". Here Ql holds the factor and Qsl holds the latent part.
@@ -442,11 +438,11 @@ Partial Public Class frmMain
                 End Try
             End If
 
-            results.lblRafFluidoInternoVal.Text = UMRafFluidoInternoCadutaPRessione.Trim
-            results.lblRafFluidoInternoPortataVal.Text = RRafFluidoInternoCadutaPRessione.Trim
-            results.lblRafFluidoInternoVelocitàVal.Text = VRafFluidoInternoCadutaPRessione.Trim
+            results.lblRafFluidoInternoVal.Text = VRafFluidoInterno.Trim
+            results.lblRafFluidoInternoPortataVal.Text = VRafFluidoInternoPortata.Trim
+            results.lblRafFluidoInternoVelocitàVal.Text = VRafFluidoInternoVelocità.Trim
             results.lblRafFluidoInternoTempVal.Text = VRafFluidoInternoTemp.Trim
-            results.lblRafFluidoInternoCadutaPressioneVal.Text = VRafFluidoInternoPerdita.Trim
+            results.lblRafFluidoInternoCadutaPressioneVal.Text = VRafFluidoInternoCadutaPressione.Trim
 
             results.lblRafResaVal.Text = VRafResa.Trim
             results.lblRafFattoreSicurezzaVal.Text = VRafFattoreSicurezza.Trim
