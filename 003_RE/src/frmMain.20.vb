@@ -48,30 +48,30 @@ Partial Public Class frmMain
         Dim nCircHeating As Integer
         nCircHeating = 1
 
-        Dim PortAir, TinAir, RHinAir, PCentAir, NRowsAir, AirBetaOrientation As Double
+        Dim PortAir, TinAir, RHinAir, iLength, iHeight, iNCircuits As Double
         Dim PortAcqua, TinAcqua, ToutAcqua As Double
-        Dim FouTot, PSuperficCoil, _EffettoCapiilare, _PreDistance As Double
-        Dim CadutaPress2, PressureDrop0, PressureDrop, PressureDrop1 As Double
-        Dim Coeff_K, Coeff_A_slm, Coeff_B_slm, Coeff_C_slm, PesoSpecificoFluido, CalorSpecificoFLuido As Double
-        Dim PesoSpecificoCalc, CalorSpecificoCalc As Double
-        Dim TinParete As Double
-        Dim Npassata, VelX, VelY As Double
+        Dim iCapacity, iNRows, _EffettoCapiilare, _PreDistance As Double
+        Dim oSHF, oCondensedWater, PressureDrop, oFluidMassFlowRate As Double
+        Dim oAirHumidityOut, oPrimarySurface, oWeight, oSecondarySurface, PesoSpecificoFluido, CalorSpecificoFLuido As Double
+        Dim oAirPressure, oInsideVolume As Double
+        Dim iTOut As Double
+        Dim Npassata, oInletWaterOnAir, oOutletWaterOnAir As Double
         Dim FluidName As String
-        Dim TinAria, ToutAria, CaricoAria, FDAria, RHoutAria, HumRatioInAria, HumRatioOutAria, AirSpecificVolumeOutAria As Double
-        Dim TinAcquaCalc, ToutAcquaCalc, Tmix As Double
+        Dim oAirVelocity, oAirTin, oAirHumidityIn, oAirTOut, RHoutAria, HumRatioInAria, HumRatioOutAria, oFluidTOut As Double
+        Dim oCapacity, oMaxCapacity, oAirMassFlowRate As Double
 
         Dim H5 As Integer
         Dim VisFluida, FlowRateFLUID, FlowRateAIR, ConducFluida As Double
-        Dim SchermoBlu As Double
+        Dim oReynolds As Double
         Dim ReynoldsFluid As Double
         Dim Cp_WATER, WATERDEN, VISC_WATER, CONDUCT As Double
 
         Dim ATTIVA_LICENZA As String
-        Dim REYNOLDS_SIDE_WATER, WALL_M, HEIGHT__RE, LENGTH__RE, HTC__RE, TUBE_WALL_THICKNESS__RE, THERMAL_CONDUCTIVITY__RE As Double
-        Dim AllowanceMaxColumns As Integer
+        Dim oFluidVelocity, oNRows, oLength, oHeight, oFluidTin, oNCircuits, oHeader As Double
+        Dim iDllwarnings As Integer
         Dim PortAirDry As Double
         Dim iCalcDry As Integer
-        Dim DryHeat, DryHeatPressDrop As Double
+        Dim oDryAirPressureDrop, DryHeatPressDrop As Double
         Dim FaceVelocity As String
         Dim xstr0, xstr1 As String
         Dim iProduct As Integer
@@ -92,7 +92,7 @@ Partial Public Class frmMain
         TinAir = TextBox194.Text
         ' Entered as a percentage; 55 becomes 0.55.
         RHinAir = TextBox195.Text / 100
-        If TextBox196.Text <> "" Then TinParete = TextBox196.Text
+        If TextBox196.Text <> "" Then iTOut = TextBox196.Text
         TinAcqua = TextBox200.Text
         If TextBox199.Text <> "" Then ToutAcqua = TextBox199.Text
 
@@ -107,19 +107,19 @@ Partial Public Class frmMain
         End If
 
         ' Scaled by 1000 before the call; e.g. 12.5 is passed as 12500.
-        If TextBox197.Text <> "" Then FouTot = TextBox197.Text * 1000
+        If TextBox197.Text <> "" Then iCapacity = TextBox197.Text * 1000
 
-        PCentAir = TextBox205.Text
-        NRowsAir = TextBox204.Text
-        If txtNRows_Heating.Text <> "" Then PSuperficCoil = txtNRows_Heating.Text
-        ' The text values "Same" and "Opp." leave AirBetaOrientation at 0.
-        If TextBox207.Text <> "Same" And TextBox207.Text <> "Opp." Then AirBetaOrientation = TextBox207.Text
+        iLength = TextBox205.Text
+        iHeight = TextBox204.Text
+        If txtNRows_Heating.Text <> "" Then iNRows = txtNRows_Heating.Text
+        ' The text values "Same" and "Opp." leave iNCircuits at 0.
+        If TextBox207.Text <> "Same" And TextBox207.Text <> "Opp." Then iNCircuits = TextBox207.Text
         H5 = ComboBox20.SelectedIndex
         FluidName = FLUIDO_NOME__RE
         CalorSpecificoFLuido = FLUIDO_CAL_SPEC__RE
         PesoSpecificoFluido = FLUIDO_PES_SPEC__RE
-        ' Multiplied by 0.001 for the call; 323 multiplies the returned viscosity by 1000 again
-        ' for display.
+        ' Multiplied by 0.001 for the call; the returned viscosity is multiplied by 1000 again
+        ' when stored in FLUID_VISCOSITY__RE for display.
         VisFluida = FLUIDO_VISC__RE * 0.001
         ConducFluida = FLUIDO_COND__RE
 
@@ -134,9 +134,9 @@ Partial Public Class frmMain
         End If
 
         ReynoldsFluid = 0
-        SchermoBlu = 0
+        oReynolds = 0
         ATTIVA_LICENZA = GlobalVars.regCtl.REcalcPassword
-        DryHeat = 0
+        oDryAirPressureDrop = 0
 
         iCalcDry = GetCalculateDryData()
 
@@ -155,11 +155,11 @@ Partial Public Class frmMain
             ' running (vFlagCalc False), and only when txtNRows_Heating is empty or zero.
             If vDorvoVex = True Then
                 If vFlagCalc = False Then
-                    If PSuperficCoil = 0 Then
+                    If iNRows = 0 Then
                         If MessageBox.Show("Iterate over DorvoVex products?", "Attention", MessageBoxButtons.YesNo) = Windows.Forms.DialogResult.Yes Then
-                            ' Blanking the box keeps FouTot at 0 in every nested run, because 185
-                            ' only reads it when the text is non-empty.
-                            If FouTot <> 0 Then
+                            ' Blanking the box keeps iCapacity at 0 in every nested run, because the
+                            ' TextBox197 read above fills it only when the text is non-empty.
+                            If iCapacity <> 0 Then
                                 TextBox197.Text = ""
                             End If
 
@@ -172,8 +172,8 @@ Partial Public Class frmMain
                             For iProduct = 1 To cmbDorvoVexHeating.Items.Count - 1
                                 cmbDorvoVexHeating.SelectedIndex = iProduct
                                 ' In this nested call vFlagCalc is already True, so it takes the
-                                ' branch at 247, runs the kernel with nCircHeating = 999 and exits
-                                ' before touching any label.
+                                ' Else branch that sets pFlagRE, runs the kernel with nCircHeating =
+                                ' 999 and exits before touching any label.
                                 Call btnCalcHeatingCoil_Click(Nothing, Nothing)
                                 ' This works only because x and _CADUTA_PRESS1 are fields: they
                                 ' still hold the nested call's kernel results when this test runs.
@@ -187,8 +187,8 @@ Partial Public Class frmMain
                             pFlagRE = False ' enable the calculation, only if last DorvoVex product
 
                             ' The closing run starts with vResetFlag set, so it skips the prompt,
-                            ' still passes 999 to the kernel, and then clears both flags at 260
-                            ' and fills the labels for the product left selected.
+                            ' still passes 999 to the kernel, then clears both flags right after
+                            ' the kernel call and fills the labels for the product left selected.
                             vResetFlag = True
                             Call btnCalcHeatingCoil_Click(Nothing, Nothing)
                             Exit Sub
@@ -201,19 +201,19 @@ Partial Public Class frmMain
 
         End If
 
-        ' Cleared before every kernel call, so the search test at 234 never sees the previous
+        ' Cleared before every kernel call, so the search loop's test never sees the previous
         ' product's drop.
         _CADUTA_PRESS1 = 0
 
         If vResetFlag Or pFlagRE Then
-            ' The 1/2/3 mode chosen at 198 is overridden during a product search and during its
+            ' The 1/2/3 mode chosen above is overridden during a product search and during its
             ' closing run.
             nCircHeating = 999
         End If
 
         ' The result code goes to x, and every variable after the inputs is filled by reference.
         ' Arguments are positional, so their order must match the kernel's signature exactly.
-        x = REcalcFunctions.DLL(1, GEOMETRIA__RE, TUBI__RE, PASSO__RE, PASSO_LIBERO__RE, ALETTE__RE, If(RippleEdgeFin_Heater, 1, 0), If(TurboFin_Heater, 1, 0), FLUIDO__RE, FLUIDO_bis__RE, COLLETTORE__RE, COLLETTORE_dd__RE, CIRCUITI__RE, TUBI_SALTATI__RE, MAX_dp1_UNO__RE, Globals.GetAMSLForDLLCall(ALTEZZA_slm__RE), FATTORE_SPORCAMENTO__RE, FATTORE_SICUREZZA__RE, PortAir, 2.5#, TinAir, RHinAir, TinParete, TinAcqua, ToutAcqua, _EffettoCapiilare, _PreDistance, 0.0#, PortAcqua, 0.0#, FouTot, PCentAir, NRowsAir, PSuperficCoil, AirBetaOrientation, H5, FLUID_PERC_DEHUMIDIFICATION / 100, FlowRateAIR, TinAria, ToutAria, CaricoAria, FDAria, Coeff_K, PressureDrop, CadutaPress2, PressureDrop0, HTC__RE, AirSpecificVolumeOutAria, HumRatioInAria, HumRatioOutAria, RHoutAria, FlowRateFLUID, REYNOLDS_SIDE_WATER, _CADUTA_PRESS1, TinAcquaCalc, ToutAcquaCalc, HEIGHT__RE, LENGTH__RE, WALL_M, TUBE_WALL_THICKNESS__RE, Coeff_A_slm, Coeff_C_slm, CalorSpecificoCalc, Coeff_B_slm, PesoSpecificoCalc, THERMAL_CONDUCTIVITY__RE, Tmix, PressureDrop1, VelX, VelY, Npassata, xstr0, xstr1, ReynoldsFluid, ATTIVA_LICENZA, DEFINIZIONE_ARIA__RE, FluidName, CalorSpecificoFLuido, PesoSpecificoFluido, VisFluida, ConducFluida, nCircHeating, Globals.REcalcTimeoutMS, SchermoBlu, AllowanceMaxColumns, Cp_WATER, WATERDEN, VISC_WATER, CONDUCT, GlobalVars.regCtl.RecalcCheckInput, iCalcDry, DryHeat, 0.0#, 0.0#)
+        x = REcalcFunctions.DLL(1, GEOMETRIA__RE, TUBI__RE, PASSO__RE, PASSO_LIBERO__RE, ALETTE__RE, If(RippleEdgeFin_Heater, 1, 0), If(TurboFin_Heater, 1, 0), FLUIDO__RE, FLUIDO_bis__RE, COLLETTORE__RE, COLLETTORE_dd__RE, CIRCUITI__RE, TUBI_SALTATI__RE, MAX_dp1_UNO__RE, Globals.GetAMSLForDLLCall(ALTEZZA_slm__RE), FATTORE_SPORCAMENTO__RE, FATTORE_SICUREZZA__RE, PortAir, 2.5#, TinAir, RHinAir, iTOut, TinAcqua, ToutAcqua, _EffettoCapiilare, _PreDistance, 0.0#, PortAcqua, 0.0#, iCapacity, iLength, iHeight, iNRows, iNCircuits, H5, FLUID_PERC_DEHUMIDIFICATION / 100, FlowRateAIR, oAirVelocity, oAirTin, oAirHumidityIn, oAirTOut, oAirHumidityOut, PressureDrop, oSHF, oCondensedWater, oFluidTin, oFluidTOut, HumRatioInAria, HumRatioOutAria, RHoutAria, FlowRateFLUID, oFluidVelocity, _CADUTA_PRESS1, oCapacity, oMaxCapacity, oLength, oHeight, oNRows, oNCircuits, oPrimarySurface, oSecondarySurface, oInsideVolume, oWeight, oAirPressure, oHeader, oAirMassFlowRate, oFluidMassFlowRate, oInletWaterOnAir, oOutletWaterOnAir, Npassata, xstr0, xstr1, ReynoldsFluid, ATTIVA_LICENZA, DEFINIZIONE_ARIA__RE, FluidName, CalorSpecificoFLuido, PesoSpecificoFluido, VisFluida, ConducFluida, nCircHeating, Globals.REcalcTimeoutMS, oReynolds, iDllwarnings, Cp_WATER, WATERDEN, VISC_WATER, CONDUCT, GlobalVars.regCtl.RecalcCheckInput, iCalcDry, oDryAirPressureDrop, 0.0#, 0.0#)
         ' In a single-line If, both statements after Then depend on the condition.
         If vResetFlag Then vFlagCalc = False : vResetFlag = False
         ' Search runs stop here, after the kernel but before CheckReturnValue, so they never
@@ -224,29 +224,29 @@ Partial Public Class frmMain
         If CheckReturnValue(x, False, False) = False Then
             Exit Sub
         End If
-        CheckWarningsValue(AllowanceMaxColumns, False)
+        CheckWarningsValue(iDllwarnings, False)
 
-        ' When the kernel returns 0 for the outlet fluid temperature, the inlet value is shown
+        ' When the kernel returns 0 for the maximum capacity, the nominal capacity is shown
         ' instead.
-        If ToutAcquaCalc = 0 Then ToutAcquaCalc = TinAcquaCalc
+        If oMaxCapacity = 0 Then oMaxCapacity = oCapacity
         ' Scaled by 1000 to the l/s display unit, then × 3600 for l/h; e.g. 0.0001 becomes 0.1 l/s
         ' or 360 l/h.
         FlowRateFLUID *= 1000
-        Label218.Text = ToTwoDigits(ToutAcquaCalc * 0.001)
+        Label218.Text = ToTwoDigits(oMaxCapacity * 0.001)
         If PORTATA2_m3h__RE = 0 Then
             Label197.Text = ToTwoDigits(FlowRateAIR)
         ElseIf PORTATA2_m3h__RE = 1 Then
             Label197.Text = CDbl(String.Format("{0:F0}", FlowRateAIR * 3600))
         End If
-        Label191.Text = ToTwoDigits(TinAria)
-        Label192.Text = ToTwoDigits(ToutAria)
+        Label191.Text = ToTwoDigits(oAirVelocity)
+        Label192.Text = ToTwoDigits(oAirTin)
 
-        Label193.Text = ToTwoDigits(CaricoAria * 100)
-        Label194.Text = ToTwoDigits(FDAria)
-        Label195.Text = ToTwoDigits(Coeff_K * 100)
+        Label193.Text = ToTwoDigits(oAirHumidityIn * 100)
+        Label194.Text = ToTwoDigits(oAirTOut)
+        Label195.Text = ToTwoDigits(oAirHumidityOut * 100)
         lblRiscaldanteAriaPerditaDiCarico.Text = ToTwoDigits(PressureDrop)
-        Label213.Text = ToTwoDigits(HTC__RE)
-        Label212.Text = ToTwoDigits(AirSpecificVolumeOutAria)
+        Label213.Text = ToTwoDigits(oFluidTin)
+        Label212.Text = ToTwoDigits(oFluidTOut)
 
         If PORTATA1_lh__RE = 0 Then
             Label211.Text = ToTwoSignificantDigits(FlowRateFLUID)
@@ -254,32 +254,32 @@ Partial Public Class frmMain
             Label211.Text = CDbl(String.Format("{0:F0}", FlowRateFLUID * 3600))
         End If
 
-        Label210.Text = ToTwoDigits(REYNOLDS_SIDE_WATER)
+        Label210.Text = ToTwoDigits(oFluidVelocity)
         Label198.Text = ToTwoDigits(_CADUTA_PRESS1 * 0.001)
-        Label219.Text = ToTwoDigits(TinAcquaCalc * 0.001)
-        Label261.Text = ToTwoDigits(HEIGHT__RE * 1000)
-        Label262.Text = ToTwoDigits(LENGTH__RE * 1000)
-        Label263.Text = CDbl(String.Format("{0:F3}", WALL_M))
+        Label219.Text = ToTwoDigits(oCapacity * 0.001)
+        Label261.Text = ToTwoDigits(oLength * 1000)
+        Label262.Text = ToTwoDigits(oHeight * 1000)
+        Label263.Text = CDbl(String.Format("{0:F3}", oNRows))
         FaceVelocity = TextBox209.Text
         FaceVelocity = FaceVelocity.Replace(".", ",")
         Label264.Text = ToTwoDigits(FaceVelocity)
 
-        Label265.Text = ToTwoDigits(TUBE_WALL_THICKNESS__RE)
-        Label266.Text = ToTwoDigits(THERMAL_CONDUCTIVITY__RE * 0.001)
-        Label237.Text = ToTwoDigits(Coeff_A_slm)
-        Label236.Text = ToTwoDigits(Coeff_C_slm)
-        Label242.Text = ToTwoDigits(CalorSpecificoCalc)
-        Label243.Text = ToTwoDigits(Coeff_B_slm)
-        Label255.Text = ToTwoDigits(PesoSpecificoCalc * 0.001)
+        Label265.Text = ToTwoDigits(oNCircuits)
+        Label266.Text = ToTwoDigits(oHeader * 0.001)
+        Label237.Text = ToTwoDigits(oPrimarySurface)
+        Label236.Text = ToTwoDigits(oSecondarySurface)
+        Label242.Text = ToTwoDigits(oInsideVolume)
+        Label243.Text = ToTwoDigits(oWeight)
+        Label255.Text = ToTwoDigits(oAirPressure * 0.001)
         Label254.Text = ToTwoDigits(FATTORE_SICUREZZA__RE * 100)
         Label249.Text = ToTwoDigits(FATTORE_SPORCAMENTO__RE * 10000)
 
         TextBox210.Text = xstr0
 
         Label84.Text = FlowRateAIR
-        Label85.Text = ToTwoDigits(Tmix)
+        Label85.Text = ToTwoDigits(oAirMassFlowRate)
         Label150.Text = ToTwoSignificantDigits(FlowRateFLUID)
-        Label251.Text = ToTwoSignificantDigits(PressureDrop1)
+        Label251.Text = ToTwoSignificantDigits(oFluidMassFlowRate)
 
         ' FLUIDO__RE = 10 keeps the user-entered fluid name. Any other code takes the name
         ' returned by the kernel in xstr1.
@@ -289,14 +289,14 @@ Partial Public Class frmMain
         FLUID_SPEC_WEIGHT__RE = WATERDEN
         FLUID_VISCOSITY__RE = VISC_WATER * 1000
         FLUID_CONDUCTIVITY__RE = CONDUCT
-        ' The dry value is shown in brackets only when the dry calculation is enabled and DryHeat
-        ' is not negative.
-        If iCalcDry = 0 Or DryHeat < 0 Then
+        ' The dry value is shown in brackets only when the dry calculation is enabled and
+        ' oDryAirPressureDrop is not negative.
+        If iCalcDry = 0 Or oDryAirPressureDrop < 0 Then
             lblRiscaldanteAriaPerditaDiCarico_Dry.Text = ""
         Else
-            lblRiscaldanteAriaPerditaDiCarico_Dry.Text = "(" & ToTwoDigits(DryHeat) & ")"
+            lblRiscaldanteAriaPerditaDiCarico_Dry.Text = "(" & ToTwoDigits(oDryAirPressureDrop) & ")"
         End If
-        Me.lblReynoldsHeater.Text = CDbl(String.Format("{0:F0}", SchermoBlu))
+        Me.lblReynoldsHeater.Text = CDbl(String.Format("{0:F0}", oReynolds))
     End Sub
 
     Private Sub MilazoPreCalcCooling()

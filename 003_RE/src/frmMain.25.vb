@@ -26,29 +26,29 @@ Partial Public Class frmMain
         Dim nCircCooling As Integer
         nCircCooling = 1
 
-        Dim PortAir, TinAir, RHinAir, PCentAir, NRowsAir, AirBetaOrientation As Double
+        Dim PortAir, TinAir, RHinAir, iLength, iHeight, iNCircuits As Double
         Dim PortAcqua, TinAcqua, ToutAcqua As Double
-        Dim FouTot, PSuperficCoil, _EffettoCapiilare, _PreDistance As Double
-        Dim CadutaPress2, PressureDrop0, PressureDrop, PressureDrop1 As Double
-        Dim Coeff_K, Coeff_A_slm, Coeff_B_slm, Coeff_C_slm, PesoSpecificoFluido, CalorSpecificoFLuido As Double
-        Dim PesoSpecificoCalc, CalorSpecificoCalc As Double
-        Dim TinParete As Double
-        Dim Npassata, VelX, VelY As Double
+        Dim iCapacity, iNRows, _EffettoCapiilare, _PreDistance As Double
+        Dim oSHF, oCondensedWater, PressureDrop, oFluidMassFlowRate As Double
+        Dim oAirHumidityOut, oPrimarySurface, oWeight, oSecondarySurface, PesoSpecificoFluido, CalorSpecificoFLuido As Double
+        Dim oAirPressure, oInsideVolume As Double
+        Dim iTOut As Double
+        Dim Npassata, oInletWaterOnAir, oOutletWaterOnAir As Double
         Dim FluidName As String
-        Dim TinAria, ToutAria, CaricoAria, FDAria, RHoutAria, HumRatioInAria, HumRatioOutAria, AirSpecificVolumeOutAria As Double
-        Dim TinAcquaCalc, ToutAcquaCalc, Tmix As Double
+        Dim oAirVelocity, oAirTin, oAirHumidityIn, oAirTOut, RHoutAria, HumRatioInAria, HumRatioOutAria, oFluidTOut As Double
+        Dim oCapacity, oMaxCapacity, oAirMassFlowRate As Double
 
         Dim H5 As Integer
         Dim VisFluida, FlowRateFLUID, FlowRateAIR, ConducFluida As Double
-        Dim SchermoBlu As Double
+        Dim oReynolds As Double
         Dim ReynoldsFluid As Double
         Dim Cp_WATER, WATERDEN, VISC_WATER, CONDUCT As Double
 
         Dim ATTIVA_LICENZA As String
-        Dim REYNOLDS_SIDE_WATER, WALL_M, HEIGHT__RE, LENGTH__RE, HTC__RE, TUBE_WALL_THICKNESS__RE, THERMAL_CONDUCTIVITY__RE As Double
-        Dim AllowanceMaxColumns As Integer
+        Dim oFluidVelocity, oNRows, oLength, oHeight, oFluidTin, oNCircuits, oHeader As Double
+        Dim iDllwarnings As Integer
         Dim iCalcDry As Integer
-        Dim DryHeat As Double
+        Dim oDryAirPressureDrop As Double
         Dim FaceVelocity As String
         Dim xstr0, xstr1 As String
         Dim iProduct As Integer
@@ -66,7 +66,7 @@ Partial Public Class frmMain
         End If
         TinAir = TextBox214.Text
         RHinAir = TextBox213.Text / 100
-        If TextBox212.Text <> "" Then TinParete = TextBox212.Text
+        If TextBox212.Text <> "" Then iTOut = TextBox212.Text
         TinAcqua = TextBox219.Text
         If TextBox218.Text <> "" Then ToutAcqua = TextBox218.Text
 
@@ -78,12 +78,12 @@ Partial Public Class frmMain
             End If
         End If
 
-        If TextBox221.Text <> "" Then FouTot = TextBox221.Text * 1000
+        If TextBox221.Text <> "" Then iCapacity = TextBox221.Text * 1000
 
-        PCentAir = TextBox228.Text
-        NRowsAir = TextBox227.Text
-        If txtNRows_Cooling.Text <> "" Then PSuperficCoil = txtNRows_Cooling.Text
-        If TextBox222.Text <> "Same" And TextBox222.Text <> "Opp." Then AirBetaOrientation = TextBox222.Text
+        iLength = TextBox228.Text
+        iHeight = TextBox227.Text
+        If txtNRows_Cooling.Text <> "" Then iNRows = txtNRows_Cooling.Text
+        If TextBox222.Text <> "Same" And TextBox222.Text <> "Opp." Then iNCircuits = TextBox222.Text
         H5 = ComboBox21.SelectedIndex
         FluidName = FLUIDO_NOME__DUE__RE
         CalorSpecificoFLuido = FLUIDO_CAL_SPEC__DUE__RE
@@ -101,9 +101,9 @@ Partial Public Class frmMain
         End If
 
         ReynoldsFluid = 0
-        SchermoBlu = 0
+        oReynolds = 0
         ATTIVA_LICENZA = GlobalVars.regCtl.REcalcPassword
-        DryHeat = 0
+        oDryAirPressureDrop = 0
 
         iCalcDry = GetCalculateDryData()
 
@@ -118,9 +118,9 @@ Partial Public Class frmMain
         Else
             If vDorvoVex = True Then
                 If vFlagCalc = False Then
-                    If PSuperficCoil = 0 Then
+                    If iNRows = 0 Then
                         If MessageBox.Show("Iterate over DorvoVex products?", "Attention", MessageBoxButtons.YesNo) = Windows.Forms.DialogResult.Yes Then
-                            If FouTot <> 0 Then
+                            If iCapacity <> 0 Then
                                 TextBox221.Text = ""
                             End If
 
@@ -155,35 +155,35 @@ Partial Public Class frmMain
         End If
 
         ' Mode 2 = cooling (DllFunctions.GetMode).
-        x = REcalcFunctions.DLL(2, GEOMETRIA__DUE__RE, TUBI__DUE__RE, PASSO__DUE__RE, PASSO_LIBERO__DUE__RE, ALETTE__DUE__RE, If(RippleEdgeFin_Cooler, 1, 0), If(TurboFin_Cooler, 1, 0), FLUIDO__DUE__RE, FLUIDO_bis__DUE__RE, COLLETTORE__DUE__RE, COLLETTORE_dd__DUE__RE, CIRCUITI__DUE__RE, CInt(TUBI_SALTATI__DUE__RE), MAX_dp1_DUE__RE, Globals.GetAMSLForDLLCall(ALTEZZA_slm__DUE__RE), FATTORE_SPORCAMENTO__DUE__RE, FATTORE_SICUREZZA__DUE__RE, PortAir, 2.5#, TinAir, RHinAir, TinParete, TinAcqua, ToutAcqua, _EffettoCapiilare, _PreDistance, 0.0#, PortAcqua, 0.0#, FouTot, PCentAir, NRowsAir, PSuperficCoil, AirBetaOrientation, H5, FLUID_PERC_DEHUMIDIFICATION / 100, FlowRateAIR, TinAria, ToutAria, CaricoAria, FDAria, Coeff_K, PressureDrop, CadutaPress2, PressureDrop0, HTC__RE, AirSpecificVolumeOutAria, HumRatioInAria, HumRatioOutAria, RHoutAria, FlowRateFLUID, REYNOLDS_SIDE_WATER, _CADUTA_PRESS1, TinAcquaCalc, ToutAcquaCalc, HEIGHT__RE, LENGTH__RE, WALL_M, TUBE_WALL_THICKNESS__RE, Coeff_A_slm, Coeff_C_slm, CalorSpecificoCalc, Coeff_B_slm, PesoSpecificoCalc, THERMAL_CONDUCTIVITY__RE, Tmix, PressureDrop1, VelX, VelY, Npassata, xstr0, xstr1, ReynoldsFluid, ATTIVA_LICENZA, DEFINIZIONE_ARIA__DUE__RE, FluidName, CalorSpecificoFLuido, PesoSpecificoFluido, VisFluida, ConducFluida, nCircCooling, Globals.REcalcTimeoutMS, SchermoBlu, AllowanceMaxColumns, Cp_WATER, WATERDEN, VISC_WATER, CONDUCT, GlobalVars.regCtl.RecalcCheckInput, iCalcDry, DryHeat, 0.0#, 0.0#)
+        x = REcalcFunctions.DLL(2, GEOMETRIA__DUE__RE, TUBI__DUE__RE, PASSO__DUE__RE, PASSO_LIBERO__DUE__RE, ALETTE__DUE__RE, If(RippleEdgeFin_Cooler, 1, 0), If(TurboFin_Cooler, 1, 0), FLUIDO__DUE__RE, FLUIDO_bis__DUE__RE, COLLETTORE__DUE__RE, COLLETTORE_dd__DUE__RE, CIRCUITI__DUE__RE, CInt(TUBI_SALTATI__DUE__RE), MAX_dp1_DUE__RE, Globals.GetAMSLForDLLCall(ALTEZZA_slm__DUE__RE), FATTORE_SPORCAMENTO__DUE__RE, FATTORE_SICUREZZA__DUE__RE, PortAir, 2.5#, TinAir, RHinAir, iTOut, TinAcqua, ToutAcqua, _EffettoCapiilare, _PreDistance, 0.0#, PortAcqua, 0.0#, iCapacity, iLength, iHeight, iNRows, iNCircuits, H5, FLUID_PERC_DEHUMIDIFICATION / 100, FlowRateAIR, oAirVelocity, oAirTin, oAirHumidityIn, oAirTOut, oAirHumidityOut, PressureDrop, oSHF, oCondensedWater, oFluidTin, oFluidTOut, HumRatioInAria, HumRatioOutAria, RHoutAria, FlowRateFLUID, oFluidVelocity, _CADUTA_PRESS1, oCapacity, oMaxCapacity, oLength, oHeight, oNRows, oNCircuits, oPrimarySurface, oSecondarySurface, oInsideVolume, oWeight, oAirPressure, oHeader, oAirMassFlowRate, oFluidMassFlowRate, oInletWaterOnAir, oOutletWaterOnAir, Npassata, xstr0, xstr1, ReynoldsFluid, ATTIVA_LICENZA, DEFINIZIONE_ARIA__DUE__RE, FluidName, CalorSpecificoFLuido, PesoSpecificoFluido, VisFluida, ConducFluida, nCircCooling, Globals.REcalcTimeoutMS, oReynolds, iDllwarnings, Cp_WATER, WATERDEN, VISC_WATER, CONDUCT, GlobalVars.regCtl.RecalcCheckInput, iCalcDry, oDryAirPressureDrop, 0.0#, 0.0#)
         If vResetFlag Then vFlagCalc = False : vResetFlag = False
         If pFlagRE = False Then vFlagCalc = False Else Exit Sub
 
         If CheckReturnValue(x, False, False) = False Then
             Exit Sub
         End If
-        CheckWarningsValue(AllowanceMaxColumns, False)
+        CheckWarningsValue(iDllwarnings, False)
 
-        If ToutAcquaCalc = 0 Then ToutAcquaCalc = TinAcquaCalc
+        If oMaxCapacity = 0 Then oMaxCapacity = oCapacity
         FlowRateFLUID *= 1000
-        Label303.Text = ToTwoDigits(ToutAcquaCalc * 0.001)
+        Label303.Text = ToTwoDigits(oMaxCapacity * 0.001)
         If PORTATA2_m3h__DUE__RE = 0 Then
             Label272.Text = ToTwoDigits(FlowRateAIR)
         ElseIf PORTATA2_m3h__DUE__RE = 1 Then
             Label272.Text = CDbl(String.Format("{0:F0}", FlowRateAIR * 3600))
         End If
-        Label271.Text = ToTwoDigits(TinAria)
-        Label270.Text = ToTwoDigits(ToutAria)
+        Label271.Text = ToTwoDigits(oAirVelocity)
+        Label270.Text = ToTwoDigits(oAirTin)
 
-        Label269.Text = ToTwoDigits(CaricoAria * 100)
-        Label268.Text = ToTwoDigits(FDAria)
-        Label267.Text = ToTwoDigits(Coeff_K * 100)
+        Label269.Text = ToTwoDigits(oAirHumidityIn * 100)
+        Label268.Text = ToTwoDigits(oAirTOut)
+        Label267.Text = ToTwoDigits(oAirHumidityOut * 100)
         lblRaffreddanteAriaPerditaDiCarico.Text = ToTwoDigits(PressureDrop)
         ' Sensible heat factor, and the condensed water in g/s.
-        Label355.Text = ToTwoDigits(CadutaPress2)
-        Label354.Text = ToTwoDigits(PressureDrop0 * 1000)
-        Label291.Text = ToTwoDigits(HTC__RE)
-        Label290.Text = ToTwoDigits(AirSpecificVolumeOutAria)
+        Label355.Text = ToTwoDigits(oSHF)
+        Label354.Text = ToTwoDigits(oCondensedWater * 1000)
+        Label291.Text = ToTwoDigits(oFluidTin)
+        Label290.Text = ToTwoDigits(oFluidTOut)
 
         If PORTATA1_lh__DUE__RE = 0 Then
             Label289.Text = ToTwoSignificantDigits(FlowRateFLUID)
@@ -191,35 +191,35 @@ Partial Public Class frmMain
             Label289.Text = CDbl(String.Format("{0:F0}", FlowRateFLUID * 3600))
         End If
 
-        Label288.Text = ToTwoDigits(REYNOLDS_SIDE_WATER)
+        Label288.Text = ToTwoDigits(oFluidVelocity)
         Label287.Text = ToTwoDigits(_CADUTA_PRESS1 * 0.001)
-        Label304.Text = ToTwoDigits(TinAcquaCalc * 0.001)
-        Label313.Text = ToTwoDigits(HEIGHT__RE * 1000)
-        Label312.Text = ToTwoDigits(LENGTH__RE * 1000)
-        Label311.Text = CDbl(String.Format("{0:F3}", WALL_M))
+        Label304.Text = ToTwoDigits(oCapacity * 0.001)
+        Label313.Text = ToTwoDigits(oLength * 1000)
+        Label312.Text = ToTwoDigits(oHeight * 1000)
+        Label311.Text = CDbl(String.Format("{0:F3}", oNRows))
         FaceVelocity = TextBox224.Text
         FaceVelocity = FaceVelocity.Replace(".", ",")
         Label329.Text = ToTwoDigits(FaceVelocity)
 
-        Label310.Text = ToTwoDigits(TUBE_WALL_THICKNESS__RE)
-        Label309.Text = ToTwoDigits(THERMAL_CONDUCTIVITY__RE * 0.001)
-        Label337.Text = ToTwoDigits(Coeff_A_slm)
-        Label336.Text = ToTwoDigits(Coeff_C_slm)
-        Label330.Text = ToTwoDigits(CalorSpecificoCalc)
-        Label332.Text = ToTwoDigits(Coeff_B_slm)
-        Label349.Text = ToTwoDigits(PesoSpecificoCalc * 0.001)
+        Label310.Text = ToTwoDigits(oNCircuits)
+        Label309.Text = ToTwoDigits(oHeader * 0.001)
+        Label337.Text = ToTwoDigits(oPrimarySurface)
+        Label336.Text = ToTwoDigits(oSecondarySurface)
+        Label330.Text = ToTwoDigits(oInsideVolume)
+        Label332.Text = ToTwoDigits(oWeight)
+        Label349.Text = ToTwoDigits(oAirPressure * 0.001)
         Label348.Text = ToTwoDigits(FATTORE_SICUREZZA__DUE__RE * 100)
         Label343.Text = ToTwoDigits(FATTORE_SPORCAMENTO__DUE__RE * 10000)
 
         TextBox230.Text = xstr0
 
         Label521.Text = FlowRateAIR
-        Label522.Text = ToTwoDigits(Tmix)
+        Label522.Text = ToTwoDigits(oAirMassFlowRate)
         Label523.Text = ToTwoSignificantDigits(FlowRateFLUID)
-        Label524.Text = ToTwoSignificantDigits(PressureDrop1)
+        Label524.Text = ToTwoSignificantDigits(oFluidMassFlowRate)
         ' Water contents of the inlet and outlet air in g/kg.
-        Label525.Text = ToTwoDigits(VelX * 1000)
-        Label526.Text = ToTwoDigits(VelY * 1000)
+        Label525.Text = ToTwoDigits(oInletWaterOnAir * 1000)
+        Label526.Text = ToTwoDigits(oOutletWaterOnAir * 1000)
 
         If FLUIDO__DUE__RE = 10 Then FLUID_NAME__DUE__RE = FLUIDO_NOME__DUE__RE Else FLUID_NAME__DUE__RE = xstr1
 
@@ -227,12 +227,12 @@ Partial Public Class frmMain
         FLUID_SPEC_WEIGHT__DUE__RE = WATERDEN
         FLUID_VISCOSITY__DUE__RE = VISC_WATER * 1000
         FLUID_CONDUCTIVITY__DUE__RE = CONDUCT
-        If iCalcDry = 0 Or DryHeat < 0 Then
+        If iCalcDry = 0 Or oDryAirPressureDrop < 0 Then
             lblRaffreddanteAriaPerditaDiCarico_Dry.Text = ""
         Else
-            lblRaffreddanteAriaPerditaDiCarico_Dry.Text = "(" & ToTwoDigits(DryHeat) & ")"
+            lblRaffreddanteAriaPerditaDiCarico_Dry.Text = "(" & ToTwoDigits(oDryAirPressureDrop) & ")"
         End If
-        Me.lblReynoldsCooler.Text = CDbl(String.Format("{0:F0}", SchermoBlu))
+        Me.lblReynoldsCooler.Text = CDbl(String.Format("{0:F0}", oReynolds))
     End Sub
 
     ''' <summary>
