@@ -12,13 +12,13 @@ Partial Public Class frmMain
         ' Only 0, 1 and 2 are mapped, so the setting must be one of these here. The three captions
         ' are each 8 characters wide so the tab after them lands in the same column in the text
         ' summary.
-        Dim STR00 As String
+        Dim strAirDefinition As String
         If DEFINIZIONE_ARIA__Evaporator__RE = 0 Then
-            STR00 = "Air     "
+            strAirDefinition = "Air     "
         ElseIf DEFINIZIONE_ARIA__Evaporator__RE = 1 Then
-            STR00 = "Air Std."
+            strAirDefinition = "Air Std."
         ElseIf DEFINIZIONE_ARIA__Evaporator__RE = 2 Then
-            STR00 = "Air Std "
+            strAirDefinition = "Air Std "
         End If
 
         '' stampa_ev   
@@ -32,72 +32,72 @@ Partial Public Class frmMain
 
             ' These are the English defaults. The localized branch replaces them when the language
             ' block exists.
-            Dim STR1 As String = "Evaporating Coil: " & GardetroEstCode() & " "
-            Dim STR2 As String = "Tube Material:"
-            Dim STR3 As String = "Fin  Material:"
-            Dim STR4 As String = "External Gas:"
-            Dim STR42 As String = "Flow Rate"
-            Dim STR43 As String = "Velocity"
-            Dim STR44 As String = "Inlet and Outlet Temp."
-            Dim STR45 As String = "Inlet and Outlet Rel. Humidity"
-            Dim STR46 As String = ""
-            Dim STR461 As String = ""
-            Dim STR48 As String = ""
-            Dim STR6 As String = "Pressure Drop"
-            Dim STR5 As String = "Internal Fluid:"
-            Dim STR501 As String = "Flow Rate"
-            Dim STR51 As String = "Condensing Temp."
-            Dim STR52 As String = "Hot Gas Temp."
-            Dim STR53 As String = "Hot Gas Temp."
-            Dim STR54 As String = "Pressure Drop"
-            Dim STR55 As String = ""
-            Dim STR7 As String = "CAPACITY:"
-            Dim STR8 As String = ""
-            Dim STR81 As String = ""
-            Dim STR82 As String = ""
-            Dim STR83 As String = ""
-            Dim STR84 As String = ""
+            Dim strHeadingBatteria As String = "Evaporating Coil: " & GardetroEstCode() & " "
+            Dim strHeadingTubeMaterial As String = "Tube Material:"
+            Dim strHeadingFinMaterial As String = "Fin  Material:"
+            Dim strHeadingExternalGas As String = "External Gas:"
+            Dim strHeadingExternalGasFlow As String = "Flow Rate"
+            Dim strHeadingExternalGasVelocity As String = "Velocity"
+            Dim strHeadingExternalGasTemp As String = "Inlet and Outlet Temp."
+            Dim strHeadingExternalGasHumidity As String = "Inlet and Outlet Rel. Humidity"
+            Dim strHeadingExternalGasWater As String = ""
+            Dim strHeadingCondensedWater As String = ""
+            Dim strHeadingSHF As String = ""
+            Dim strHeadingExternalGasPressureDrop As String = "Pressure Drop"
+            Dim strHeadingInternalGas As String = "Internal Fluid:"
+            Dim strHeadingInternalGasFlow As String = "Flow Rate"
+            Dim REvFluidoInternoTempCond As String = "Condensing Temp."
+            Dim REvTitoloVapore As String = "Hot Gas Temp."
+            Dim REvFluidoTempEvaporazione As String = "Hot Gas Temp."
+            Dim strHeadingInternalGasPressureDrop As String = "Pressure Drop"
+            Dim REvTempSottoraffreddamento As String = ""
+            Dim REvResa As String = "CAPACITY:"
+            Dim REvFattoreSicurezza As String = ""
+            Dim REvTempSurriscaldamento As String = ""
+            Dim VEvFattoreFouling As String = ""
+            Dim REvAltezzaSlm As String = ""
+            Dim REvFattoreFouling As String = ""
 
             Dim STR48_e5 As String = ""
 
             ' This keeps the coil code for the document value label.
-            Dim TEMPO = TextBox231.Text
-            Dim STR901 As String = ""
-            Dim STR902 As String = ""
-            Dim STR903 As String = ""
-            Dim STR904 As String = ""
-            Dim STR905 As String = ""
-            Dim STR911 As String = ""
-            Dim STR912 As String = ""
-            Dim STR913 As String = ""
-            Dim STR914 As String = ""
-            Dim STR915 As String = ""
-            Dim STR10 As String = ""
-            Dim STR11 As String = ""
-            Dim STR12 As String = ""
-            Dim STR13 As String = ""
-            Dim STR14 As String = ""
-            Dim STR15 As String = ""
-            Dim STR16 As String = ""
-            Dim STR17 As String = ""
-            Dim STR18 As String = ""
-            Dim STR19 As String = ""
-            Dim STR20 As String = ""
+            Dim batteria = TextBox231.Text
+            Dim evMaterialeTubi As String = ""
+            Dim evMaterialeAlette As String = ""
+            Dim evTubi1 As String = ""
+            Dim evAlette1 As String = ""
+            Dim evTubi2 As String = ""
+            Dim evAlette2 As String = ""
+            Dim evTubi3 As String = ""
+            Dim evAlette3 As String = ""
+            Dim evTubi4 As String = ""
+            Dim evAlette4 As String = ""
+            Dim VEvGas As String = ""
+            Dim VEvGasPortata As String = ""
+            Dim VEvGasVelocità As String = ""
+            Dim VEvGasTemp As String = ""
+            Dim VEvGasUmidità As String = ""
+            Dim VEvGasAcqua As String = ""
+            Dim VEvGasAcquaCondensata As String = ""
+            Dim VEvGasSHF As String = ""
+            Dim VEvGasCadutaPressione As String = ""
+            Dim VEvFluidoInterno As String = ""
+            Dim VEvResa As String = ""
 
-            Dim STR60 As String = ""
-            Dim STR61 As String = ""
-            Dim STR62 As String = ""
-            Dim STR63 As String = ""
-            Dim STR64 As String = ""
-            Dim STR65 As String = ""
+            Dim VEvFluidoInternoPortata As String = ""
+            Dim VEvFluidoInternoTempCond As String = ""
+            Dim VEvTempSottoraffreddamento As String = ""
+            Dim VEvTitoloVapore As String = ""
+            Dim VEvFluidoTempEvaporazione As String = ""
+            Dim VEvTempSurriscaldamento As String = ""
 
-            Dim STR70 As String = ""
+            Dim VEvFluidoInternoCadutaPressione As String = ""
 
-            Dim STR91 As String = ""
+            Dim VEvAltezzaSlm As String = ""
 
             Dim STR92 As String = ""
 
-            Dim STR80 As String = ""
+            Dim VEvFattoreSicurezza As String = ""
 
 
             '' modifica 7 SETTEMBRE 2012
@@ -119,109 +119,109 @@ Partial Public Class frmMain
             If ListBox4.Items(1030 + APP_Y) <> "" Then
                 ' A non-empty caption at 1030 is taken to mean the whole language block is
                 ' present. Every other caption is read at the same offset with no further check.
-                STR1 = ListBox4.Items(1030 + APP_Y)
-                STR2 = ListBox4.Items(1050 + APP_Y)
-                STR3 = ListBox4.Items(1060 + APP_Y)
+                strHeadingBatteria = ListBox4.Items(1030 + APP_Y)
+                strHeadingTubeMaterial = ListBox4.Items(1050 + APP_Y)
+                strHeadingFinMaterial = ListBox4.Items(1060 + APP_Y)
 
-                STR4 = ListBox4.Items(1110 + APP_Y)
-                STR42 = ListBox4.Items(1120 + APP_Y)
-                STR43 = ListBox4.Items(1130 + APP_Y)
-                STR44 = ListBox4.Items(1140 + APP_Y)
-                STR45 = ListBox4.Items(1150 + APP_Y)
-                STR46 = ListBox4.Items(1160 + APP_Y)
-                STR461 = ListBox4.Items(1170 + APP_Y)
-                STR48 = ListBox4.Items(1180 + APP_Y)
-                STR6 = ListBox4.Items(1190 + APP_Y)
+                strHeadingExternalGas = ListBox4.Items(1110 + APP_Y)
+                strHeadingExternalGasFlow = ListBox4.Items(1120 + APP_Y)
+                strHeadingExternalGasVelocity = ListBox4.Items(1130 + APP_Y)
+                strHeadingExternalGasTemp = ListBox4.Items(1140 + APP_Y)
+                strHeadingExternalGasHumidity = ListBox4.Items(1150 + APP_Y)
+                strHeadingExternalGasWater = ListBox4.Items(1160 + APP_Y)
+                strHeadingCondensedWater = ListBox4.Items(1170 + APP_Y)
+                strHeadingSHF = ListBox4.Items(1180 + APP_Y)
+                strHeadingExternalGasPressureDrop = ListBox4.Items(1190 + APP_Y)
 
-                STR5 = ListBox4.Items(1210 + APP_Y)
+                strHeadingInternalGas = ListBox4.Items(1210 + APP_Y)
 
                 ' The caption at 1120 is reused for the refrigerant flow rate, just as 1190 is
                 ' reused for the refrigerant pressure drop below.
-                STR501 = ListBox4.Items(1120 + APP_Y)
+                strHeadingInternalGasFlow = ListBox4.Items(1120 + APP_Y)
 
-                STR51 = ListBox4.Items(1220 + APP_Y)
+                REvFluidoInternoTempCond = ListBox4.Items(1220 + APP_Y)
 
                 ' The reads here are not in index order. Each string is tied to its document label
                 ' by variable name, so check the label assignments before reordering.
-                STR55 = ListBox4.Items(1260 + APP_Y)
-                STR52 = ListBox4.Items(1230 + APP_Y)
-                STR81 = ListBox4.Items(1270 + APP_Y)
+                REvTempSottoraffreddamento = ListBox4.Items(1260 + APP_Y)
+                REvTitoloVapore = ListBox4.Items(1230 + APP_Y)
+                REvTempSurriscaldamento = ListBox4.Items(1270 + APP_Y)
 
-                STR53 = ListBox4.Items(1240 + APP_Y)
-                STR54 = ListBox4.Items(1190 + APP_Y)
-                STR7 = ListBox4.Items(1310 + APP_Y)
+                REvFluidoTempEvaporazione = ListBox4.Items(1240 + APP_Y)
+                strHeadingInternalGasPressureDrop = ListBox4.Items(1190 + APP_Y)
+                REvResa = ListBox4.Items(1310 + APP_Y)
 
-                STR901 = TextBox235.Text.Trim
-                STR902 = TextBox233.Text.Trim
+                evMaterialeTubi = TextBox235.Text.Trim
+                evMaterialeAlette = TextBox233.Text.Trim
 
                 ' These four captions are shown in the value column next to the tube and fin
                 ' materials, pairing surfaces, volume and weight on those two rows.
-                STR903 = ListBox4.Items(1070 + APP_Y).Trim
-                STR904 = ListBox4.Items(1080 + APP_Y).Trim
+                evTubi1 = ListBox4.Items(1070 + APP_Y).Trim
+                evAlette1 = ListBox4.Items(1080 + APP_Y).Trim
                 '
-                STR905 = CType((String.Format("{0:F1}", CDbl(Label366.Text))), Double) & " m2"
+                evTubi2 = CType((String.Format("{0:F1}", CDbl(Label366.Text))), Double) & " m2"
                 ' The internal surface is used as it is displayed, without the one-decimal
                 ' reformatting applied to the external surface.
-                STR911 = Label367.Text.Trim & " m2"
-                STR912 = ListBox4.Items(1090 + APP_Y).Trim
-                STR913 = ListBox4.Items(1100 + APP_Y).Trim
+                evAlette2 = Label367.Text.Trim & " m2"
+                evTubi3 = ListBox4.Items(1090 + APP_Y).Trim
+                evAlette3 = ListBox4.Items(1100 + APP_Y).Trim
                 ' Each value is formatted to a fixed number of decimals and then converted back to
                 ' Double, so trailing zeros disappear when it is concatenated: 12.50 becomes
                 ' "12.5", and 12.04 becomes "12.0" and then "12". Formatting and parsing both use
                 ' the current culture, so the decimal separator stays consistent.
-                STR914 = CType((String.Format("{0:F1}", CDbl(Label360.Text))), Double) & " dm3"
-                STR915 = CType((String.Format("{0:F1}", CDbl(Label362.Text))), Double) & " kg"
+                evTubi4 = CType((String.Format("{0:F1}", CDbl(Label360.Text))), Double) & " dm3"
+                evAlette4 = CType((String.Format("{0:F1}", CDbl(Label362.Text))), Double) & " kg"
 
                 ' The padding is trimmed for the label, while the text summary keeps the padded
-                ' STR00.
-                STR10 = STR00.Trim & " / " & CType((String.Format("{0:F2}", CDbl(Label379.Text))), Double) & " kPa"
+                ' strAirDefinition.
+                VEvGas = strAirDefinition.Trim & " / " & CType((String.Format("{0:F2}", CDbl(Label379.Text))), Double) & " kPa"
                 ' Label548 holds m3/s, and multiplying by 3600 gives m3/h. CInt rounds half to
                 ' even. For example, 1.2345 m3/s gives 4444.2, which prints as 4444 m3/h.
-                STR11 = CType((String.Format("{0:F2}", CDbl(Label548.Text))), Double) & " m3/s = " & CInt(Label548.Text * 3600) & " m3/h " & _
+                VEvGasPortata = CType((String.Format("{0:F2}", CDbl(Label548.Text))), Double) & " m3/s = " & CInt(Label548.Text * 3600) & " m3/h " & _
                     Label549.Text.Trim & " kg/s"
-                STR12 = Label432.Text.Trim & " m/s"
+                VEvGasVelocità = Label432.Text.Trim & " m/s"
                 ' The arrow begins with a Unicode minus sign, not an ASCII hyphen, the same as in
                 ' the text summary.
-                STR13 = CType((String.Format("{0:F1}", CDbl(Label431.Text))), Double) & " °C −> " & CType((String.Format("{0:F1}", CDbl(Label429.Text))), Double) & " °C"
-                STR14 = CType((String.Format("{0:F1}", CDbl(Label430.Text))), Double) & " % −> " & CType((String.Format("{0:F1}", CDbl(Label428.Text))), Double) & " %"
-                STR15 = Label552.Text.Trim & " g/kg −> " & Label553.Text.Trim & " g/kg"
-                STR16 = Label448.Text.Trim & " g/s"
-                STR17 = Label449.Text.Trim
-                STR18 = CType((String.Format("{0:F0}", CDbl(lblEvaporanteAriaPerditaDiCarico.Text))), Double) & " Pa"
-                HandleDryData(STR18, lblEvaporanteAriaPerditaDiCarico_Dry.Text)
-                STR19 = TextBox244.Text.Trim & " / " & CType((String.Format("{0:F1}", CDbl(Label557.Text))), Double) & " kPa"
+                VEvGasTemp = CType((String.Format("{0:F1}", CDbl(Label431.Text))), Double) & " °C −> " & CType((String.Format("{0:F1}", CDbl(Label429.Text))), Double) & " °C"
+                VEvGasUmidità = CType((String.Format("{0:F1}", CDbl(Label430.Text))), Double) & " % −> " & CType((String.Format("{0:F1}", CDbl(Label428.Text))), Double) & " %"
+                VEvGasAcqua = Label552.Text.Trim & " g/kg −> " & Label553.Text.Trim & " g/kg"
+                VEvGasAcquaCondensata = Label448.Text.Trim & " g/s"
+                VEvGasSHF = Label449.Text.Trim
+                VEvGasCadutaPressione = CType((String.Format("{0:F0}", CDbl(lblEvaporanteAriaPerditaDiCarico.Text))), Double) & " Pa"
+                HandleDryData(VEvGasCadutaPressione, lblEvaporanteAriaPerditaDiCarico_Dry.Text)
+                VEvFluidoInterno = TextBox244.Text.Trim & " / " & CType((String.Format("{0:F1}", CDbl(Label557.Text))), Double) & " kPa"
                 ' CInt parses the label text with the current culture and rounds half to even.
-                STR60 = Label550.Text.Trim & " g/s = " & CInt(Label551.Text) & " kg/h"
-                STR61 = CType((String.Format("{0:F1}", CDbl(Label554.Text))), Double) & " °C"
-                STR62 = CType((String.Format("{0:F1}", CDbl(Label414.Text))), Double) & " °C"
-                STR63 = Label555.Text.Trim
-                STR64 = CType((String.Format("{0:F1}", CDbl(Label415.Text))), Double) & " °C"
-                STR65 = CType((String.Format("{0:F1}", CDbl(Label412.Text))), Double) & " °C"
-                STR70 = CType((String.Format("{0:F1}", CDbl(Label411.Text))), Double) & " kPa"
+                VEvFluidoInternoPortata = Label550.Text.Trim & " g/s = " & CInt(Label551.Text) & " kg/h"
+                VEvFluidoInternoTempCond = CType((String.Format("{0:F1}", CDbl(Label554.Text))), Double) & " °C"
+                VEvTempSottoraffreddamento = CType((String.Format("{0:F1}", CDbl(Label414.Text))), Double) & " °C"
+                VEvTitoloVapore = Label555.Text.Trim
+                VEvFluidoTempEvaporazione = CType((String.Format("{0:F1}", CDbl(Label415.Text))), Double) & " °C"
+                VEvTempSurriscaldamento = CType((String.Format("{0:F1}", CDbl(Label412.Text))), Double) & " °C"
+                VEvFluidoInternoCadutaPressione = CType((String.Format("{0:F1}", CDbl(Label411.Text))), Double) & " kPa"
                 ' The caption at 1350 takes the place that "CounterFlow Calculation" holds in the
                 ' fallback text.
-                STR20 = Label406.Text & " kW " & ListBox4.Items(1350 + APP_Y)
+                VEvResa = Label406.Text & " kW " & ListBox4.Items(1350 + APP_Y)
 
 
-                ' This is the same pressure drop as STR18, but with a tab before "Pa" for the
-                ' tab-aligned summary. It gets the same dry-value handling.
-                Dim STR71 As String = CType((String.Format("{0:F0}", CDbl(lblEvaporanteAriaPerditaDiCarico.Text))), Double) & vbTab & "Pa"
-                HandleDryData(STR71, lblEvaporanteAriaPerditaDiCarico_Dry.Text)
+                ' This is the same pressure drop as VEvGasCadutaPressione, but with a tab before "Pa"
+                ' for the tab-aligned summary. It gets the same dry-value handling.
+                Dim VEvGasCadutaPressioneTesto As String = CType((String.Format("{0:F0}", CDbl(lblEvaporanteAriaPerditaDiCarico.Text))), Double) & vbTab & "Pa"
+                HandleDryData(VEvGasCadutaPressioneTesto, lblEvaporanteAriaPerditaDiCarico_Dry.Text)
 
 
-                Dim STR481 As String = ListBox4.Items(1030 + APP_Y)
+                Dim REvBatteriaTesto As String = ListBox4.Items(1030 + APP_Y)
 
 
                 ' Captions are concatenated here without Trim, so any padding in the ListBox4
                 ' entries moves the tab columns.
-                TextBox191.Text = STR481 & vbTab & TextBox231.Text & vbCrLf & vbCrLf & _
+                TextBox191.Text = REvBatteriaTesto & vbTab & TextBox231.Text & vbCrLf & vbCrLf & _
                 ListBox4.Items(1050 + APP_Y) & vbTab & TextBox235.Text & vbTab & _
                 vbTab & ListBox4.Items(1070 + APP_Y) & vbTab & CType((String.Format("{0:F1}", CDbl(Label366.Text))), Double) & vbTab & "m2" & vbTab & ListBox4.Items(1090 + APP_Y) & vbTab & _
                 CType((String.Format("{0:F1}", CDbl(Label360.Text))), Double) & vbTab & "dm3" & vbCrLf & _
                 ListBox4.Items(1060 + APP_Y) & vbTab & TextBox233.Text & vbTab & vbTab & ListBox4.Items(1080 + APP_Y) & vbTab & _
                 Label367.Text & vbTab & "m2" & vbTab & ListBox4.Items(1100 + APP_Y) & vbTab & CType((String.Format("{0:F1}", CDbl(Label362.Text))), Double) & vbTab & _
                 "kg" & vbCrLf & vbCrLf & _
-                ListBox4.Items(1110 + APP_Y) & vbTab & STR00 & vbTab & "/" & vbTab & CType((String.Format("{0:F2}", CDbl(Label379.Text))), Double) & vbTab & "kPa" & vbCrLf & _
+                ListBox4.Items(1110 + APP_Y) & vbTab & strAirDefinition & vbTab & "/" & vbTab & CType((String.Format("{0:F2}", CDbl(Label379.Text))), Double) & vbTab & "kPa" & vbCrLf & _
                 ListBox4.Items(1120 + APP_Y) & vbTab & CType((String.Format("{0:F2}", CDbl(Label548.Text))), Double) & vbTab & "m3/s  " & vbTab & "=" & vbTab & _
                 CInt(Label548.Text * 3600) & vbTab & "m3/h" & vbTab & Label549.Text & vbTab & "kg/s" & vbCrLf & _
                 ListBox4.Items(1130 + APP_Y) & vbTab & Label432.Text & vbTab & "m/s" & vbCrLf & _
@@ -230,7 +230,7 @@ Partial Public Class frmMain
                 ListBox4.Items(1160 + APP_Y) & vbTab & Label552.Text & vbTab & "g/kg" & vbTab & "−>" & vbTab & Label553.Text & vbTab & "g/kg" & vbCrLf & _
                 ListBox4.Items(1170 + APP_Y) & vbTab & Label448.Text & vbTab & "g/s" & vbCrLf & _
                 ListBox4.Items(1180 + APP_Y) & vbTab & Label449.Text & vbCrLf & _
-                ListBox4.Items(1190 + APP_Y) & vbTab & STR71 & vbCrLf & vbCrLf & _
+                ListBox4.Items(1190 + APP_Y) & vbTab & VEvGasCadutaPressioneTesto & vbCrLf & vbCrLf & _
                 ListBox4.Items(1210 + APP_Y) & vbTab & TextBox244.Text & vbTab & "/" & vbTab & CType((String.Format("{0:F1}", CDbl(Label557.Text))), Double) & vbTab & "kPa" & vbCrLf & _
                 ListBox4.Items(1120 + APP_Y) & vbTab & Label550.Text & vbTab & "g/s  " & vbTab & "=" & vbTab & CInt(Label551.Text) & vbTab & "kg/h" & vbCrLf & _
                 ListBox4.Items(1220 + APP_Y) & vbTab & CType((String.Format("{0:F1}", CDbl(Label554.Text))), Double) & vbTab & "°C (dew)" & vbTab & vbCrLf & _
@@ -241,33 +241,33 @@ Partial Public Class frmMain
                 ListBox4.Items(1190 + APP_Y) & vbTab & CType((String.Format("{0:F1}", CDbl(Label411.Text))), Double) & vbTab & "kPa" & vbCrLf & vbCrLf & _
                 ListBox4.Items(1310 + APP_Y) & vbTab & Label406.Text & vbTab & "kW" & vbTab & ListBox4.Items(1350 + APP_Y)
                 ' The safety factor, fouling factor and altitude rows are added only when their
-                ' value is nonzero. Otherwise their STR caption and value stay empty, and the
+                ' value is nonzero. Otherwise their REv caption and VEv value stay empty, and the
                 ' matching document labels are blank. CDbl throws if the label text is empty or
                 ' not numeric.
                 If CDbl(Label378.Text) <> 0 Then
                     TextBox191.Text = TextBox191.Text & vbCrLf & _
                                       ListBox4.Items(1320 + APP_Y) & vbTab & Label378.Text & vbTab & "%"
-                    STR8 = ListBox4.Items(1320 + APP_Y)
-                    STR80 = Label378.Text.Trim & " %"
+                    REvFattoreSicurezza = ListBox4.Items(1320 + APP_Y)
+                    VEvFattoreSicurezza = Label378.Text.Trim & " %"
                 End If
                 If CDbl(Label373.Text) <> 0 Then
                     TextBox191.Text = TextBox191.Text & vbCrLf & _
                     ListBox4.Items(1330 + APP_Y) & vbTab & Label373.Text & vbTab & "*10^-4" & vbTab & "m2°K/W"
-                    STR84 = ListBox4.Items(1330 + APP_Y)
-                    STR82 = Label373.Text.Trim & " *10^-4 m2°K/W"
+                    REvFattoreFouling = ListBox4.Items(1330 + APP_Y)
+                    VEvFattoreFouling = Label373.Text.Trim & " *10^-4 m2°K/W"
                 End If
                 ' An altitude of 0 is treated as not given, and the row is left out. CInt rounds
                 ' the altitude to whole metres.
                 If ALTEZZA_slm__Evaporator__RE <> 0 Then
                     TextBox191.Text = TextBox191.Text & vbCrLf & _
                     ListBox4.Items(1340 + APP_Y) & vbTab & CInt(ALTEZZA_slm__Evaporator__RE) & vbTab & "m"
-                    STR83 = ListBox4.Items(1340 + APP_Y)
-                    STR91 = CInt(ALTEZZA_slm__Evaporator__RE) & " m"
+                    REvAltezzaSlm = ListBox4.Items(1340 + APP_Y)
+                    VEvAltezzaSlm = CInt(ALTEZZA_slm__Evaporator__RE) & " m"
                 End If
 
             Else
 
-                ' This fallback fills only TextBox191. The STR value strings keep their empty
+                ' This fallback fills only TextBox191. The ev.../VEv... value strings keep their empty
                 ' initial values, and the document labels get the English captions set at the top.
                 ' It also formats the condensing and evaporating temperatures with two decimals,
                 ' where the localized branch uses one.
@@ -277,7 +277,7 @@ Partial Public Class frmMain
                 "Fin  Material:" & vbTab & TextBox233.Text & vbTab & vbTab & "Int. Surface:" & vbTab & _
                 Label367.Text & vbTab & "m2" & vbTab & "Weight:  " & vbTab & Label362.Text & vbTab & _
                 "kg" & vbCrLf & vbCrLf & _
-                "External Gas:" & vbTab & vbTab & vbTab & STR00 & vbTab & "/" & vbTab & Label379.Text & vbTab & "kPa" & vbCrLf & _
+                "External Gas:" & vbTab & vbTab & vbTab & strAirDefinition & vbTab & "/" & vbTab & Label379.Text & vbTab & "kPa" & vbCrLf & _
                 "    Flow Rate" & vbTab & vbTab & vbTab & CType((String.Format("{0:F2}", CDbl(Label548.Text))), Double) & vbTab & "m3/s  " & vbTab & "=" & vbTab & _
                 CInt(Label548.Text * 3600) & vbTab & "m3/h" & vbTab & Label549.Text & vbTab & "kg/s" & vbCrLf & _
                 "    Velocity" & vbTab & vbTab & vbTab & Label432.Text & vbTab & "m/s" & vbCrLf & _
@@ -339,76 +339,76 @@ Partial Public Class frmMain
             ' The caption and value labels are filled only outside the custom print mode. In that
             ' mode the document relies on txtText alone.
             If Not GlobalVars.regCtl.ZenreVanModPrint Then
-                f.lblBatteria.Text = STR1.Trim
-                f.lblMaterialeTubi.Text = STR2.Trim
-                f.lblMaterialeAlette.Text = STR3.Trim
-                f.lblEvGas.Text = STR4.Trim
-                f.lblEvGasPortata.Text = STR42.Trim
-                f.lblEvGasVelocità.Text = STR43.Trim
-                f.lblEvGasTemp.Text = STR44.Trim
-                f.lblEvGasUmidità.Text = STR45.Trim
-                f.lblEvGasCadutaPressione.Text = STR6.Trim
+                f.lblBatteria.Text = strHeadingBatteria.Trim
+                f.lblMaterialeTubi.Text = strHeadingTubeMaterial.Trim
+                f.lblMaterialeAlette.Text = strHeadingFinMaterial.Trim
+                f.lblEvGas.Text = strHeadingExternalGas.Trim
+                f.lblEvGasPortata.Text = strHeadingExternalGasFlow.Trim
+                f.lblEvGasVelocità.Text = strHeadingExternalGasVelocity.Trim
+                f.lblEvGasTemp.Text = strHeadingExternalGasTemp.Trim
+                f.lblEvGasUmidità.Text = strHeadingExternalGasHumidity.Trim
+                f.lblEvGasCadutaPressione.Text = strHeadingExternalGasPressureDrop.Trim
 
-                f.lblEvFluidoInterno.Text = STR5.Trim
-                f.lblEvFluidoInternoPortata.Text = STR501.Trim
-                f.lblEvFluidoIntenroTempCond.Text = STR51.Trim
-                f.lblEvTempSottoraffreddamento.Text = STR55.Trim
-                f.lblEvTitoloValpore.Text = STR52.Trim
-                f.lblEvTempSurriscaldamento.Text = STR81.Trim
-                f.lblFluidoTempEvaporazione.Text = STR53.Trim
-                f.lblEvFluidoInternoCadutaPressione.Text = STR54.Trim
+                f.lblEvFluidoInterno.Text = strHeadingInternalGas.Trim
+                f.lblEvFluidoInternoPortata.Text = strHeadingInternalGasFlow.Trim
+                f.lblEvFluidoIntenroTempCond.Text = REvFluidoInternoTempCond.Trim
+                f.lblEvTempSottoraffreddamento.Text = REvTempSottoraffreddamento.Trim
+                f.lblEvTitoloValpore.Text = REvTitoloVapore.Trim
+                f.lblEvTempSurriscaldamento.Text = REvTempSurriscaldamento.Trim
+                f.lblFluidoTempEvaporazione.Text = REvFluidoTempEvaporazione.Trim
+                f.lblEvFluidoInternoCadutaPressione.Text = strHeadingInternalGasPressureDrop.Trim
 
-                f.lblEvResa.Text = STR7.Trim
-                f.lblEvFattoreSicurezza.Text = STR8.Trim
-                f.lblEvFattoreFouling.Text = STR84.Trim
-                f.lblEvAltezzaSlm.Text = STR83.Trim
+                f.lblEvResa.Text = REvResa.Trim
+                f.lblEvFattoreSicurezza.Text = REvFattoreSicurezza.Trim
+                f.lblEvFattoreFouling.Text = REvFattoreFouling.Trim
+                f.lblEvAltezzaSlm.Text = REvAltezzaSlm.Trim
 
-                f.lblBatteriaVal.Text = TEMPO.Trim
-                f.lblTubiVal0.Text = STR901.Trim
-                f.lblAletteVal0.Text = STR902.Trim
+                f.lblBatteriaVal.Text = batteria.Trim
+                f.lblTubiVal0.Text = evMaterialeTubi.Trim
+                f.lblAletteVal0.Text = evMaterialeAlette.Trim
 
-                f.lblTubiVal1.Text = STR903.Trim
-                f.lblAletteVal1.Text = STR904.Trim
-                f.lblTubiVal2.Text = STR905.Trim
-                f.lblAletteVal2.Text = STR911.Trim
+                f.lblTubiVal1.Text = evTubi1.Trim
+                f.lblAletteVal1.Text = evAlette1.Trim
+                f.lblTubiVal2.Text = evTubi2.Trim
+                f.lblAletteVal2.Text = evAlette2.Trim
 
-                f.lblTubiVal3.Text = STR912.Trim
-                f.lblAletteVal3.Text = STR913.Trim
-                f.lblTubiVal4.Text = STR914.Trim
-                f.lblAletteVal4.Text = STR915.Trim
+                f.lblTubiVal3.Text = evTubi3.Trim
+                f.lblAletteVal3.Text = evAlette3.Trim
+                f.lblTubiVal4.Text = evTubi4.Trim
+                f.lblAletteVal4.Text = evAlette4.Trim
 
-                f.lblEvGasVal.Text = STR10.Trim
-                f.lblEvGasPortataVal.Text = STR11.Trim
-                f.lblEvGasVelocitàVal.Text = STR12.Trim
-                f.lblEvGasUmiditàVal.Text = STR14.Trim
-                f.lblEvGasCadutaPressioneVal.Text = STR18.Trim
-                f.lblEvGasTempVal.Text = STR13.Trim
+                f.lblEvGasVal.Text = VEvGas.Trim
+                f.lblEvGasPortataVal.Text = VEvGasPortata.Trim
+                f.lblEvGasVelocitàVal.Text = VEvGasVelocità.Trim
+                f.lblEvGasUmiditàVal.Text = VEvGasUmidità.Trim
+                f.lblEvGasCadutaPressioneVal.Text = VEvGasCadutaPressione.Trim
+                f.lblEvGasTempVal.Text = VEvGasTemp.Trim
 
-                f.lblEvGasAcqua.Text = STR46.Trim
+                f.lblEvGasAcqua.Text = strHeadingExternalGasWater.Trim
                 ' These three values were built from already-trimmed parts, so they are assigned
                 ' without Trim.
-                f.lblEvGasAcquaVal.Text = STR15
-                f.lblEvGasAcquaCondensata.Text = STR461.Trim
-                f.lblEvGasAcquaCondensataVal.Text = STR16
+                f.lblEvGasAcquaVal.Text = VEvGasAcqua
+                f.lblEvGasAcquaCondensata.Text = strHeadingCondensedWater.Trim
+                f.lblEvGasAcquaCondensataVal.Text = VEvGasAcquaCondensata
 
-                f.lblEvGasSHF.Text = STR48.Trim
-                f.lblEvGasSHFVal.Text = STR17
+                f.lblEvGasSHF.Text = strHeadingSHF.Trim
+                f.lblEvGasSHFVal.Text = VEvGasSHF
 
-                f.lblEvFluidoInternoVal.Text = STR19.Trim
-                f.lblEvFluidoInternoPortataVal.Text = STR60.Trim
+                f.lblEvFluidoInternoVal.Text = VEvFluidoInterno.Trim
+                f.lblEvFluidoInternoPortataVal.Text = VEvFluidoInternoPortata.Trim
                 ' "(dew)" is added only on the label, matching "°C (dew)" in the text summary.
-                f.lblEvFluidoInternotempCondVal.Text = STR61.Trim & " (dew)"
-                f.lblEvTempSottoraffreddamentoVal.Text = STR62.Trim
-                f.lblEvTitoloVaporeVal.Text = STR63.Trim
-                f.lblEvTempSurriscaldamentoVal.Text = STR65.Trim
-                f.lblEvFluidoInternoCadutaPressioneVal.Text = STR70.Trim
-                f.lblFluidoTempEvaporazioneVal.Text = STR64.Trim & " (dew)"
+                f.lblEvFluidoInternotempCondVal.Text = VEvFluidoInternoTempCond.Trim & " (dew)"
+                f.lblEvTempSottoraffreddamentoVal.Text = VEvTempSottoraffreddamento.Trim
+                f.lblEvTitoloVaporeVal.Text = VEvTitoloVapore.Trim
+                f.lblEvTempSurriscaldamentoVal.Text = VEvTempSurriscaldamento.Trim
+                f.lblEvFluidoInternoCadutaPressioneVal.Text = VEvFluidoInternoCadutaPressione.Trim
+                f.lblFluidoTempEvaporazioneVal.Text = VEvFluidoTempEvaporazione.Trim & " (dew)"
 
-                f.lblEvResaVal.Text = STR20.Trim
+                f.lblEvResaVal.Text = VEvResa.Trim
 
-                f.lblEvFattoreSicurezzaVal.Text = STR80.Trim
-                f.lblEvFattoreFoulingVal.Text = STR82.Trim
-                f.lblEvAltezzaSlmVal.Text = STR91.Trim
+                f.lblEvFattoreSicurezzaVal.Text = VEvFattoreSicurezza.Trim
+                f.lblEvFattoreFoulingVal.Text = VEvFattoreFouling.Trim
+                f.lblEvAltezzaSlmVal.Text = VEvAltezzaSlm.Trim
             End If
 
             ' The first loop grows the list to 51 entries (0 to 50 inclusive) so that list(i) has
