@@ -1012,7 +1012,7 @@ Public Class FrmAll
 
             GetActualCoil(coilDataInstance, fluidDataInstance, capacityDataInstance, airDataInstance)
 
-            Dim TotalHeatLoad As Double = 0
+            Dim oEvapCondPressure As Double = 0
             Dim iPassword As String = GlobalVars.regCtl.REcalcPassword
 
             '''''''''''''''''''''''''''''''''''''''''''''''''''''
@@ -1040,11 +1040,11 @@ Public Class FrmAll
 
             Dim iTIn_F_Fluid As Double
             Dim iTOut_F_Fluid As Double
-            Dim iTBubble_F_Fluid As Double
-            Dim iTDewPoint_F_Fluid As Double
-            Dim iAux_F_Fluid As Double
-            Dim iMotorFlowRate_F_Fluid As Double
-            Dim iVelocity_F_Fluid As Double
+            Dim iSuperheating_F_Fluid As Double
+            Dim iSubcooling_F_Fluid As Double
+            Dim iTEvapCond_F_Fluid As Double
+            Dim iFlowRate_F_Fluid As Double
+            Dim iTCondensation_F_Fluid As Double
 
             Dim iCapacity As Double
             Dim iLength As Double
@@ -1053,22 +1053,22 @@ Public Class FrmAll
             Dim iNCircuits As Double
             Dim iHeaderConfiguration As Integer
 
-            Dim iCoilProgressBar As Double
+            Dim iTimeoutMS As Double
 
             Dim iAirProp As Double
 
             Dim iConvergencySide As Integer
 
             Dim iDllwarnings As Integer
-            Dim iDllOverdesignedSurface As Double
-            Dim iCondensingRHLimit As Double
-            Dim iDllExtra1 As Double
-            Dim iDllExtra2 As Double
+            Dim oFluidSpecificHeat As Double
+            Dim oFluidSpecificWeight As Double
+            Dim oFluidViscosity As Double
+            Dim oFluidConductivity As Double
 
             Dim returnValue As Long
-            Dim iProjectCommand As Double
+            Dim oReynolds As Double
 
-            Dim iTout_Calc As Double
+            Dim oDryAirPressureDrop As Double
 
             'Outputs
             Dim oAirFlowRate As Double
@@ -1090,8 +1090,8 @@ Public Class FrmAll
             Dim oFluidPressureDrop As Double
             Dim oCapacity As Double
             Dim oMaxCapacity As Double
-            Dim oCapacityAux1 As Double
-            Dim oCapacityAux2 As Double
+            Dim oLength As Double
+            Dim oHeight As Double
             Dim oNRows As Double
             Dim oNCircuits As Double
             Dim oPrimarySurface As Double
@@ -1121,7 +1121,7 @@ Public Class FrmAll
             iHeaderValue1 = DllFunctions.GetHeaderValue1(GlobalVars.ActualCoilType, coilDataInstance)
             iHeaderValue2 = DllFunctions.GetHeaderValue2(GlobalVars.ActualCoilType, coilDataInstance)
             iCircuitsType = DllFunctions.GetCircuitsType(coilDataInstance)
-            Dim iHeaderSettingType As Double = 0
+            Dim iNotUsedTubes As Double = 0
             iMaxAllowFluidPressureDrop = DllFunctions.GetMaxAllowFluidPressureDrop(GlobalVars.ActualCoilType, capacityDataInstance)
             iAMSL = DllFunctions.GetAMSL(capacityDataInstance)
             iFoulingFactor = DllFunctions.GetFoulingFactor(capacityDataInstance)
@@ -1135,12 +1135,12 @@ Public Class FrmAll
 
             iTIn_F_Fluid = DllFunctions.GetFluidInletTemperature(fluidDataInstance)
             iTOut_F_Fluid = DllFunctions.GetFluidOutletTemperature(fluidDataInstance)
-            iTBubble_F_Fluid = DllFunctions.GetFluidSuperheating(GlobalVars.ActualCoilType, fluidDataInstance)
-            iTDewPoint_F_Fluid = DllFunctions.GetFluidSubcooling(GlobalVars.ActualCoilType, fluidDataInstance)
-            iAux_F_Fluid = DllFunctions.GetEvaporatingOrCondensingTemperature(GlobalVars.ActualCoilType, fluidDataInstance)
+            iSuperheating_F_Fluid = DllFunctions.GetFluidSuperheating(GlobalVars.ActualCoilType, fluidDataInstance)
+            iSubcooling_F_Fluid = DllFunctions.GetFluidSubcooling(GlobalVars.ActualCoilType, fluidDataInstance)
+            iTEvapCond_F_Fluid = DllFunctions.GetEvaporatingOrCondensingTemperature(GlobalVars.ActualCoilType, fluidDataInstance)
 
-            iMotorFlowRate_F_Fluid = DllFunctions.GetFluidFlowRate(fluidDataInstance)
-            iVelocity_F_Fluid = 0
+            iFlowRate_F_Fluid = DllFunctions.GetFluidFlowRate(fluidDataInstance)
+            iTCondensation_F_Fluid = 0
 
             iCapacity = DllFunctions.GetCapacity(capacityDataInstance)
             iLength = DllFunctions.GetLength(coilDataInstance)
@@ -1157,24 +1157,24 @@ Public Class FrmAll
             Dim iAux3 As Double = 0
             Dim iAux4 As Double = 0
             iConvergencySide = 1
-            iProjectCommand = 0
-            Dim iCalcTime As Double = 1
+            oReynolds = 0
+            Dim iDehumidification As Double = 1
             iDllwarnings = 0
-            iCoilProgressBar = REcalcTimeoutMS
-            iTout_Calc = 0
+            iTimeoutMS = REcalcTimeoutMS
+            oDryAirPressureDrop = 0
 
             ' Arguments are positional and must follow the DLL declaration order exactly. Most are
             ' Double, so a swapped or inserted argument still compiles and silently shifts every
             ' later value. The o-prefixed locals start at zero or Nothing and are read back below
             ' as results.
-            returnValue = REcalcFunctions.DLL(iMode, iGeometry, iTubesType, iFinSpacing, iFreeFinSpacing, iFinType, iFinOption, iTurboFin, iFluid, iFluidConcentration, iHeaderValue1, iHeaderValue2, iCircuitsType, iHeaderSettingType, iMaxAllowFluidPressureDrop, iAMSL, iFoulingFactor, iSafetyFactor, iTotFlowRate, iTotVelocity,
-                iTin, iHumidityIn, iTOut, iTIn_F_Fluid, iTOut_F_Fluid, iTBubble_F_Fluid, iTDewPoint_F_Fluid, iAux_F_Fluid, iMotorFlowRate_F_Fluid, iVelocity_F_Fluid, iCapacity, iLength, iHeight, iNRows, iNCircuits, iHeaderConfiguration, iCalcTime,
+            returnValue = REcalcFunctions.DLL(iMode, iGeometry, iTubesType, iFinSpacing, iFreeFinSpacing, iFinType, iFinOption, iTurboFin, iFluid, iFluidConcentration, iHeaderValue1, iHeaderValue2, iCircuitsType, iNotUsedTubes, iMaxAllowFluidPressureDrop, iAMSL, iFoulingFactor, iSafetyFactor, iTotFlowRate, iTotVelocity,
+                iTin, iHumidityIn, iTOut, iTIn_F_Fluid, iTOut_F_Fluid, iSuperheating_F_Fluid, iSubcooling_F_Fluid, iTEvapCond_F_Fluid, iFlowRate_F_Fluid, iTCondensation_F_Fluid, iCapacity, iLength, iHeight, iNRows, iNCircuits, iHeaderConfiguration, iDehumidification,
                 oAirFlowRate, oAirVelocity, oAirTin, oAirHumidityIn, oAirTOut, oAirHumidityOut, oAirPressureDrop, oSHF, oCondensedWater,
                 oFluidTin, oFluidTOut, oFluidAux1, oFluidAux2, oFluidAux3, oFluidFlowRate, oFluidVelocity, oFluidPressureDrop,
-                oCapacity, oMaxCapacity, oCapacityAux1, oCapacityAux2, oNRows, oNCircuits, oPrimarySurface, oSecondarySurface, oInsideVolume, oWeight, oCapacityAirPressureDrop, oHeader,
-                oAux1, oAux2, oAux3, oAux4, oAux5, oCoilCode, oMessage, TotalHeatLoad,
-                iPassword, iAirProp, iOutput, iAux1, iAux2, iAux3, iAux4, iConvergencySide, iCoilProgressBar, iProjectCommand, iDllwarnings, iDllOverdesignedSurface, iCondensingRHLimit, iDllExtra1, iDllExtra2,
-                GlobalVars.regCtl.RecalcCheckInput, 0, iTout_Calc, 0, 0)
+                oCapacity, oMaxCapacity, oLength, oHeight, oNRows, oNCircuits, oPrimarySurface, oSecondarySurface, oInsideVolume, oWeight, oCapacityAirPressureDrop, oHeader,
+                oAux1, oAux2, oAux3, oAux4, oAux5, oCoilCode, oMessage, oEvapCondPressure,
+                iPassword, iAirProp, iOutput, iAux1, iAux2, iAux3, iAux4, iConvergencySide, iTimeoutMS, oReynolds, iDllwarnings, oFluidSpecificHeat, oFluidSpecificWeight, oFluidViscosity, oFluidConductivity,
+                GlobalVars.regCtl.RecalcCheckInput, 0, oDryAirPressureDrop, 0, 0)
 
             ' On a failed return code the results labels keep the values from the previous run.
             ' CInt throws OverflowException if the Long is outside the Integer range.
