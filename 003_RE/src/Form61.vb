@@ -109,8 +109,8 @@ Public Class Form61
         Button8.BackColor = SystemColors.Control
         Button10.BackColor = SystemColors.Control
         _TASTO_ATTIVO = 6
-        Dim form63 As New Form64
-        form63.ShowDialog()
+        Dim form64 As New Form64
+        form64.ShowDialog()
     End Sub
 
     Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click

@@ -403,41 +403,41 @@ Partial Public Class frmMain
         ' The coil type is set before the dialog opens, so it is already in place while the shared
         ' geometry dialog runs.
         ActualCoilType = COIL_TYPE.CONDENSING
-        Dim Form140 As New frmGeometry
+        Dim frm As New frmGeometry
         ' Texts are looked up as a base index plus the language offset. The bases are 10 apart, so
         ' an offset of 10 or more would land in the next text's block.
-        Form140.Text = ListBox4.Items(770 + LANGUAGE__FILE)
-        Form140.ShowDialog()
-        Form140.Dispose()
+        frm.Text = ListBox4.Items(770 + LANGUAGE__FILE)
+        frm.ShowDialog()
+        frm.Dispose()
     End Sub
     Private Sub Button88_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button88.Click
-        Dim Form13 As New frmTubeTypeCondensing '(Tube Type)
-        Form13.Text = ListBox4.Items(780 + LANGUAGE__FILE)
-        Form13.ShowDialog()
-        Form13.Dispose()
+        Dim frm As New frmTubeTypeCondensing '(Tube Type)
+        frm.Text = ListBox4.Items(780 + LANGUAGE__FILE)
+        frm.ShowDialog()
+        frm.Dispose()
     End Sub
     Private Sub Button86_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button86.Click
-        Dim Form34 As New frmFinsSpacingCondensing '(Fins Spacing)
-        Form34.Text = ListBox4.Items(740 + LANGUAGE__FILE)
-        Form34.ShowDialog()
-        Form34.Dispose()
+        Dim frm As New frmFinsSpacingCondensing '(Fins Spacing)
+        frm.Text = ListBox4.Items(740 + LANGUAGE__FILE)
+        frm.ShowDialog()
+        frm.Dispose()
     End Sub
     Private Sub Button87_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button87.Click
-        Dim Form35 As New frmFinsTypeCondensing '(Fins Type)
-        Form35.Text = ListBox4.Items(790 + LANGUAGE__FILE)
-        TranslateCtl(Form35.INFO)
-        Form35.ShowDialog()
-        Form35.Dispose()
+        Dim frm As New frmFinsTypeCondensing '(Fins Type)
+        frm.Text = ListBox4.Items(790 + LANGUAGE__FILE)
+        TranslateCtl(frm.INFO)
+        frm.ShowDialog()
+        frm.Dispose()
     End Sub
 
     Private Sub Button95_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button95.Click
-        Dim Form15 As New frmFreon '(Cond: Fluid)
-        Form15.LoadFluid(FLUIDO__Condenser__RE, Label426.Text)
-        Form15.ShowDialog()
+        Dim frm As New frmFreon '(Cond: Fluid)
+        frm.LoadFluid(FLUIDO__Condenser__RE, Label426.Text)
+        frm.ShowDialog()
         ' Nothing changes unless the dialog was confirmed. A new fluid also resets the superheat
         ' to that fluid's default, discarding any earlier value, and then the form is refreshed.
-        If Form15.ok Then
-            FLUIDO__Condenser__RE = Form15._fluid
+        If frm.ok Then
+            FLUIDO__Condenser__RE = frm._fluid
             T1_D_SURR__Condenser__RE = T1_D_SURR__Condenser__RE_default(FLUIDO__Condenser__RE)
             Form1_activated(Nothing, Nothing)
         End If

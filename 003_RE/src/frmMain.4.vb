@@ -474,24 +474,24 @@ Partial Public Class frmMain
     Private Sub Button39_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button39.Click
         ' header
         Dim lang As Integer
-        Dim FORM_8 As New Form4
+        Dim frm As New Form4
 
         lang = LANGUAGE__FILE
-        FORM_8.Text = ListBox4.Items(780 + lang)
-        FORM_8.ShowDialog()
-        FORM_8.Dispose()
+        frm.Text = ListBox4.Items(780 + lang)
+        frm.ShowDialog()
+        frm.Dispose()
 
     End Sub
 
     Private Sub Button44_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button44.Click
         ' interasse tubi e pettine
         Dim lang As Integer
-        Dim FORM_10 As New frmFinsSpacingHeating
+        Dim frm As New frmFinsSpacingHeating
 
         lang = LANGUAGE__FILE
-        FORM_10.Text = ListBox4.Items(740 + lang)
-        FORM_10.ShowDialog()
-        FORM_10.Dispose()
+        frm.Text = ListBox4.Items(740 + lang)
+        frm.ShowDialog()
+        frm.Dispose()
 
     End Sub
 
@@ -499,98 +499,98 @@ Partial Public Class frmMain
     Private Sub Button43_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button43.Click
         ' finned tubes
         Dim lang As Integer
-        Dim FORM_12 As New frmFinsTypeHeating
+        Dim frm As New frmFinsTypeHeating
 
         lang = LANGUAGE__FILE
-        FORM_12.Text = ListBox4.Items(790 + lang)
-        TranslateCtl(FORM_12.INFO)
-        FORM_12.ShowDialog()
-        FORM_12.Dispose()
+        frm.Text = ListBox4.Items(790 + lang)
+        TranslateCtl(frm.INFO)
+        frm.ShowDialog()
+        frm.Dispose()
 
     End Sub
     Private Sub Button49_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button49.Click
         ' Fluido lato tubo
         Dim lang As Integer
-        Dim FORM_13 As New frmFluidHeating
+        Dim frm As New frmFluidHeating
 
         lang = LANGUAGE__FILE
-        FORM_13.Text = ListBox4.Items(730 + lang)
-        FORM_13.RadioButton1.Text = ListBox4.Items(1550 + lang)
-        FORM_13.RadioButton2.Text = ListBox4.Items(1560 + lang)
-        FORM_13.RadioButton3.Text = ListBox4.Items(1570 + lang)
-        FORM_13.RadioButton4.Text = ListBox4.Items(1580 + lang)
-        FORM_13.Label96.Text = ListBox4.Items(1500 + lang) '"Pressione lato tubo bar"
-        FORM_13.Label95.Text = ListBox4.Items(1510 + lang)
-        FORM_13.Label94.Text = ListBox4.Items(1520 + lang)
-        FORM_13.Label93.Text = ListBox4.Items(1530 + lang)
-        FORM_13.Label92.Text = ListBox4.Items(1540 + lang)
-        FORM_13.Label92.Text = ListBox4.Items(1540 + lang)
-        TranslateCtl(FORM_13.INFO)
-        FORM_13.ShowDialog()
-        FORM_13.Dispose()
+        frm.Text = ListBox4.Items(730 + lang)
+        frm.RadioButton1.Text = ListBox4.Items(1550 + lang)
+        frm.RadioButton2.Text = ListBox4.Items(1560 + lang)
+        frm.RadioButton3.Text = ListBox4.Items(1570 + lang)
+        frm.RadioButton4.Text = ListBox4.Items(1580 + lang)
+        frm.Label96.Text = ListBox4.Items(1500 + lang) '"Pressione lato tubo bar"
+        frm.Label95.Text = ListBox4.Items(1510 + lang)
+        frm.Label94.Text = ListBox4.Items(1520 + lang)
+        frm.Label93.Text = ListBox4.Items(1530 + lang)
+        frm.Label92.Text = ListBox4.Items(1540 + lang)
+        frm.Label92.Text = ListBox4.Items(1540 + lang)
+        TranslateCtl(frm.INFO)
+        frm.ShowDialog()
+        frm.Dispose()
     End Sub
 
     Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
         ' Spessori tubi e alette
         Dim lang As Integer
-        Dim FORM_3 As New Form8
+        Dim frm As New Form8
 
         lang = LANGUAGE__FILE
-        FORM_3.Text = ListBox4.Items(760 + lang)
-        TranslateCtl(FORM_3.GroupBox1)
-        TranslateCtl(FORM_3.GroupBox2)
-        FORM_3.ShowDialog()
-        FORM_3.Dispose()
+        frm.Text = ListBox4.Items(760 + lang)
+        TranslateCtl(frm.GroupBox1)
+        TranslateCtl(frm.GroupBox2)
+        frm.ShowDialog()
+        frm.Dispose()
 
     End Sub
 
 
     Private Sub Button45_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button45.Click
         Dim lang As Integer
-        Dim FORM_14 As New Form9
+        Dim frm As New Form9
 
-        FORM_14.frmForm1 = Me 'elimina possibili conflitti tra parametri RE e RR
-        TranslateCtl(FORM_14.GroupBox1)
-        TranslateCtl(FORM_14.RadioButton1)
-        TranslateCtl(FORM_14.RadioButton2)
-        TranslateCtl(FORM_14.RadioButton3)
+        frm.frmForm1 = Me 'elimina possibili conflitti tra parametri RE e RR
+        TranslateCtl(frm.GroupBox1)
+        TranslateCtl(frm.RadioButton1)
+        TranslateCtl(frm.RadioButton2)
+        TranslateCtl(frm.RadioButton3)
         lang = LANGUAGE__FILE
-        FORM_14.Text = ListBox4.Items(750 + lang)
-        FORM_14.ShowDialog()
-        FORM_14.Dispose()
+        frm.Text = ListBox4.Items(750 + lang)
+        frm.ShowDialog()
+        frm.Dispose()
     End Sub
     Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button7.Click
         ' Fattori economici
         Dim lang As Integer
-        Dim FORM_2 As New Form10
+        Dim frm As New Form10
 
         lang = LANGUAGE__FILE
-        FORM_2.Text = ListBox4.Items(670 + lang)
-        FORM_2.GroupBox1.Text = ListBox4.Items(800 + lang)
-        FORM_2.GroupBox2.Text = ListBox4.Items(810 + lang)
-        FORM_2.GroupBox3.Text = ListBox4.Items(820 + lang)
-        FORM_2.Label5.Text = ListBox4.Items(830 + lang)
-        FORM_2.Label6.Text = ListBox4.Items(830 + lang)
-        FORM_2.Label3.Text = ListBox4.Items(840 + lang)
-        FORM_2.Label4.Text = ListBox4.Items(850 + lang)
-        FORM_2.Label1.Text = ListBox4.Items(860 + lang)
-        FORM_2.Label7.Text = ListBox4.Items(870 + lang)
-        FORM_2.Label2.Text = ListBox4.Items(880 + lang)
-        FORM_2.Label13.Text = ListBox4.Items(800 + lang)
-        FORM_2.RadioButton5.Text = ListBox4.Items(890 + lang)
-        FORM_2.RadioButton6.Text = ListBox4.Items(900 + lang)
-        FORM_2.RadioButton7.Text = ListBox4.Items(910 + lang)
+        frm.Text = ListBox4.Items(670 + lang)
+        frm.GroupBox1.Text = ListBox4.Items(800 + lang)
+        frm.GroupBox2.Text = ListBox4.Items(810 + lang)
+        frm.GroupBox3.Text = ListBox4.Items(820 + lang)
+        frm.Label5.Text = ListBox4.Items(830 + lang)
+        frm.Label6.Text = ListBox4.Items(830 + lang)
+        frm.Label3.Text = ListBox4.Items(840 + lang)
+        frm.Label4.Text = ListBox4.Items(850 + lang)
+        frm.Label1.Text = ListBox4.Items(860 + lang)
+        frm.Label7.Text = ListBox4.Items(870 + lang)
+        frm.Label2.Text = ListBox4.Items(880 + lang)
+        frm.Label13.Text = ListBox4.Items(800 + lang)
+        frm.RadioButton5.Text = ListBox4.Items(890 + lang)
+        frm.RadioButton6.Text = ListBox4.Items(900 + lang)
+        frm.RadioButton7.Text = ListBox4.Items(910 + lang)
         ' The dehumidification caption and fields appear only when vAircoil is set. Otherwise all
         ' three controls are hidden.
         If vAircoil Then
-            FORM_2.lblDehumidification.Text = ListBox4.Items(3260 + lang)
+            frm.lblDehumidification.Text = ListBox4.Items(3260 + lang)
         Else
-            FORM_2.lblDehumidification.Visible = False
-            FORM_2.txtDehumidification.Visible = False
-            FORM_2.lblDehumidificationPerc.Visible = False
+            frm.lblDehumidification.Visible = False
+            frm.txtDehumidification.Visible = False
+            frm.lblDehumidificationPerc.Visible = False
         End If
-        FORM_2.ShowDialog()
-        FORM_2.Dispose()
+        frm.ShowDialog()
+        frm.Dispose()
 
     End Sub
 
