@@ -16,13 +16,13 @@ Module DllFunctions
         Return 1
     End Function
     Public Function GetGeometry(ByRef coilDataInstance As CoilData) As Integer
-        If coilDataInstance.cmbGeometry.SelectedItem = "S22-8" Then Return 1
-        If coilDataInstance.cmbGeometry.SelectedItem = "S30-12" Then Return 3
+        If coilDataInstance.cmbGeometry.SelectedItem = "S22-8" Then Return ZenreVanDeclarations.GEOMETRY.S22_8
+        If coilDataInstance.cmbGeometry.SelectedItem = "S30-12" Then Return ZenreVanDeclarations.GEOMETRY.S30_12
         ' The engine's codes are those of ZenreVanDeclarations.GEOMETRY.
         If coilDataInstance.cmbGeometry.SelectedItem = "S35-12" Then Return ZenreVanDeclarations.GEOMETRY.S35_12
         If coilDataInstance.cmbGeometry.SelectedItem = "L35-12" Then Return ZenreVanDeclarations.GEOMETRY.L35_12
-        ' Any unlisted geometry, including no selection, gives 2.
-        Return 2
+        ' Any unlisted geometry, including no selection, gives S22-10.
+        Return ZenreVanDeclarations.GEOMETRY.S22_10
     End Function
     Public Function GetTubesType(ByRef coilDataInstance As CoilData) As Integer
         If coilDataInstance.cmbTubesMaterialAndThickness.SelectedItem = "CU-.28" Then Return 1
@@ -153,20 +153,20 @@ Module DllFunctions
         Return Double.Parse(capacityDataInstance.txtSafetyFactor.Text) / 100
     End Function
     Public Function GetAirFlowRate(ByRef airDataInstance As AirData) As Double
-        Dim VRef As Double = 0
+        Dim out As Double = 0
         ' TabStop marks the field as an entered input. When it is off, the text is not parsed and
         ' 0 is returned as "not given". The other TabStop checks below follow the same rule.
         If airDataInstance.txtFlowRate.TabStop Then
-            VRef = Double.Parse(airDataInstance.txtFlowRate.Text)
+            out = Double.Parse(airDataInstance.txtFlowRate.Text)
             ' With unit index 1 the value is divided by 3600, so 7200 becomes 2.
-            If airDataInstance.cmbFlowRateUnit.SelectedIndex = 1 Then VRef /= 3600
+            If airDataInstance.cmbFlowRateUnit.SelectedIndex = 1 Then out /= 3600
         End If
-        Return VRef
+        Return out
     End Function
     Public Function GetAirVelocity(ByRef airDataInstance As AirData) As Double
-        Dim Fac As Double = 0
-        If airDataInstance.txtVelocity.TabStop Then Fac = Double.Parse(airDataInstance.txtVelocity.Text)
-        Return Fac
+        Dim out As Double = 0
+        If airDataInstance.txtVelocity.TabStop Then out = Double.Parse(airDataInstance.txtVelocity.Text)
+        Return out
     End Function
     Public Function GetAirInletTemperature(ByRef airDataInstance As AirData) As Double
         Return Double.Parse(airDataInstance.txtTin.Text)
@@ -183,19 +183,19 @@ Module DllFunctions
     Public Function GetFluidInletTemperature(ByRef fluidDataInstance As FluidData) As Double
         Return Double.Parse(fluidDataInstance.txtTin.Text)
     End Function
-    Public Function GetFluidOutletTemperature(ByRef fluidDataoutstance As FluidData) As Double
+    Public Function GetFluidOutletTemperature(ByRef fluidDataInstance As FluidData) As Double
         Dim tout As Double = 0
-        If fluidDataoutstance.txtTOut.TabStop Then tout = Double.Parse(fluidDataoutstance.txtTOut.Text)
+        If fluidDataInstance.txtTOut.TabStop Then tout = Double.Parse(fluidDataInstance.txtTOut.Text)
         Return tout
     End Function
     Public Function GetFluidFlowRate(ByRef fluidDataInstance As FluidData) As Double
-        Dim tout As Double = 0
+        Dim out As Double = 0
         If fluidDataInstance.txtFlowRate.TabStop Then
             ' The engine takes m³/s, as frmMain passes it: l/s / 1000, and l/h also / 3600.
-            tout = Double.Parse(fluidDataInstance.txtFlowRate.Text) / 1000
-            If fluidDataInstance.cmbFlowRateUnit.SelectedIndex = 1 Then tout /= 3600
+            out = Double.Parse(fluidDataInstance.txtFlowRate.Text) / 1000
+            If fluidDataInstance.cmbFlowRateUnit.SelectedIndex = 1 Then out /= 3600
         End If
-        Return tout
+        Return out
     End Function
     ' Refrigerants only (evaporating and condensing): the inlet temperature box holds the
     ' evaporating or condensing temperature.
@@ -212,10 +212,10 @@ Module DllFunctions
         Return Double.Parse(fluidDataInstance.txtSubcooling.Text)
     End Function
     Public Function GetCapacity(ByRef capacityDataInstance As CapacityData) As Double
-        Dim tout As Double = 0
+        Dim out As Double = 0
         ' kW on the panel, W for the engine (as frmMain passes it).
-        If capacityDataInstance.txtCapacity.TabStop Then tout = Double.Parse(capacityDataInstance.txtCapacity.Text) * 1000
-        Return tout
+        If capacityDataInstance.txtCapacity.TabStop Then out = Double.Parse(capacityDataInstance.txtCapacity.Text) * 1000
+        Return out
     End Function
     Public Function GetLength(ByRef coilDataInstance As CoilData) As Double
         Return Double.Parse(coilDataInstance.txtLength.Text)
