@@ -292,7 +292,7 @@ Public Class CoilData
     ' Rows are parsed from text because the rows combo is editable.
     Try
       cmbCircuitsFixed.Items.Clear()
-      Dim rank As Double = CType(cmbNumberOfRows.Text.ToString, Double)
+      Dim rank As Double = CType(cmbNumberOfRows.Text, Double)
       Dim cc As Integer = 1
       Dim actualHeight As Double = CType(txtHeight.Text, Double)
       ' numTubes is height over tube step, for example 500 / 25 = 20, and it may be fractional.

@@ -55,8 +55,8 @@ Partial Public Class frmMain
     ''' temperatures.
     ''' </summary>
     Public Function REGetInputTRE()
-        Dim Input As Double
-        Dim Appoggio_dd As Double
+        Dim glide As Double
+        Dim DIMENSIONE_LATO_BATTERIA_mm As Double
         Dim Patm As Double
         Dim t_stringa As String
 
@@ -288,45 +288,45 @@ Partial Public Class frmMain
         ' because the exception is swallowed.
         Try
             Dim Input2 As Object = TextBox237.Text
-            Appoggio_dd = SharedFunctions.REConvertiNumero(Input2)
+            DIMENSIONE_LATO_BATTERIA_mm = SharedFunctions.REConvertiNumero(Input2)
             If GEOMETRIA__Evaporator__RE = 1 Or GEOMETRIA__Evaporator__RE = 2 Or GEOMETRIA__Evaporator__RE = 4 Then
-                Appoggio_dd = Int(Appoggio_dd / 25) * 25
+                DIMENSIONE_LATO_BATTERIA_mm = Int(DIMENSIONE_LATO_BATTERIA_mm / 25) * 25
             ElseIf GEOMETRIA__Evaporator__RE = 3 Or GEOMETRIA__Evaporator__RE = 9 Or GEOMETRIA__Evaporator__RE = 31 Then
-                Appoggio_dd = Int(Appoggio_dd / 35) * 35
+                DIMENSIONE_LATO_BATTERIA_mm = Int(DIMENSIONE_LATO_BATTERIA_mm / 35) * 35
             ElseIf GEOMETRIA__Evaporator__RE = 11 Then
-                Appoggio_dd = Int(Appoggio_dd / 40.5) * 40.5
+                DIMENSIONE_LATO_BATTERIA_mm = Int(DIMENSIONE_LATO_BATTERIA_mm / 40.5) * 40.5
             ElseIf GEOMETRIA__Evaporator__RE = 12 Then
-                Appoggio_dd = Int(Appoggio_dd / 35) * 35
+                DIMENSIONE_LATO_BATTERIA_mm = Int(DIMENSIONE_LATO_BATTERIA_mm / 35) * 35
             ElseIf GEOMETRIA__Evaporator__RE = 16 Then
-                Appoggio_dd = Int(Appoggio_dd / 42) * 42
+                DIMENSIONE_LATO_BATTERIA_mm = Int(DIMENSIONE_LATO_BATTERIA_mm / 42) * 42
             ElseIf GEOMETRIA__Evaporator__RE = 17 Then
-                Appoggio_dd = Int(Appoggio_dd / 60) * 60
+                DIMENSIONE_LATO_BATTERIA_mm = Int(DIMENSIONE_LATO_BATTERIA_mm / 60) * 60
             ElseIf GEOMETRIA__Evaporator__RE = 18 Then
-                Appoggio_dd = Int(Appoggio_dd / 50) * 50
+                DIMENSIONE_LATO_BATTERIA_mm = Int(DIMENSIONE_LATO_BATTERIA_mm / 50) * 50
             ElseIf GEOMETRIA__Evaporator__RE = 19 Then
-                Appoggio_dd = Int(Appoggio_dd / 50) * 50
+                DIMENSIONE_LATO_BATTERIA_mm = Int(DIMENSIONE_LATO_BATTERIA_mm / 50) * 50
             ElseIf GEOMETRIA__Evaporator__RE = 20 Then
-                Appoggio_dd = Int(Appoggio_dd / 40) * 40
+                DIMENSIONE_LATO_BATTERIA_mm = Int(DIMENSIONE_LATO_BATTERIA_mm / 40) * 40
             ElseIf GEOMETRIA__Evaporator__RE = 21 Then
-                Appoggio_dd = Int(Appoggio_dd / 35) * 35
+                DIMENSIONE_LATO_BATTERIA_mm = Int(DIMENSIONE_LATO_BATTERIA_mm / 35) * 35
             ElseIf GEOMETRIA__Evaporator__RE = 23 Then
-                Appoggio_dd = Int(Appoggio_dd / 19) * 19
+                DIMENSIONE_LATO_BATTERIA_mm = Int(DIMENSIONE_LATO_BATTERIA_mm / 19) * 19
             ElseIf GEOMETRIA__Evaporator__RE = 24 Then
-                Appoggio_dd = Int(Appoggio_dd / 20) * 20
+                DIMENSIONE_LATO_BATTERIA_mm = Int(DIMENSIONE_LATO_BATTERIA_mm / 20) * 20
             ElseIf GEOMETRIA__Evaporator__RE = 25 Then
-                Appoggio_dd = Int(Appoggio_dd / 19) * 19
+                DIMENSIONE_LATO_BATTERIA_mm = Int(DIMENSIONE_LATO_BATTERIA_mm / 19) * 19
             ElseIf GEOMETRIA__Evaporator__RE = 26 Then
-                Appoggio_dd = Int(Appoggio_dd / 18) * 18
+                DIMENSIONE_LATO_BATTERIA_mm = Int(DIMENSIONE_LATO_BATTERIA_mm / 18) * 18
             ElseIf GEOMETRIA__Evaporator__RE = 27 Then
-                Appoggio_dd = Int(Appoggio_dd / 25) * 25
+                DIMENSIONE_LATO_BATTERIA_mm = Int(DIMENSIONE_LATO_BATTERIA_mm / 25) * 25
             ElseIf GEOMETRIA__Evaporator__RE = 28 Then
-                Appoggio_dd = Int(Appoggio_dd / 25) * 25
+                DIMENSIONE_LATO_BATTERIA_mm = Int(DIMENSIONE_LATO_BATTERIA_mm / 25) * 25
             ElseIf GEOMETRIA__Evaporator__RE = 29 Then
-                Appoggio_dd = Int(Appoggio_dd / 25) * 25
+                DIMENSIONE_LATO_BATTERIA_mm = Int(DIMENSIONE_LATO_BATTERIA_mm / 25) * 25
             ElseIf GEOMETRIA__Evaporator__RE = 30 Then
-                Appoggio_dd = Int(Appoggio_dd / 19.05) * 19.05
+                DIMENSIONE_LATO_BATTERIA_mm = Int(DIMENSIONE_LATO_BATTERIA_mm / 19.05) * 19.05
             End If
-            TextBox237.Text = Appoggio_dd
+            TextBox237.Text = DIMENSIONE_LATO_BATTERIA_mm
         Catch
         Finally
         End Try
@@ -379,11 +379,11 @@ Partial Public Class frmMain
         If TextBox243.Text <> "" Then
 
 
-            ' Input is filled by fluidoTRE. With condensing temperature 50 and subcooling 3, the
-            ' derived temperature is 47 - Input.
-            Call fluidoTRE(FLUIDO__Evaporator__RE, T1_COND__Evaporator__RE, T1_COND__Evaporator__RE, 1, 0, Input)
+            ' glide is filled by fluidoTRE. With condensing temperature 50 and subcooling 3, the
+            ' derived temperature is 47 - glide.
+            Call fluidoTRE(FLUIDO__Evaporator__RE, T1_COND__Evaporator__RE, T1_COND__Evaporator__RE, 1, 0, glide)
 
-            TextBox241.Text = T1_COND__Evaporator__RE - Input - T1_D_SOTT__Evaporator__RE
+            TextBox241.Text = T1_COND__Evaporator__RE - glide - T1_D_SOTT__Evaporator__RE
 
             Try
                 ' String plus Double is numeric addition here, so "-10" with superheat 5 gives -5.
@@ -431,13 +431,13 @@ Partial Public Class frmMain
             TextBox242.Text = ""
         ElseIf TextBox243.Text <> "" Then
 
-            Dim Input As Double
+            Dim glide As Double
 
             ' Repeats the calculation in REGetInputTRE, so the two must stay in step. Here the
             ' text has already passed the numeric check, so there is no Try.
-            Call fluidoTRE(FLUIDO__Evaporator__RE, T1_COND__Evaporator__RE, T1_COND__Evaporator__RE, 1, 0, Input)
+            Call fluidoTRE(FLUIDO__Evaporator__RE, T1_COND__Evaporator__RE, T1_COND__Evaporator__RE, 1, 0, glide)
 
-            TextBox241.Text = T1_COND__Evaporator__RE - Input - T1_D_SOTT__Evaporator__RE
+            TextBox241.Text = T1_COND__Evaporator__RE - glide - T1_D_SOTT__Evaporator__RE
 
             TextBox242.Text = TextBox243.Text + T1_D_SURR__Evaporator__RE
 

@@ -487,12 +487,12 @@ Partial Public Class frmMain
         End If
 
         If TextBox262.Text <> "" Then
-            Dim TaturaTemp As Double
+            Dim glide As Double
             Try
-                fluidoTRE(FLUIDO__Condenser__RE, TextBox262.Text, TextBox262.Text, 1, 0, TaturaTemp)
-                ' The text is converted to Double for the subtraction; with 40 entered, TaturaTemp
+                fluidoTRE(FLUIDO__Condenser__RE, TextBox262.Text, TextBox262.Text, 1, 0, glide)
+                ' The text is converted to Double for the subtraction; with 40 entered, glide
                 ' 3 and T1_D_SOTT__Condenser__RE 2 the result is 35.
-                TextBox260.Text = TextBox262.Text - TaturaTemp - T1_D_SOTT__Condenser__RE
+                TextBox260.Text = TextBox262.Text - glide - T1_D_SOTT__Condenser__RE
                 ' With Option Strict off, String + Double adds numerically instead of
                 ' concatenating: an entry of "40" with T1_D_SURR__Condenser__RE = 5 shows 45.
                 TextBox261.Text = TextBox262.Text + T1_D_SURR__Condenser__RE
@@ -530,11 +530,11 @@ Partial Public Class frmMain
             TextBox261.Text = ""
             TextBox260.Text = ""
         ElseIf TextBox262.Text <> "" Then
-            Dim TaturaTemp As Double
+            Dim glide As Double
             ' Same computation as at the end of REGetInputQUA; keep both in step when changing the
             ' formula.
-            fluidoTRE(FLUIDO__Condenser__RE, TextBox262.Text, TextBox262.Text, 1, 0, TaturaTemp)
-            TextBox260.Text = TextBox262.Text - TaturaTemp - T1_D_SOTT__Condenser__RE
+            fluidoTRE(FLUIDO__Condenser__RE, TextBox262.Text, TextBox262.Text, 1, 0, glide)
+            TextBox260.Text = TextBox262.Text - glide - T1_D_SOTT__Condenser__RE
             TextBox261.Text = TextBox262.Text + T1_D_SURR__Condenser__RE
         End If
 

@@ -452,15 +452,15 @@ Partial Public Class frmMain
             TextBox207.Visible = True
         End If
 
-        Dim valoreQui As Double
+        Dim Patm As Double
         ' The altitude passes through GetAMSLForDLLCall before the pressure is computed.
-        valoreQui = PressureAMSL(Globals.GetAMSLForDLLCall(ALTEZZA_slm__RE))
+        Patm = PressureAMSL(Globals.GetAMSLForDLLCall(ALTEZZA_slm__RE))
 
 
         ' The value is formatted to two decimals, parsed back with CDbl, then implicitly turned
         ' into text, so trailing zeros are dropped. For example, 101325 × 0.001 gives "101.33",
         ' and 1.5 shows as "1.5". Both steps use the current culture.
-        Label255.Text = CDbl(String.Format("{0:F2}", valoreQui * 0.001))
+        Label255.Text = CDbl(String.Format("{0:F2}", Patm * 0.001))
         ' The factor is shown × 100. For example, 0.1 shows as 10.
         Label254.Text = CDbl(String.Format("{0:F2}", FATTORE_SICUREZZA__RE * 100))
         ' The factor is shown × 10000. For example, 0.0002 shows as 2.

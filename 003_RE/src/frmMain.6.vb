@@ -520,52 +520,52 @@ Partial Public Class frmMain
         End If
         If TextBox227.Modified = True Then
             Try
-                Dim TextBox227_ As Double
-                TextBox227_ = REConvertiNumero((TextBox227.Text))
+                Dim DIMENSIONE_LATO_BATTERIA_mm As Double
+                DIMENSIONE_LATO_BATTERIA_mm = REConvertiNumero((TextBox227.Text))
                 If GEOMETRIA__DUE__RE = 1 Or GEOMETRIA__DUE__RE = 2 Or GEOMETRIA__DUE__RE = 4 Then
                     ' Snaps the dimension down to a whole multiple of the geometry's pitch:
                     ' geometry 3 turns 1000 into 28 × 35 = 980, and geometry 11 turns 1000 into 24
                     ' × 40.5 = 972. Geometries not listed, including 0 after a reset, keep the
                     ' value as typed.
-                    TextBox227_ = Int(TextBox227_ / 25) * 25
+                    DIMENSIONE_LATO_BATTERIA_mm = Int(DIMENSIONE_LATO_BATTERIA_mm / 25) * 25
                 ElseIf GEOMETRIA__DUE__RE = 3 Or GEOMETRIA__DUE__RE = 9 Or GEOMETRIA__DUE__RE = 31 Then
-                    TextBox227_ = Int(TextBox227_ / 35) * 35
+                    DIMENSIONE_LATO_BATTERIA_mm = Int(DIMENSIONE_LATO_BATTERIA_mm / 35) * 35
                 ElseIf GEOMETRIA__DUE__RE = 11 Then
-                    TextBox227_ = Int(TextBox227_ / 40.5) * 40.5
+                    DIMENSIONE_LATO_BATTERIA_mm = Int(DIMENSIONE_LATO_BATTERIA_mm / 40.5) * 40.5
                 ElseIf GEOMETRIA__DUE__RE = 12 Then
-                    TextBox227_ = Int(TextBox227_ / 35) * 35
+                    DIMENSIONE_LATO_BATTERIA_mm = Int(DIMENSIONE_LATO_BATTERIA_mm / 35) * 35
                 ElseIf GEOMETRIA__DUE__RE = 16 Then
-                    TextBox227_ = Int(TextBox227_ / 42) * 42
+                    DIMENSIONE_LATO_BATTERIA_mm = Int(DIMENSIONE_LATO_BATTERIA_mm / 42) * 42
                 ElseIf GEOMETRIA__DUE__RE = 17 Then
-                    TextBox227_ = Int(TextBox227_ / 60) * 60
+                    DIMENSIONE_LATO_BATTERIA_mm = Int(DIMENSIONE_LATO_BATTERIA_mm / 60) * 60
                 ElseIf GEOMETRIA__DUE__RE = 18 Then
-                    TextBox227_ = Int(TextBox227_ / 50) * 50
+                    DIMENSIONE_LATO_BATTERIA_mm = Int(DIMENSIONE_LATO_BATTERIA_mm / 50) * 50
                 ElseIf GEOMETRIA__DUE__RE = 19 Then
-                    TextBox227_ = Int(TextBox227_ / 50) * 50
+                    DIMENSIONE_LATO_BATTERIA_mm = Int(DIMENSIONE_LATO_BATTERIA_mm / 50) * 50
                 ElseIf GEOMETRIA__DUE__RE = 20 Then
-                    TextBox227_ = Int(TextBox227_ / 40) * 40
+                    DIMENSIONE_LATO_BATTERIA_mm = Int(DIMENSIONE_LATO_BATTERIA_mm / 40) * 40
                 ElseIf GEOMETRIA__DUE__RE = 21 Then
-                    TextBox227_ = Int(TextBox227_ / 35) * 35
+                    DIMENSIONE_LATO_BATTERIA_mm = Int(DIMENSIONE_LATO_BATTERIA_mm / 35) * 35
                 ElseIf GEOMETRIA__DUE__RE = 23 Then
-                    TextBox227_ = Int(TextBox227_ / 19) * 19
+                    DIMENSIONE_LATO_BATTERIA_mm = Int(DIMENSIONE_LATO_BATTERIA_mm / 19) * 19
                 ElseIf GEOMETRIA__DUE__RE = 24 Then
-                    TextBox227_ = Int(TextBox227_ / 20) * 20
+                    DIMENSIONE_LATO_BATTERIA_mm = Int(DIMENSIONE_LATO_BATTERIA_mm / 20) * 20
                 ElseIf GEOMETRIA__DUE__RE = 25 Then
-                    TextBox227_ = Int(TextBox227_ / 19) * 19
+                    DIMENSIONE_LATO_BATTERIA_mm = Int(DIMENSIONE_LATO_BATTERIA_mm / 19) * 19
                 ElseIf GEOMETRIA__DUE__RE = 26 Then
-                    TextBox227_ = Int(TextBox227_ / 18) * 18
+                    DIMENSIONE_LATO_BATTERIA_mm = Int(DIMENSIONE_LATO_BATTERIA_mm / 18) * 18
                 ElseIf GEOMETRIA__DUE__RE = 27 Then
-                    TextBox227_ = Int(TextBox227_ / 25) * 25
+                    DIMENSIONE_LATO_BATTERIA_mm = Int(DIMENSIONE_LATO_BATTERIA_mm / 25) * 25
                 ElseIf GEOMETRIA__DUE__RE = 28 Then
-                    TextBox227_ = Int(TextBox227_ / 25) * 25
+                    DIMENSIONE_LATO_BATTERIA_mm = Int(DIMENSIONE_LATO_BATTERIA_mm / 25) * 25
                 ElseIf GEOMETRIA__DUE__RE = 29 Then
-                    TextBox227_ = Int(TextBox227_ / 25) * 25
+                    DIMENSIONE_LATO_BATTERIA_mm = Int(DIMENSIONE_LATO_BATTERIA_mm / 25) * 25
                 ElseIf GEOMETRIA__DUE__RE = 30 Then
-                    TextBox227_ = Int(TextBox227_ / 19.05) * 19.05
+                    DIMENSIONE_LATO_BATTERIA_mm = Int(DIMENSIONE_LATO_BATTERIA_mm / 19.05) * 19.05
                 End If
                 ' Under the it-IT culture set at load, fractional results are written with a
                 ' comma, so 52 × 19.05 shows as 990,6.
-                TextBox227.Text = TextBox227_
+                TextBox227.Text = DIMENSIONE_LATO_BATTERIA_mm
             Catch
                 ' Text that cannot be converted empties the box rather than keeping it.
                 TextBox227.Clear()

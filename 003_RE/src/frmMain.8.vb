@@ -257,27 +257,27 @@ Partial Public Class frmMain
         If ALETTE__DUE__RE = 30 Then TextBox223.Text = "AP-.15"
 
         '11052017
-        Dim vTMP__ As String = TextBox223.Text
+        Dim temp_turbofin As String = TextBox223.Text
         If Not TurboFin_Cooler Then
-            vTMP__ = vTMP__.Remove(0, 1)
+            temp_turbofin = temp_turbofin.Remove(0, 1)
             If RippleEdgeFin_Cooler Then
-                vTMP__ = vTMP__.Insert(0, "Z")
+                temp_turbofin = temp_turbofin.Insert(0, "Z")
             Else
                 If ALETTE__DUE__RE = 10 Or ALETTE__DUE__RE = 11 Then
-                    vTMP__ = vTMP__.Insert(0, "C")
+                    temp_turbofin = temp_turbofin.Insert(0, "C")
                 Else
-                    vTMP__ = vTMP__.Insert(0, "A")
+                    temp_turbofin = temp_turbofin.Insert(0, "A")
                 End If
             End If
         Else
-            vTMP__ = vTMP__.Remove(0, 1)
+            temp_turbofin = temp_turbofin.Remove(0, 1)
             If RippleEdgeFin_Cooler Then
-                vTMP__ = vTMP__.Insert(0, "Y")
+                temp_turbofin = temp_turbofin.Insert(0, "Y")
             Else
-                vTMP__ = vTMP__.Insert(0, "X")
+                temp_turbofin = temp_turbofin.Insert(0, "X")
             End If
         End If
-        TextBox223.Text = vTMP__
+        TextBox223.Text = temp_turbofin
         '
         If FLUIDO__DUE__RE = 1 Then TextBox220.Text = "Water"
         If FLUIDO__DUE__RE = 10 Then TextBox220.Text = "Other"
@@ -337,28 +337,28 @@ Partial Public Class frmMain
             ' fails, the empty Catch leaves the text as typed. Geometries with no step listed here
             ' keep the parsed value unchanged.
             Dim vTesto As Object = TextBox227.Text
-            Dim vTubi_Consecutivi As Double = REConvertiNumero(vTesto)
-            If GEOMETRIA__DUE__RE = 1 Or GEOMETRIA__DUE__RE = 2 Or GEOMETRIA__DUE__RE = 4 Then vTubi_Consecutivi = Int(vTubi_Consecutivi / 25) * 25
-            If GEOMETRIA__DUE__RE = 3 Or GEOMETRIA__DUE__RE = 9 Or GEOMETRIA__DUE__RE = 31 Then vTubi_Consecutivi = Int(vTubi_Consecutivi / 35) * 35
+            Dim DIMENSIONE_LATO_BATTERIA_mm As Double = REConvertiNumero(vTesto)
+            If GEOMETRIA__DUE__RE = 1 Or GEOMETRIA__DUE__RE = 2 Or GEOMETRIA__DUE__RE = 4 Then DIMENSIONE_LATO_BATTERIA_mm = Int(DIMENSIONE_LATO_BATTERIA_mm / 25) * 25
+            If GEOMETRIA__DUE__RE = 3 Or GEOMETRIA__DUE__RE = 9 Or GEOMETRIA__DUE__RE = 31 Then DIMENSIONE_LATO_BATTERIA_mm = Int(DIMENSIONE_LATO_BATTERIA_mm / 35) * 35
             '
-            If GEOMETRIA__DUE__RE = 11 Then vTubi_Consecutivi = Int(vTubi_Consecutivi / 40.5) * 40.5
-            If GEOMETRIA__DUE__RE = 12 Then vTubi_Consecutivi = Int(vTubi_Consecutivi / 35) * 35
-            If GEOMETRIA__DUE__RE = 16 Then vTubi_Consecutivi = Int(vTubi_Consecutivi / 42) * 42
-            If GEOMETRIA__DUE__RE = 17 Then vTubi_Consecutivi = Int(vTubi_Consecutivi / 60) * 60
-            If GEOMETRIA__DUE__RE = 18 Then vTubi_Consecutivi = Int(vTubi_Consecutivi / 50) * 50
-            If GEOMETRIA__DUE__RE = 19 Then vTubi_Consecutivi = Int(vTubi_Consecutivi / 50) * 50
-            If GEOMETRIA__DUE__RE = 20 Then vTubi_Consecutivi = Int(vTubi_Consecutivi / 40) * 40
-            If GEOMETRIA__DUE__RE = 21 Then vTubi_Consecutivi = Int(vTubi_Consecutivi / 35) * 35
+            If GEOMETRIA__DUE__RE = 11 Then DIMENSIONE_LATO_BATTERIA_mm = Int(DIMENSIONE_LATO_BATTERIA_mm / 40.5) * 40.5
+            If GEOMETRIA__DUE__RE = 12 Then DIMENSIONE_LATO_BATTERIA_mm = Int(DIMENSIONE_LATO_BATTERIA_mm / 35) * 35
+            If GEOMETRIA__DUE__RE = 16 Then DIMENSIONE_LATO_BATTERIA_mm = Int(DIMENSIONE_LATO_BATTERIA_mm / 42) * 42
+            If GEOMETRIA__DUE__RE = 17 Then DIMENSIONE_LATO_BATTERIA_mm = Int(DIMENSIONE_LATO_BATTERIA_mm / 60) * 60
+            If GEOMETRIA__DUE__RE = 18 Then DIMENSIONE_LATO_BATTERIA_mm = Int(DIMENSIONE_LATO_BATTERIA_mm / 50) * 50
+            If GEOMETRIA__DUE__RE = 19 Then DIMENSIONE_LATO_BATTERIA_mm = Int(DIMENSIONE_LATO_BATTERIA_mm / 50) * 50
+            If GEOMETRIA__DUE__RE = 20 Then DIMENSIONE_LATO_BATTERIA_mm = Int(DIMENSIONE_LATO_BATTERIA_mm / 40) * 40
+            If GEOMETRIA__DUE__RE = 21 Then DIMENSIONE_LATO_BATTERIA_mm = Int(DIMENSIONE_LATO_BATTERIA_mm / 35) * 35
             'TurboFin
-            If GEOMETRIA__DUE__RE = 23 Then vTubi_Consecutivi = Int(vTubi_Consecutivi / 19) * 19
-            If GEOMETRIA__DUE__RE = 24 Then vTubi_Consecutivi = Int(vTubi_Consecutivi / 20) * 20
-            If GEOMETRIA__DUE__RE = 25 Then vTubi_Consecutivi = Int(vTubi_Consecutivi / 19) * 19
-            If GEOMETRIA__DUE__RE = 26 Then vTubi_Consecutivi = Int(vTubi_Consecutivi / 18) * 18
-            If GEOMETRIA__DUE__RE = 27 Then vTubi_Consecutivi = Int(vTubi_Consecutivi / 25) * 25
-            If GEOMETRIA__DUE__RE = 28 Then vTubi_Consecutivi = Int(vTubi_Consecutivi / 25) * 25
-            If GEOMETRIA__DUE__RE = 29 Then vTubi_Consecutivi = Int(vTubi_Consecutivi / 25) * 25
-            If GEOMETRIA__DUE__RE = 30 Then vTubi_Consecutivi = Int(vTubi_Consecutivi / 19.05) * 19.05
-            TextBox227.Text = CStr(vTubi_Consecutivi)
+            If GEOMETRIA__DUE__RE = 23 Then DIMENSIONE_LATO_BATTERIA_mm = Int(DIMENSIONE_LATO_BATTERIA_mm / 19) * 19
+            If GEOMETRIA__DUE__RE = 24 Then DIMENSIONE_LATO_BATTERIA_mm = Int(DIMENSIONE_LATO_BATTERIA_mm / 20) * 20
+            If GEOMETRIA__DUE__RE = 25 Then DIMENSIONE_LATO_BATTERIA_mm = Int(DIMENSIONE_LATO_BATTERIA_mm / 19) * 19
+            If GEOMETRIA__DUE__RE = 26 Then DIMENSIONE_LATO_BATTERIA_mm = Int(DIMENSIONE_LATO_BATTERIA_mm / 18) * 18
+            If GEOMETRIA__DUE__RE = 27 Then DIMENSIONE_LATO_BATTERIA_mm = Int(DIMENSIONE_LATO_BATTERIA_mm / 25) * 25
+            If GEOMETRIA__DUE__RE = 28 Then DIMENSIONE_LATO_BATTERIA_mm = Int(DIMENSIONE_LATO_BATTERIA_mm / 25) * 25
+            If GEOMETRIA__DUE__RE = 29 Then DIMENSIONE_LATO_BATTERIA_mm = Int(DIMENSIONE_LATO_BATTERIA_mm / 25) * 25
+            If GEOMETRIA__DUE__RE = 30 Then DIMENSIONE_LATO_BATTERIA_mm = Int(DIMENSIONE_LATO_BATTERIA_mm / 19.05) * 19.05
+            TextBox227.Text = CStr(DIMENSIONE_LATO_BATTERIA_mm)
         Catch
         Finally
         End Try
