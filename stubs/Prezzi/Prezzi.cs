@@ -1,5 +1,5 @@
 // Stand-in for the interop types of the maker's "Prezzi" price ActiveX control (Interop.Prezzi),
-// written from the members that 001_AxPrezzi's wrapper reads. There is no COM here: nothing
+// written from the members that AxPrezzi's wrapper reads. There is no COM here: nothing
 // implements these interfaces, so the wrapper's members throw InvalidActiveXStateException.
 using System.Runtime.InteropServices;
 

@@ -1,6 +1,6 @@
 /*
  * ZenreVan.c - a plain stand-in for the coil maker's native engine "ZenreVan" (a Windows DLL that
- * cannot be had). It is written from the callers in 003_RE/src (ZenreVanFunctions.vb declarations,
+ * cannot be had). It is written from the callers in RE/src (ZenreVanFunctions.vb declarations,
  * frmMain.20/21.vb, FrmAll.vb, CoilData.vb, frmMonorec.4.vb) and has only the exports they call.
  * Every result is worked out from the inputs with textbook relations: face area and fin/tube
  * surfaces from the geometry, Magnus saturation pressure for humid air, barometric formula for the
