@@ -1,7 +1,8 @@
 /*
  * ZenreVan.c - a plain stand-in for the coil maker's native engine "ZenreVan" (a Windows DLL that
  * cannot be had). It is written from the callers in RE/src (ZenreVanFunctions.vb declarations,
- * frmMain.20/21.vb, FrmAll.vb, CoilData.vb, frmMonorec.4.vb) and has only the exports they call.
+ * the frmMain and frmMonorec calculation handlers, FrmAll.vb, CoilData.vb) and has only the exports
+ * they call.
  * Every result is worked out from the inputs with textbook relations: face area and fin/tube
  * surfaces from the geometry, Magnus saturation pressure for humid air, barometric formula for the
  * altitude, Gray-Webb j/f factors and Schmidt fin efficiency on the air side, Gnielinski and Shah

@@ -2,8 +2,9 @@ Partial Public Class frmMain
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
-    ''' Cooling coil calculation (mode 2): the heating handler (frmMain.20.vb) on the __DUE__RE
-    ''' family, with the cooling boxes and the cooling result labels.
+    ''' Cooling coil calculation (mode 2): the heating handler
+    ''' (frmMain.HeatingCalculationAndCoolingPresets.vb) on the __DUE__RE family, with the cooling
+    ''' boxes and the cooling result labels.
     ''' </summary>
     Private Sub btnCalcCoolingCoil_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnCalcCoolingCoil.Click
         ' Presets run first so that the geometry fields and text boxes they write are the values
@@ -236,8 +237,9 @@ Partial Public Class frmMain
     End Sub
 
     ''' <summary>
-    ''' Condensing coil calculation (mode 3): the evaporating handler (frmMain.21.vb) on the
-    ''' __Condenser__RE family, with the condenser boxes and the condenser result labels.
+    ''' Condensing coil calculation (mode 3): the evaporating handler
+    ''' (frmMain.EvaporatingCalculation.vb) on the __Condenser__RE family, with the condenser boxes
+    ''' and the condenser result labels.
     ''' </summary>
     Private Sub btnCalcCondensingCoil_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCalcCondensingCoil.Click
         DRAWING_PONTE = 0
