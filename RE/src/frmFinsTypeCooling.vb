@@ -391,14 +391,6 @@ Public Class frmFinsTypeCooling
                 Me.RadioButton25.Checked = True
             ElseIf frmMain.ALETTE__DUE__RE = 26 Then
                 Me.RadioButton26.Checked = True
-            ElseIf frmMain.ALETTE__DUE__RE = 27 Then
-                Me.radioAP12_2.Checked = True
-            ElseIf frmMain.ALETTE__DUE__RE = 28 Then
-                Me.radioAP20.Checked = True
-            ElseIf frmMain.ALETTE__DUE__RE = 29 Then
-                Me.radioAL14.Checked = True
-            ElseIf frmMain.ALETTE__DUE__RE = 30 Then
-                Me.radioAP15_2.Checked = True
             End If
 
         Else

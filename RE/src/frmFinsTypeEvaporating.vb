@@ -252,8 +252,8 @@ Public Class frmFinsTypeEvaporating
         End If
         ' Restores codes 1-11 onto RadioButton1-11. Checked is set even when the button was
         ' disabled above, so a stored type that no longer fits stays selected and is written back
-        ' on OK. Codes 27-30 are also restored here. Codes 21-26 are restored only inside the
-        ' pitch-21 block.
+        ' on OK. Codes 27-30 are also restored here, onto radioAP12_2, radioAP20, radioAL14 and
+        ' radioAP15_2 as in Button1_Click. Codes 21-26 are restored only inside the pitch-21 block.
         If frmMain.ALETTE__Evaporator__RE = 1 Then
             RadioButton1.Checked = True
         ElseIf frmMain.ALETTE__Evaporator__RE = 2 Then
@@ -356,8 +356,6 @@ Public Class frmFinsTypeEvaporating
                 RadioButton25.Enabled = False
                 RadioButton26.Enabled = False
             End If
-            ' Codes 27-30 map to radioAP12_2, radioAP20, radioAL14 and radioAP15_2. This mapping
-            ' must match the one in Button1_Click.
             If frmMain.ALETTE__Evaporator__RE = 21 Then
                 RadioButton21.Checked = True
             ElseIf frmMain.ALETTE__Evaporator__RE = 22 Then
@@ -370,14 +368,6 @@ Public Class frmFinsTypeEvaporating
                 RadioButton25.Checked = True
             ElseIf frmMain.ALETTE__Evaporator__RE = 26 Then
                 RadioButton26.Checked = True
-            ElseIf frmMain.ALETTE__Evaporator__RE = 27 Then
-                radioAP12_2.Checked = True
-            ElseIf frmMain.ALETTE__Evaporator__RE = 28 Then
-                radioAP20.Checked = True
-            ElseIf frmMain.ALETTE__Evaporator__RE = 29 Then
-                radioAL14.Checked = True
-            ElseIf frmMain.ALETTE__Evaporator__RE = 30 Then
-                radioAP15_2.Checked = True
             End If
         Else
             ' When the pitch code is not 21, the six lower buttons are always disabled.

@@ -366,14 +366,6 @@ Public Class frmFinsTypeHeating
                 RadioButton25.Checked = True
             ElseIf frmMain.ALETTE__RE = 26 Then
                 RadioButton26.Checked = True
-            ElseIf frmMain.ALETTE__RE = 27 Then
-                radioAP12_2.Checked = True
-            ElseIf frmMain.ALETTE__RE = 28 Then
-                radioAP20.Checked = True
-            ElseIf frmMain.ALETTE__RE = 29 Then
-                radioAL14.Checked = True
-            ElseIf frmMain.ALETTE__RE = 30 Then
-                radioAP15_2.Checked = True
             End If
 
         Else
