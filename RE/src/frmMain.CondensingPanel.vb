@@ -441,6 +441,7 @@ Partial Public Class frmMain
             T1_D_SURR__Condenser__RE = T1_D_SURR__Condenser__RE_default(FLUIDO__Condenser__RE)
             Form1_activated(Nothing, Nothing)
         End If
+        frm.Dispose()
     End Sub
     Private Sub Button84_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button84.Click
         Dim Form38 As New Form38 '(Output Pdc)
