@@ -27,8 +27,8 @@ Module DataFileFunctions
 	End Function
 	
 	''' <summary>
-	''' Returns True unless the file cannot be read or its coil type differs from the open tab. On a mismatch it returns
-	''' False before any design input or field is changed.
+	''' Returns True unless the file cannot be read or its coil type differs from the open tab. On a
+	''' mismatch it returns False before any design input or field is changed.
 	''' </summary>
 	Function ReadDataFileOld(ByVal fileNumber As String, ByRef frm As frmMain) As Boolean
 		

@@ -266,7 +266,8 @@ Public Module PrintFunctions
                 Dim app As String = System.IO.Directory.GetCurrentDirectory()
                 image = Image.GetInstance(app + "\REbmp\LOGO.bmp")
                 image.SetAbsolutePosition(document.LeftMargin, document.PageSize.Height - document.TopMargin - 70)
-                ' The logo is stretched to the printable width and 70 points high regardless of its own proportions.
+                ' The logo is stretched to the printable width and 70 points high regardless of its own
+                ' proportions.
                 image.ScaleAbsolute(document.PageSize.Width - document.LeftMargin - document.RightMargin, 70)
             Catch
 
