@@ -111,6 +111,21 @@ Public Class PrintTests
     f.Hide()
   End Sub
 
+  <Fact> Public Sub CaseThatCannotBeWrittenIsReported()
+    ' A file where the REstore folder should be: the case cannot be written, and the user is told.
+    Dim store As String = GetREstoreFolder()
+    IO.Directory.Move(store, store & ".aside")
+    Try
+      IO.File.WriteAllText(store, "")
+      Dim f As frmMain = CalculatedHeating()
+      Assert.Single(Answering(Sub() Raise(Ctl(PrintForm(f), "picSave"), "OnClick")))
+      f.Hide()
+    Finally
+      IO.File.Delete(store)
+      IO.Directory.Move(store & ".aside", store)
+    End Try
+  End Sub
+
   <Fact> Public Sub SheetWithoutResultIsRefused()
     Dim f As New frmMain
     f.Show()

@@ -328,11 +328,14 @@ Partial Public Class frmMain
             Next
             PrintWriter.Close()
 
-            ' This line runs only when both files were written. Any earlier exception jumps to the
-            ' empty handler and leaves SAVE__FILE as it was.
+            ' This line runs only when both files were written.
             SAVE__FILE = 0
 
         Catch ex As Exception
+            ' A case that could not be written is reported. SAVE__FILE is reset first, so the
+            ' activation that follows the message does not try, and report, again.
+            SAVE__FILE = 0
+            ShowMessage(ex.Message, "REcalc", MessageBoxButtons.OK, MessageBoxIcon.Hand)
         End Try
     End Function
 
