@@ -121,8 +121,13 @@ Partial Public Class frmMain
             End If
         End If
 
-        ' TextBox242 is not validated above, so it must already hold a number here; CDbl throws on
-        ' empty or non-numeric text.
+        ' TextBox242 (Fluid Temp. In plus the superheating) is checked like the condenser's
+        ' subcooling box, so an empty or non-numeric value stops here instead of throwing in CDbl.
+        REInputNumerico(TextBox242.Text, Ok, False)
+        If Ok = False Then
+            ShowMessage("Specify Superheating Temp.", "REcalc", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+            Return False
+        End If
         If CDbl(TextBox247.Text) <= CDbl(TextBox242.Text) Then
             ShowMessage("Attention! Air Temp. In < Superheating Temp.", "REcalc", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             Ok = False
