@@ -140,6 +140,9 @@ Public Class DialogsTests
     Dim fluid As Integer = frmMain.FLUIDO__RE
     Assert.Contains("Out of Range: 10-60 %", Dialog(f, "Button49", "Button1", "RadioButton3", True, "TextBox91", "70"))
     Assert.Equal(fluid, frmMain.FLUIDO__RE)
+    ' So does a custom fluid whose viscosity does not parse.
+    Assert.Contains("Input Data Error", Dialog(f, "Button49", "Button1", "RadioButton2", True, "TextBox95", "4", "TextBox94", "1000", "TextBox93", "x", "TextBox92", "0,6"))
+    Assert.Equal(fluid, frmMain.FLUIDO__RE)
     Assert.Equal("", Dialog(f, "Button49", "Button1", "RadioButton3", True, "TextBox91", "30"))
     Assert.Equal(2, frmMain.FLUIDO__RE)
     Assert.Equal(30.0, frmMain.FLUIDO_bis__RE)
